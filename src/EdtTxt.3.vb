@@ -6,7 +6,6 @@ Imports System.Drawing.Imaging.ImageAttributes
 Imports System.Drawing.Point
 Imports System.Drawing.Imaging
 Imports System.Drawing.Size
-Imports System.Drawing.SystemIcons
 Imports System.Windows.Forms
 Imports System.Drawing.SystemColors
 Imports System.Drawing.Text

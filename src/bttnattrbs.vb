@@ -280,7 +280,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
 
     Sub savrchtxtbox1()
         Dim txtpth As String
-        txtpth = Application.StartupPath.ToString + "\temp\" + Form1.currntcntrol.Text.ToString + "mn.rtf"
+        txtpth = Application.StartupPath.ToString + "\temp\" + Form1.CurrntCntrl.Text.ToString + "mn.rtf"
         ' RichNoOleObjs writes the RTF without OLE objects and overwrites any file of that name.
         RichTextBox1.SaveFile(txtpth, RichTextBoxStreamType.RichNoOleObjs)
 
