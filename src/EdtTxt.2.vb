@@ -9,8 +9,8 @@ Partial Public Class EdtTxt
     ''' </summary>
     Private Sub ExitAndSaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitAndSaveToolStripMenuItem.Click
 
-        ' Holds the clipboard data object read before the clipboard is cleared, and is used later
-        ' to check for text before pasting.
+        ' Holds the clipboard data object read after the editor's text is copied onto it, and is
+        ' used later to check for text before pasting.
         Dim ClipData As IDataObject
 
         ' Len returns 0 for both an empty string and Nothing, so neither reaches the save helpers.
@@ -62,7 +62,6 @@ Partial Public Class EdtTxt
             savlastrchlinks()
             Application.DoEvents()
 
-            ClipData = Clipboard.GetDataObject
             ' All thirty design-window boxes are made editable before the clear and paste below,
             ' because a read-only rich text box ignores a paste.
             Form1.RichTextBox1.ReadOnly = False
@@ -299,6 +298,7 @@ Partial Public Class EdtTxt
             ' the target box along with the plain text.
             RichTextBox1.Copy()
             Application.DoEvents()
+            ClipData = Clipboard.GetDataObject
 
             ' The target box is emptied before the paste. Paste inserts at the caret, so without
             ' this the new text would be added to the old text instead of replacing it.

@@ -2002,180 +2002,210 @@ Partial Class Form1
         'RichTextBox1
         '
         Me.RichTextBox1.Name = "RichTextBox1"
+        Me.RichTextBox1.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox1.ReadOnly = True
         Me.RichTextBox1.Visible = False
         '
         'RichTextBox2
         '
         Me.RichTextBox2.Name = "RichTextBox2"
+        Me.RichTextBox2.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox2.ReadOnly = True
         Me.RichTextBox2.Visible = False
         '
         'RichTextBox3
         '
         Me.RichTextBox3.Name = "RichTextBox3"
+        Me.RichTextBox3.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox3.ReadOnly = True
         Me.RichTextBox3.Visible = False
         '
         'RichTextBox4
         '
         Me.RichTextBox4.Name = "RichTextBox4"
+        Me.RichTextBox4.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox4.ReadOnly = True
         Me.RichTextBox4.Visible = False
         '
         'RichTextBox5
         '
         Me.RichTextBox5.Name = "RichTextBox5"
+        Me.RichTextBox5.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox5.ReadOnly = True
         Me.RichTextBox5.Visible = False
         '
         'RichTextBox6
         '
         Me.RichTextBox6.Name = "RichTextBox6"
+        Me.RichTextBox6.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox6.ReadOnly = True
         Me.RichTextBox6.Visible = False
         '
         'RichTextBox7
         '
         Me.RichTextBox7.Name = "RichTextBox7"
+        Me.RichTextBox7.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox7.ReadOnly = True
         Me.RichTextBox7.Visible = False
         '
         'RichTextBox8
         '
         Me.RichTextBox8.Name = "RichTextBox8"
+        Me.RichTextBox8.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox8.ReadOnly = True
         Me.RichTextBox8.Visible = False
         '
         'RichTextBox9
         '
         Me.RichTextBox9.Name = "RichTextBox9"
+        Me.RichTextBox9.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox9.ReadOnly = True
         Me.RichTextBox9.Visible = False
         '
         'RichTextBox10
         '
         Me.RichTextBox10.Name = "RichTextBox10"
+        Me.RichTextBox10.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox10.ReadOnly = True
         Me.RichTextBox10.Visible = False
         '
         'RichTextBox11
         '
         Me.RichTextBox11.Name = "RichTextBox11"
+        Me.RichTextBox11.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox11.ReadOnly = True
         Me.RichTextBox11.Visible = False
         '
         'RichTextBox12
         '
         Me.RichTextBox12.Name = "RichTextBox12"
+        Me.RichTextBox12.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox12.ReadOnly = True
         Me.RichTextBox12.Visible = False
         '
         'RichTextBox13
         '
         Me.RichTextBox13.Name = "RichTextBox13"
+        Me.RichTextBox13.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox13.ReadOnly = True
         Me.RichTextBox13.Visible = False
         '
         'RichTextBox14
         '
         Me.RichTextBox14.Name = "RichTextBox14"
+        Me.RichTextBox14.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox14.ReadOnly = True
         Me.RichTextBox14.Visible = False
         '
         'RichTextBox15
         '
         Me.RichTextBox15.Name = "RichTextBox15"
+        Me.RichTextBox15.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox15.ReadOnly = True
         Me.RichTextBox15.Visible = False
         '
         'RichTextBox16
         '
         Me.RichTextBox16.Name = "RichTextBox16"
+        Me.RichTextBox16.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox16.ReadOnly = True
         Me.RichTextBox16.Visible = False
         '
         'RichTextBox17
         '
         Me.RichTextBox17.Name = "RichTextBox17"
+        Me.RichTextBox17.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox17.ReadOnly = True
         Me.RichTextBox17.Visible = False
         '
         'RichTextBox18
         '
         Me.RichTextBox18.Name = "RichTextBox18"
+        Me.RichTextBox18.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox18.ReadOnly = True
         Me.RichTextBox18.Visible = False
         '
         'RichTextBox19
         '
         Me.RichTextBox19.Name = "RichTextBox19"
+        Me.RichTextBox19.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox19.ReadOnly = True
         Me.RichTextBox19.Visible = False
         '
         'RichTextBox20
         '
         Me.RichTextBox20.Name = "RichTextBox20"
+        Me.RichTextBox20.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox20.ReadOnly = True
         Me.RichTextBox20.Visible = False
         '
         'RichTextBox21
         '
         Me.RichTextBox21.Name = "RichTextBox21"
+        Me.RichTextBox21.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox21.ReadOnly = True
         Me.RichTextBox21.Visible = False
         '
         'RichTextBox22
         '
         Me.RichTextBox22.Name = "RichTextBox22"
+        Me.RichTextBox22.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox22.ReadOnly = True
         Me.RichTextBox22.Visible = False
         '
         'RichTextBox23
         '
         Me.RichTextBox23.Name = "RichTextBox23"
+        Me.RichTextBox23.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox23.ReadOnly = True
         Me.RichTextBox23.Visible = False
         '
         'RichTextBox24
         '
         Me.RichTextBox24.Name = "RichTextBox24"
+        Me.RichTextBox24.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox24.ReadOnly = True
         Me.RichTextBox24.Visible = False
         '
         'RichTextBox25
         '
         Me.RichTextBox25.Name = "RichTextBox25"
+        Me.RichTextBox25.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox25.ReadOnly = True
         Me.RichTextBox25.Visible = False
         '
         'RichTextBox26
         '
         Me.RichTextBox26.Name = "RichTextBox26"
+        Me.RichTextBox26.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox26.ReadOnly = True
         Me.RichTextBox26.Visible = False
         '
         'RichTextBox27
         '
         Me.RichTextBox27.Name = "RichTextBox27"
+        Me.RichTextBox27.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox27.ReadOnly = True
         Me.RichTextBox27.Visible = False
         '
         'RichTextBox28
         '
         Me.RichTextBox28.Name = "RichTextBox28"
+        Me.RichTextBox28.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox28.ReadOnly = True
         Me.RichTextBox28.Visible = False
         '
         'RichTextBox29
         '
         Me.RichTextBox29.Name = "RichTextBox29"
+        Me.RichTextBox29.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox29.ReadOnly = True
         Me.RichTextBox29.Visible = False
         '
         'RichTextBox30
         '
         Me.RichTextBox30.Name = "RichTextBox30"
+        Me.RichTextBox30.Location = New System.Drawing.Point(35, 45)
         Me.RichTextBox30.ReadOnly = True
         Me.RichTextBox30.Visible = False
         '

@@ -298,4 +298,23 @@ Partial Public Class tools
 
 
     End Sub
+
+    ''' <summary>
+    ''' Shows the first hidden check box of Form1, CheckBox1 to CheckBox30, at 35, 45, one per click,
+    ''' as Button2_Click does for buttons.
+    ''' </summary>
+    Private Sub CheckBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.Click
+        CheckBox2.Enabled = False
+        For i As Integer = 1 To 30
+            Dim slot As Control = Form1.Controls("CheckBox" & i)
+            If slot.Visible = False Then
+                slot.Left = 35
+                slot.Top = 45
+                slot.Visible = True
+                Application.DoEvents()
+                Exit For
+            End If
+        Next
+        CheckBox2.Enabled = True
+    End Sub
 End Class

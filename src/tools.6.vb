@@ -7,7 +7,7 @@ Partial Public Class tools
     ''' thirty are already visible, no branch runs, and this box stays disabled because only the
     ''' branches re-enable it.
     ''' </summary>
-    Private Sub codblocTextBox_Click(sender As Object, e As EventArgs)
+    Private Sub codblocTextBox_Click(sender As Object, e As EventArgs) Handles codblocTextBox.Click
         ' Kept disabled across Application.DoEvents below. A disabled control ignores mouse input,
         ' so a click handled while messages are pumped cannot start this handler again and open a
         ' second editor.

@@ -21,6 +21,9 @@ Friend Module Ui
         Dim err As Exception = Nothing
         Dim t As New Thread(Sub()
                                 pending.Clear() : Messages.Clear()
+                                ' A file dialog opens in the current folder: one without images, as Mono's dialog
+                                ' can hang when it is answered while it still draws their thumbnails.
+                                Directory.SetCurrentDirectory(Path.GetDirectoryName(Path.GetDirectoryName(MadeFile(""))))
                                 For Each folder In {"temp", "HTML", "Images", "Videos"}
                                     If Directory.Exists(Path.Combine(Application.StartupPath, folder)) Then Directory.Delete(Path.Combine(Application.StartupPath, folder), True)
                                 Next
@@ -37,8 +40,9 @@ Friend Module Ui
                                 Next
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
         t.Start()
-        t.Join()
+        If Not t.Join(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("The test's forms stopped answering.")
         If err IsNot Nothing Then Throw New Exception(err.Message, err)
     End Sub
 
@@ -55,6 +59,18 @@ Friend Module Ui
         canvas.Show()
         Pump()
         Return canvas
+    End Function
+
+    ''' <summary>A path under the program's folder.</summary>
+    Public Function StartupFile(ByVal ParamArray parts As String()) As String
+        Return Path.Combine({Application.StartupPath}.Concat(parts).ToArray())
+    End Function
+
+    ''' <summary>A path in the folder that the tests make their files in.</summary>
+    Public Function MadeFile(ByVal name As String) As String
+        Dim folder = Path.Combine(Path.GetTempPath(), "sitecreator-tests", "files")
+        Directory.CreateDirectory(folder)
+        Return Path.Combine(folder, name)
     End Function
 
     ''' <summary>Lets the forms handle what is queued for them.</summary>
@@ -89,8 +105,9 @@ Friend Module Ui
     Public Sub AnswerFile(ByVal fileName As String)
         Answer(Function(f)
                    If f.GetType().Name <> "DialogForm" Then Return False
-                   Dim box = AllControls(f).OfType(Of ComboBox)().FirstOrDefault()
                    If fileName Is Nothing Then Return PressButton(f, "Cancel")
+                   Dim label = AllControls(f).First(Function(c) c.Text = "File name:")
+                   Dim box = AllControls(f).OfType(Of ComboBox)().OrderBy(Function(c) Math.Abs(c.Top - label.Top)).First()
                    box.Text = fileName
                    Return PressButton(f, AllControls(f).OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").Text)
                End Function)
