@@ -24,6 +24,15 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
+        Me.HTMLObjectsMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.EditTextMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ButtonAttributesMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.XYAdjustMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ResizeMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AddSoundMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MetaTagMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.UploadMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.KeyEntryMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Button1 = New System.Windows.Forms.Button
         Me.Button2 = New System.Windows.Forms.Button
         Me.Button3 = New System.Windows.Forms.Button
@@ -522,11 +531,57 @@ Partial Class Form1
         '
         'MenuStrip1
         '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HTMLObjectsMenuItem, Me.EditTextMenuItem, Me.ButtonAttributesMenuItem, Me.XYAdjustMenuItem, Me.ResizeMenuItem, Me.AddSoundMenuItem, Me.MetaTagMenuItem, Me.UploadMenuItem, Me.KeyEntryMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1300, 24)
         Me.MenuStrip1.TabIndex = 0
         Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'HTMLObjectsMenuItem
+        '
+        Me.HTMLObjectsMenuItem.Name = "HTMLObjectsMenuItem"
+        Me.HTMLObjectsMenuItem.Text = "HTML Objects"
+        '
+        'EditTextMenuItem
+        '
+        Me.EditTextMenuItem.Name = "EditTextMenuItem"
+        Me.EditTextMenuItem.Text = "Edit Text"
+        '
+        'ButtonAttributesMenuItem
+        '
+        Me.ButtonAttributesMenuItem.Name = "ButtonAttributesMenuItem"
+        Me.ButtonAttributesMenuItem.Text = "Button Attributes"
+        '
+        'XYAdjustMenuItem
+        '
+        Me.XYAdjustMenuItem.Name = "XYAdjustMenuItem"
+        Me.XYAdjustMenuItem.Text = "XY Adjust"
+        '
+        'ResizeMenuItem
+        '
+        Me.ResizeMenuItem.Name = "ResizeMenuItem"
+        Me.ResizeMenuItem.Text = "Resize"
+        '
+        'AddSoundMenuItem
+        '
+        Me.AddSoundMenuItem.Name = "AddSoundMenuItem"
+        Me.AddSoundMenuItem.Text = "Add Sound"
+        '
+        'MetaTagMenuItem
+        '
+        Me.MetaTagMenuItem.Name = "MetaTagMenuItem"
+        Me.MetaTagMenuItem.Text = "MetaTag Generator"
+        '
+        'UploadMenuItem
+        '
+        Me.UploadMenuItem.Name = "UploadMenuItem"
+        Me.UploadMenuItem.Text = "SFTP Upload"
+        '
+        'KeyEntryMenuItem
+        '
+        Me.KeyEntryMenuItem.Name = "KeyEntryMenuItem"
+        Me.KeyEntryMenuItem.Text = "Key Entry"
         '
         'Button1
         '
@@ -3258,6 +3313,15 @@ Partial Class Form1
 
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents HTMLObjectsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditTextMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonAttributesMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents XYAdjustMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ResizeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddSoundMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MetaTagMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UploadMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KeyEntryMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button

@@ -29,6 +29,8 @@ Public Class GenTag
                 ' StreamWriter replaces any earlier tg.log, and the temp folder under the startup
                 ' path must already exist or opening it throws.
                 writemtdesc = New StreamWriter(tmdsclg)
+                ' Windows line breaks on every system, so that Load finds the blank lines it skips.
+                writemtdesc.NewLine = vbCrLf
                 ' Adding vbCr before WriteLine's own line break leaves an empty line after each
                 ' value, so the file reads description, blank, tags, blank.
                 writemtdesc.WriteLine(m_td & vbCr)

@@ -180,6 +180,8 @@ Public Class Uploder
         Dim sp As String = Application.StartupPath & "\ftp.log"
         If svlgindataCheckBox.CheckState = CheckState.Checked Then
             Dim swrite As New StreamWriter(sp)
+            ' Windows line breaks on every system, so that Load finds the blank lines it skips.
+            swrite.NewLine = vbCrLf
             swrite.WriteLine(hostBox.Text & ControlChars.Cr)
             swrite.WriteLine(psswrdBox.Text & ControlChars.Cr)
             swrite.WriteLine(usrnmBox.Text & ControlChars.Cr)

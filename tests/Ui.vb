@@ -21,11 +21,15 @@ Friend Module Ui
         Dim err As Exception = Nothing
         Dim t As New Thread(Sub()
                                 pending.Clear() : Messages.Clear()
-                                ' A file dialog opens in the current folder: one without images, as Mono's dialog
-                                ' can hang when it is answered while it still draws their thumbnails.
+                                ' Mono's file dialog falls back to the desktop folder, and stops on a message when
+                                ' there is none.
+                                Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
                                 Directory.SetCurrentDirectory(Path.GetDirectoryName(Path.GetDirectoryName(MadeFile(""))))
                                 For Each folder In {"temp", "HTML", "Images", "Videos"}
                                     If Directory.Exists(Path.Combine(Application.StartupPath, folder)) Then Directory.Delete(Path.Combine(Application.StartupPath, folder), True)
+                                Next
+                                For Each log In Directory.GetFiles(Application.StartupPath, "*.log")
+                                    File.Delete(log)
                                 Next
                                 answerTimer = New System.Windows.Forms.Timer With {.Interval = 50}
                                 answerTimer.Start()
@@ -35,6 +39,9 @@ Friend Module Ui
                                     err = ex
                                 End Try
                                 answerTimer.Stop()
+                                ' No image stays where a later file dialog may open: Mono's dialog can hang when
+                                ' it is answered while it still draws thumbnails.
+                                Directory.Delete(MadeFile(""), True)
                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                     f.Dispose()
                                 Next
