@@ -192,7 +192,7 @@ Partial Public Class EdtTxt
 
     End Sub
 
-    Private Sub HorizontalRuleLine1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub HorizontalRuleLine1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HorizontalRuleLine1.MouseDown
         Dim xpos As String
         xpos = xposBox.Text.ToString
 
@@ -204,7 +204,7 @@ Partial Public Class EdtTxt
 
     End Sub
 
-    Private Sub HorizontalRuleLine1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub HorizontalRuleLine1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HorizontalRuleLine1.MouseMove
         Dim xpos, ypos As Integer
 
         xpos = e.Location.X
@@ -215,7 +215,7 @@ Partial Public Class EdtTxt
 
     End Sub
 
-    Private Sub VerticalRuleLine1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub VerticalRuleLine1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles VerticalRuleLine1.MouseClick
         Dim winheit As Integer
         winheit = RichTextBox1.Height
 
@@ -226,7 +226,7 @@ Partial Public Class EdtTxt
         End If
     End Sub
 
-    Private Sub VerticalRuleLine1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub VerticalRuleLine1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles VerticalRuleLine1.MouseDown
         Dim ypos As String
 
         ypos = yposBox.Text.ToString
@@ -236,7 +236,7 @@ Partial Public Class EdtTxt
         RichTextBox1.Height = CDbl(ypos) - 35
     End Sub
 
-    Private Sub VerticalRuleLine1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub VerticalRuleLine1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles VerticalRuleLine1.MouseMove
         Dim xpos, ypos As Integer
 
         xpos = e.Location.X
@@ -346,13 +346,13 @@ Partial Public Class EdtTxt
 
     End Sub
 
-    Private Sub FntsComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FntsComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FntsComboBox1.TextChanged
 
         CrntFntMenu.Text = FntsComboBox1.Text
 
     End Sub
 
-    Private Sub BoldLabel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BoldLabel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BoldLabel.Click
         Dim RTBoxFont As Font
 
         ' If the selection holds more than one font, SelectionFont is Nothing and nothing changes.

@@ -4,7 +4,7 @@ Imports System.IO
 Partial Public Class EdtTxt
     Inherits System.Windows.Forms.Form
 
-    Private Sub UdrlineLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UdrlineLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UdrlineLabel.Click
 
         ' SelectionFont is Nothing when the selection mixes fonts, so no style changes and the
         ' label is left as it is.
@@ -77,7 +77,7 @@ lab1:
     End Sub
 
 
-    Private Sub ItlicLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ItlicLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItlicLabel.Click
         If Not Me.RichTextBox1.SelectionFont Is Nothing Then
 
             Dim font15 As Drawing.Font = Me.RichTextBox1.SelectionFont
@@ -143,7 +143,7 @@ lab1:
 
     End Sub
 
-    Private Sub strikoutLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub strikoutLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strikoutLabel.Click
         If Not Me.RichTextBox1.SelectionFont Is Nothing Then
 
             Dim font15 As Drawing.Font = Me.RichTextBox1.SelectionFont
@@ -443,10 +443,10 @@ lab1:
     End Sub
 
 
-    Private Sub CopyMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyMenuItem.Click
+    Private Sub CopyMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyMenuItem.Click, CopyToolStripMenuItem.Click
         Me.RichTextBox1.Copy()
     End Sub
-    Private Sub CutMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutMenuItem.Click
+    Private Sub CutMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutMenuItem.Click, CutToolStripMenuItem.Click
 
         Me.RichTextBox1.Cut()
     End Sub
@@ -459,7 +459,7 @@ lab1:
 
 
 
-    Private Sub FontTypeMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontTypeMenuItem3.Click
+    Private Sub FontTypeMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontTypeMenuItem3.Click, chngefontMenuitem.Click
         Dim clickedFntDlg As New FontDialog
 
         Dim mystyle As String = Me.RichTextBox1.Font.Style.ToString

@@ -50,10 +50,10 @@ Partial Public Class EdtTxt
         End If
         Application.DoEvents()
     End Sub
-    Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
+    Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click, PssteToolStripMenuItem.Click
         RichTextBox1.Paste()
     End Sub
-    Private Sub RedoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedoToolStripMenuItem.Click
+    Private Sub RedoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedoToolStripMenuItem.Click, UndoToolStripMenuItem.Click
         RichTextBox1.Redo()
     End Sub
     Private Sub SelectallMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectallMenuItem.Click
@@ -223,7 +223,7 @@ Partial Public Class EdtTxt
     ''' <summary>
     ''' Behaves the same as PlainMenuItem_Click and clears every listed style to Regular.
     ''' </summary>
-    Private Sub plainLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub plainLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles plainLabel.Click
         ' A selection spanning several fonts gives Nothing here, so nothing changes.
         If RichTextBox1.SelectionFont Is Nothing = False Then
             Dim sel_font As Font = RichTextBox1.SelectionFont 'current text font

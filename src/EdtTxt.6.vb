@@ -231,7 +231,6 @@ Partial Public Class EdtTxt
             ' because SelectAll replaces the selection.
             Dim LinkSelectStart As Integer = RichTextBox1.SelectionStart
             Dim Pos As Integer = RichTextBox1.SelectionLength
-            Dim data As IDataObject = Clipboard.GetDataObject()
 
             ' The whole content is copied, not just the selection, so the dialog gets the full
             ' text. The selected words go separately through HyperlinkText.
@@ -239,8 +238,11 @@ Partial Public Class EdtTxt
 
             RichTextBox1.Copy()
             Application.DoEvents()
+            Dim data As IDataObject = Clipboard.GetDataObject()
             Dim frm As New richlink
             frm.Show()
+            frm.startposBox.Text = LinkSelectStart
+            frm.selLengthBox.Text = Pos
             ' This passes the caret position recorded at the last mouse down in this box, not
             ' LinkSelectStart captured above.
             frm.slctnstrtTextBox.Text = slctnstrtTextBox.Text

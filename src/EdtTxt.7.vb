@@ -11,7 +11,7 @@ Partial Public Class EdtTxt
     Public WithEvents ColorDialog2 As System.Windows.Forms.ColorDialog
 
     Private Sub RemoveHyperlinkToolStripMenuItem_Click( _
-ByVal sender As System.Object, ByVal e As System.EventArgs)
+ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperlinkToolStripMenuItem.Click
         ' A selection is required because its trimmed text is the key looked up among the link
         ' texts.
         If RichTextBox1.SelectedText = "" Then
@@ -31,12 +31,12 @@ ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dlinkform.Show()
         Clipboard.Clear()
         Application.DoEvents()
-        Dim iData As IDataObject = Clipboard.GetDataObject()
         ' The whole text goes to the system clipboard so it can be pasted into Dlinkform; whatever
         ' the user had on the clipboard is lost.
         RichTextBox1.SelectAll()
         RichTextBox1.Copy()
         Application.DoEvents()
+        Dim iData As IDataObject = Clipboard.GetDataObject()
         If iData.GetDataPresent(DataFormats.Text) Then
             Dlinkform.RichTextBox1.Paste()
         End If
@@ -99,7 +99,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
-    Private Sub VerifyLinkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VerifyLinkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerifyLinkToolStripMenuItem.Click
         MsgBox("To verify the word hyperlink you've created just click on it" + Chr(13) + "It will have a blue text color for hyperlinked text.")
     End Sub
 
@@ -108,7 +108,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
  
-    Private Sub bckclrMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub bckclrMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bckclrMenuItem.Click
 
         Dim storepos As Integer
         Dim totbackcount As Integer
@@ -296,7 +296,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Function
 
-    Private Sub FntcolorMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FntcolorMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FntcolorMenuItem.Click
 
         Dim storepos As Integer
 
@@ -455,7 +455,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs)
         helplist.Show()
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         ' The file's presence is the saved state: checked writes it, unchecked deletes it. The
         ' Indeterminate state changes nothing.
         Dim switchon As String = Application.StartupPath.ToString + "\temp\" + ActvCntrolBox.Text.ToString + "spbc.log"
@@ -498,7 +498,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
-    Private Sub txtTime_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtTime_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTime.TextChanged
         Dim timer2 As String = txtTime.Text
         ' CInt throws if the text is empty or not numeric, so txtTime must always hold a number.
         Dim timerCount As Integer = CInt(timer2)
@@ -530,7 +530,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Next repllist
     End Sub
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim tmercnt As String = txtTime.Text.ToString
         Dim curcnt As Integer = tmercnt
         ' Each tick advances the count shown in txtTime, which drives txtTime_TextChanged.

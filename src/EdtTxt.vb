@@ -4,6 +4,16 @@ Imports System.Globalization.CultureInfo
 Partial Public Class EdtTxt
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Fills the hidden font list with the installed font families, which Font looks the chosen
+    ''' font up in.
+    ''' </summary>
+    Private Sub EdtTxt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        For Each family As FontFamily In FontFamily.Families
+            FntsComboBox1.Items.Add(family.Name)
+        Next
+    End Sub
+
     Private Sub UndoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UndoToolStripMenuItem1.Click
 
         RichTextBox1.Undo()
