@@ -24,7 +24,7 @@ Friend Module Ui
                                 ' Mono's file dialog falls back to the desktop folder, and stops on a message when
                                 ' there is none.
                                 Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
-                                Directory.SetCurrentDirectory(Path.GetDirectoryName(Path.GetDirectoryName(MadeFile(""))))
+                                Directory.SetCurrentDirectory(Path.GetDirectoryName(MadeFile("")))
                                 For Each folder In {"temp", "HTML", "Images", "Videos"}
                                     If Directory.Exists(Path.Combine(Application.StartupPath, folder)) Then Directory.Delete(Path.Combine(Application.StartupPath, folder), True)
                                 Next
