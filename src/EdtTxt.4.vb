@@ -421,7 +421,7 @@ lab1:
         ' Reversing the title turns the last backslash into the first, so InStr minus 1 is the
         ' length of the file name. For " - Open File - C:\a\b.rtf" InStr gives 6, so Right takes
         ' the 5 characters "b.rtf".
-        Dim locofdot As Integer = InStr(mystringholder, "\") - 1         'get location of file name from the last backslash in the window title
+        Dim locofdot As Integer = InStr(mystringholder, Path.DirectorySeparatorChar) - 1         'get location of file name from the last folder separator in the window title
         Dim locofdot_length_given_reversed As Integer = locofdot 'set return from instr() as the length of the desired string
         Dim revchars As String
         ' With no backslash in the title the length is -1 and Right throws an ArgumentException.

@@ -19,10 +19,6 @@ Public Class CanvasTests
         Return Application.OpenForms.OfType(Of T)().Single()
     End Function
 
-    Private Shared Sub PressKey(ByVal box As TextBox, ByVal key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyEventArgs(key)})
-    End Sub
-
     <Fact>
     Public Sub ClickingAnElementSelectsIt()
         Run(Sub()
@@ -44,7 +40,7 @@ Public Class CanvasTests
                 Assert.Equal(New Point(59, 70), canvas.Button1.Location)
                 Assert.Equal({"59", "70"}, {canvas.xposBox.Text, canvas.yposBox.Text})
                 adjust.XposBox.Text = "120"
-                PressKey(adjust.XposBox, Keys.Enter)
+                Raise(adjust.XposBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                 Assert.Equal(120, canvas.Button1.Left)
                 Assert.Equal("120", canvas.xposBox.Text)
                 AnswerMessage("OK")
@@ -68,9 +64,9 @@ Public Class CanvasTests
                 Click(resize.wdthminusPicture) : Click(resize.wdthminusPicture) : Click(resize.hghtminusPicture) : Click(resize.hghtminusPicture)
                 Assert.Equal(New Size(79, 29), canvas.Button1.Size)
                 resize.wdthBox.Text = "150"
-                PressKey(resize.wdthBox, Keys.Return)
+                Raise(resize.wdthBox, "OnKeyDown", New KeyEventArgs(Keys.Return))
                 resize.hghtBox.Text = "40"
-                PressKey(resize.hghtBox, Keys.Return)
+                Raise(resize.hghtBox, "OnKeyDown", New KeyEventArgs(Keys.Return))
                 Assert.Equal(New Size(150, 40), canvas.Button1.Size)
             End Sub)
     End Sub

@@ -31,6 +31,8 @@ Friend Module Ui
                                 For Each log In Directory.GetFiles(Application.StartupPath, "*.log")
                                     File.Delete(log)
                                 Next
+                                ' The file the program ships beside itself (it starts here from the test host's folder).
+                                File.Copy(Path.Combine(TestsFolder(), "color choices.txt"), StartupFile("color choices.txt"), True)
                                 answerTimer = New System.Windows.Forms.Timer With {.Interval = 50}
                                 answerTimer.Start()
                                 Try
@@ -73,6 +75,11 @@ Friend Module Ui
         Return Path.Combine({Application.StartupPath}.Concat(parts).ToArray())
     End Function
 
+    ''' <summary>The folder the tests are built to (the test host may run a shadow copy).</summary>
+    Public Function TestsFolder() As String
+        Return Path.GetDirectoryName(New Uri(GetType(Ui).Assembly.CodeBase).LocalPath)
+    End Function
+
     ''' <summary>A path in the folder that the tests make their files in.</summary>
     Public Function MadeFile(ByVal name As String) As String
         Dim folder = Path.Combine(Path.GetTempPath(), "sitecreator-tests", "files")
@@ -90,7 +97,12 @@ Friend Module Ui
 
     ''' <summary>Raises a control's Click, as a mouse click on it does.</summary>
     Public Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Raises a control's event through its On method, as Windows Forms does for input.</summary>
+    Public Sub Raise(ByVal c As Control, ByVal onMethod As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
         Pump()
     End Sub
 
@@ -123,7 +135,8 @@ Friend Module Ui
     Public Function PressButton(ByVal f As Form, ByVal text As String) As Boolean
         Dim b = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = text)
         If b Is Nothing Then Return False
-        b.PerformClick()
+        ' Clicked after this tick, so that a message the click opens is answered by the next ones.
+        f.BeginInvoke(New Action(AddressOf b.PerformClick))
         Return True
     End Function
 

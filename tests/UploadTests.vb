@@ -7,8 +7,7 @@ Imports System.Diagnostics
 Public Class UploadTests
     ''' <summary>Opens the uploader from the canvas menu, in a folder where stubs/lay-putty.sh has laid PuTTY.</summary>
     Private Shared Function OpenUploader() As Uploder
-        Dim tests = Path.GetDirectoryName(New Uri(GetType(UploadTests).Assembly.CodeBase).LocalPath)
-        Dim lay As New ProcessStartInfo("sh", """" & Path.GetFullPath(Path.Combine(tests, "../../../../stubs/lay-putty.sh")) & """") With {.UseShellExecute = False, .WorkingDirectory = Directory.GetCurrentDirectory()}
+        Dim lay As New ProcessStartInfo("sh", """" & Path.GetFullPath(Path.Combine(TestsFolder(), "../../../../stubs/lay-putty.sh")) & """") With {.UseShellExecute = False, .WorkingDirectory = Directory.GetCurrentDirectory()}
         Process.Start(lay).WaitForExit()
         Dim canvas = Start()
         AnswerMessage("No")

@@ -1,0 +1,189 @@
+Imports System.Drawing
+
+''' <summary>
+''' The text editor, opened by the palette's Add Text: its File, Edit, Format, Link and Help menus,
+''' right-click menu, B I U S P labels and rulers.
+''' </summary>
+Public Class EditorTests
+    Private Shared Function OpenEditor() As EdtTxt
+        Start()
+        Click(Forms.tools.addtextLabel)
+        Return Application.OpenForms.OfType(Of EdtTxt)().Single()
+    End Function
+
+    Private Shared Sub AnswerDialog(ByVal button As String)
+        Answer(Function(f) f.GetType().Name = "DialogForm" AndAlso PressButton(f, button))
+    End Sub
+
+    ''' <summary>Answers the next save dialog with that file, choosing the file type of that index.</summary>
+    Private Shared Sub AnswerSave(ByVal fileName As String, ByVal typeIndex As Integer)
+        Answer(Function(f)
+                   If f.GetType().Name <> "DialogForm" Then Return False
+                   AllControls(f).OfType(Of ComboBox)().OrderBy(Function(c) c.Top).Last().SelectedIndex = typeIndex
+                   Return True
+               End Function)
+        AnswerFile(fileName)
+    End Sub
+
+    <Fact>
+    Public Sub FileOpensAndSavesRtfAndText()
+        Dim rtf = MadeFile("letter.rtf")
+        Using box As New RichTextBox With {.Text = "Rich letter"} : box.SaveFile(rtf) : End Using
+        Dim txt = MadeFile("note.txt")
+        File.WriteAllText(txt, "Plain note")
+        Run(Sub()
+                Dim editor = OpenEditor()
+                AnswerFile(rtf)
+                editor.OpenToolStripMenuItem.PerformClick()
+                Assert.Equal("Rich letter", editor.RichTextBox1.Text.TrimEnd())
+                AnswerFile(txt)
+                editor.OpenToolStripMenuItem.PerformClick()
+                Assert.Equal("Plain note", editor.RichTextBox1.Text.TrimEnd())
+                Assert.Equal(txt, editor.extTxtBox.Text)
+
+                Dim savedRtf = MadeFile("saved.rtf"), savedTxt = MadeFile("saved.txt")
+                AnswerSave(savedRtf, 0)
+                editor.SaveAsFileToolStripMenuItem.PerformClick()
+                AnswerSave(savedTxt, 1)
+                editor.SaveAsFileToolStripMenuItem.PerformClick()
+                Assert.StartsWith("{\rtf", File.ReadAllText(savedRtf))
+                Assert.Equal("Plain note", File.ReadAllText(savedTxt).Trim())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveOverAnOpenedFileAsksToReplaceIt()
+        Dim txt = MadeFile("draft.txt")
+        File.WriteAllText(txt, "First draft")
+        Run(Sub()
+                Dim editor = OpenEditor()
+                AnswerFile(txt)
+                editor.OpenToolStripMenuItem.PerformClick()
+                editor.RichTextBox1.Text = "Second draft"
+                AnswerMessage("No")
+                AnswerMessage("OK")
+                editor.saveMenuItem3.PerformClick()
+                Assert.Equal("First draft", File.ReadAllText(txt))
+                AnswerMessage("Yes")
+                AnswerSave(txt, 1)
+                AnswerMessage("OK")
+                editor.saveMenuItem3.PerformClick()
+                Assert.Equal("Second draft", File.ReadAllText(txt).Trim())
+                Assert.StartsWith("The file: ", Messages(0))
+                Assert.Equal("save cancelled.", Messages(1))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PrintWritesTheLinesAndRefusesEmptyText()
+        Run(Sub()
+                Dim editor = OpenEditor()
+                editor.RichTextBox1.Text = ""
+                AnswerMessage("OK")
+                editor.ToolStripMenuItem1.PerformClick()
+                Assert.Equal({"Nothing to print."}, Messages)
+                Assert.False(File.Exists(StartupFile("Print.txt")))
+                editor.RichTextBox1.Text = "first line" & vbLf & "second line"
+                ' Print then hands Print.txt to the system's print verb, which Mono cannot run here.
+                Try
+                    editor.ToolStripMenuItem1.PerformClick()
+                Catch ex As Exception
+                End Try
+                Assert.Equal({"first line", "second line"}, File.ReadAllLines(StartupFile("Print.txt")))
+                File.Delete(StartupFile("Print.txt"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EditCommandsWorkFromTheMenuAndTheRightClickMenu()
+        Run(Sub()
+                Dim editor = OpenEditor()
+                Dim box = editor.RichTextBox1
+                For Each commands In {
+                    New ToolStripMenuItem() {editor.SelectAllToolStripMenuItem, editor.CopyToolStripMenuItem, editor.PssteToolStripMenuItem, editor.CutToolStripMenuItem, editor.daleteMenuItem2, editor.UnSelectLlToolStripMenuItem},
+                    New ToolStripMenuItem() {editor.SelectallMenuItem, editor.CopyMenuItem, editor.PasteToolStripMenuItem, editor.CutMenuItem, editor.DeleteToolStripMenuItem, editor.UnselectAllToolStripMenuItem}}
+                    box.Text = "one two"
+                    commands(0).PerformClick()
+                    Assert.Equal("one two", box.SelectedText)
+                    commands(1).PerformClick()
+                    box.Select(box.TextLength, 0)
+                    commands(2).PerformClick()
+                    Assert.Equal("one twoone two", box.Text.TrimEnd())
+                    box.Select(0, 4)
+                    commands(3).PerformClick()
+                    Assert.Equal("twoone two", box.Text.TrimEnd())
+                    Assert.Equal("one ", Clipboard.GetText())
+                    box.Select(0, 3)
+                    commands(4).PerformClick()
+                    Assert.Equal("one two", box.Text.TrimEnd())
+                    box.Select(0, 3)
+                    commands(5).PerformClick()
+                    Assert.Equal(0, box.SelectionLength)
+                Next
+                For Each undoRedo In {New ToolStripMenuItem() {editor.UndoToolStripMenuItem1, editor.UndoToolStripMenuItem}, New ToolStripMenuItem() {editor.UndoMenuItem, editor.RedoToolStripMenuItem}}
+                    box.Text = "kept"
+                    box.Select(4, 0)
+                    box.SelectedText = " added"
+                    undoRedo(0).PerformClick()
+                    Dim undone = box.Text
+                    Assert.NotEqual("kept added", undone.TrimEnd())
+                    undoRedo(1).PerformClick()
+                    Assert.NotEqual(undone, box.Text)
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StylesComeFromTheFormatMenuAndTheLabels()
+        Run(Sub()
+                Dim editor = OpenEditor()
+                Dim box = editor.RichTextBox1
+                box.Text = "styled"
+                Dim styles = {FontStyle.Bold, FontStyle.Italic, FontStyle.Underline, FontStyle.Strikeout}
+                Dim menus = {editor.BoldMenuItem, editor.ItalicToolMenuItem, editor.UnderlineTextToolStripMenuItem, editor.StrikeoutTextToolStripMenuItem}
+                Dim labels As Control() = {editor.BoldLabel, editor.ItlicLabel, editor.UdrlineLabel, editor.strikoutLabel}
+                For i = 0 To 3
+                    box.SelectAll()
+                    box.SelectionFont = New Font(box.Font, FontStyle.Regular)
+                    menus(i).PerformClick()
+                    Assert.Equal(styles(i), box.SelectionFont.Style)
+                    editor.PlainMenuItem.PerformClick()
+                    Assert.Equal(FontStyle.Regular, box.SelectionFont.Style)
+                    Click(labels(i))
+                    Assert.Equal(styles(i), box.SelectionFont.Style)
+                    Click(editor.plainLabel)
+                    Assert.Equal(FontStyle.Regular, box.SelectionFont.Style)
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RulersResizeTheEditingArea()
+        Run(Sub()
+                Dim editor = OpenEditor()
+                Raise(editor.HorizontalRuleLine1, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 400, 5, 0))
+                Raise(editor.HorizontalRuleLine1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 400, 5, 0))
+                Assert.Equal(383, editor.RichTextBox1.Width)
+                Raise(editor.VerticalRuleLine1, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 300, 0))
+                Raise(editor.VerticalRuleLine1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 300, 0))
+                Assert.Equal(265, editor.RichTextBox1.Height)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HelpOpensAndExitAsksFirst()
+        Run(Sub()
+                Dim editor = OpenEditor()
+                editor.HelpMenuItem.PerformClick()
+                Pump()
+                Assert.Single(Application.OpenForms.OfType(Of zhelp)())
+                AnswerMessage("No")
+                editor.ExitToolStripMenuItem.PerformClick()
+                Assert.Equal({"Do you to close the editor now?"}, Messages)
+                Assert.False(editor.IsDisposed)
+                AnswerMessage("Yes")
+                editor.ExitToolStripMenuItem.PerformClick()
+                Assert.True(editor.IsDisposed)
+            End Sub)
+    End Sub
+End Class
