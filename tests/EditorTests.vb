@@ -186,4 +186,111 @@ Public Class EditorTests
                 Assert.True(editor.IsDisposed)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub FontsAndColoursApplyToTheText()
+        Run(Sub()
+                Dim editor = OpenEditor()
+                Dim box = editor.RichTextBox1
+                Assert.Contains(FontFamily.GenericSansSerif.Name, editor.FntsComboBox1.Items.Cast(Of String)())
+                box.Text = "colourful words"
+                For Each fontItem In {editor.chngefontMenuitem, editor.FontTypeMenuItem3}
+                    box.SelectAll()
+                    box.SelectionFont = New Font(FontFamily.GenericSerif, 30)
+                    AnswerDialog("OK")
+                    AnswerMessage("OK")
+                    fontItem.PerformClick()
+                    Assert.NotEqual(30, CInt(box.SelectionFont.Size))
+                    Assert.Equal(box.SelectionFont.Name, editor.FntsComboBox1.SelectedItem)
+                Next
+
+                box.SelectAll()
+                box.SelectionColor = Color.Red
+                AnswerDialog("OK")
+                editor.FontColorMenuItem3.PerformClick()
+                Assert.Equal(Color.Black.ToArgb(), box.SelectionColor.ToArgb())
+                editor.ColorDialog2.Color = Color.Blue
+                For i = 1 To 3 : AnswerDialog("OK") : Next
+                editor.FntcolorMenuItem.PerformClick()
+                Assert.Equal(Color.Blue.ToArgb(), box.SelectionColor.ToArgb())
+
+                editor.ColorDialog1.Color = Color.Yellow
+                For i = 1 To 3 : AnswerDialog("OK") : Next
+                editor.bckclrMenuItem.PerformClick()
+                Assert.True(Answered)
+                Assert.Equal(Color.Yellow.ToArgb(), box.BackColor.ToArgb())
+                Assert.Equal({"255", "255", "255", "0"}, File.ReadAllText(StartupFile("temp", "RichTextBox1bc.log")).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries))
+
+                editor.CheckBox2.Checked = True
+                Assert.True(File.Exists(StartupFile("temp", "RichTextBox1spbc.log")))
+                editor.CheckBox2.Checked = False
+                Assert.False(File.Exists(StartupFile("temp", "RichTextBox1spbc.log")))
+            End Sub)
+    End Sub
+
+    ''' <summary>Selects the word in the editor and saves a link on it through the link dialog; returns the editor it reopens.</summary>
+    Private Shared Function LinkWord(ByVal editor As EdtTxt, ByVal word As String, ByVal address As String) As EdtTxt
+        editor.RichTextBox1.Select(editor.RichTextBox1.Text.IndexOf(word), word.Length)
+        editor.HyperlinkTextToolStripMenuItem.PerformClick()
+        Pump()
+        Dim link = Application.OpenForms.OfType(Of richlink)().Single()
+        Assert.Equal(word, link.HyperlinkText.Text)
+        link.PageAddressText.Text = address
+        link.confirmButton.PerformClick()
+        Pump()
+        Return Application.OpenForms.OfType(Of EdtTxt)().Single()
+    End Function
+
+    <Fact>
+    Public Sub AHyperlinkIsKeptRestoredAndSaved()
+        Run(Sub()
+                Dim editor = OpenEditor()
+                editor.RichTextBox1.Text = "Visit our shop today"
+                AnswerMessage("OK")
+                editor.HyperlinkTextToolStripMenuItem.PerformClick()
+                Assert.Equal({"No text selected. Drag mouse over text to select it."}, Messages)
+
+                Dim linked = LinkWord(editor, "shop", "http://example.org/shop")
+                Dim anchor = "<a href=""http://example.org/shop"">shop</a>"
+                Assert.Equal({anchor}, linked.ListBox1.Items.Cast(Of String)())
+                Assert.Equal({"shop"}, linked.hyperListBox.Items.Cast(Of String)())
+                Pump(200)
+                Assert.Contains(anchor, linked.RtbLinkBox.Text)
+                linked.ExitAndSaveToolStripMenuItem.PerformClick()
+                Pump()
+                Assert.Contains(anchor, File.ReadAllText(StartupFile("temp", "RichTextBox1.log")))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ALinkIsCancelledRemovedAndVerified()
+        Run(Sub()
+                Dim editor = OpenEditor()
+                editor.RichTextBox1.Text = "Visit our shop today"
+                editor.RichTextBox1.Select(10, 4)
+                editor.HyperlinkTextToolStripMenuItem.PerformClick()
+                Pump()
+                Dim link = Application.OpenForms.OfType(Of richlink)().Single()
+                Assert.Equal({"10", "4"}, {link.startposBox.Text, link.selLengthBox.Text})
+                link.frgetitButton.PerformClick()
+                Pump()
+                Dim back = Application.OpenForms.OfType(Of EdtTxt)().Single()
+                Assert.Equal("Visit our shop today", back.RichTextBox1.Text.TrimEnd())
+                Assert.Empty(back.ListBox1.Items)
+
+                Dim linked = LinkWord(back, "shop", "http://example.org/shop")
+                linked.RichTextBox1.Select(linked.RichTextBox1.Text.IndexOf("shop"), 4)
+                linked.RemoveHyperlinkToolStripMenuItem.PerformClick()
+                Pump()
+                Application.OpenForms.OfType(Of richlink)().Single().Button1.PerformClick()
+                Pump()
+                Dim unlinked = Application.OpenForms.OfType(Of EdtTxt)().Single()
+                Assert.Empty(unlinked.ListBox1.Items)
+                Assert.Equal(CheckState.Unchecked, unlinked.linkedCheckBox.CheckState)
+
+                AnswerMessage("OK")
+                unlinked.VerifyLinkToolStripMenuItem.PerformClick()
+                Assert.StartsWith("To verify the word hyperlink", Messages.Single())
+            End Sub)
+    End Sub
 End Class

@@ -19,6 +19,7 @@ Public Class UploadTests
     <Fact>
     Public Sub UploadPutsTheChosenFileOnTheServer()
         Dim folder = Environment.GetEnvironmentVariable("SITECREATOR_SFTP_FOLDER")
+        Assert.NotNull(folder)
         Dim page = MadeFile("upload-" & Guid.NewGuid().ToString("N") & ".html")
         File.WriteAllText(page, "<p>uploaded</p>")
         Run(Sub()
