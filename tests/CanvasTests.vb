@@ -14,11 +14,6 @@ Public Class CanvasTests
         Return canvas
     End Function
 
-    Private Shared Function Opened(Of T As Form)() As T
-        Pump()
-        Return Application.OpenForms.OfType(Of T)().Single()
-    End Function
-
     <Fact>
     Public Sub ClickingAnElementSelectsIt()
         Run(Sub()
@@ -87,8 +82,8 @@ Public Class CanvasTests
                 attributes.RichTextBox1.Text = "Order now"
                 attributes.RichTextBox1.SelectAll()
                 attributes.RichTextBox1.SelectionFont = New Font("Serif", 14)
-                Answer(Function(f) f.GetType().Name = "DialogForm" AndAlso PressButton(f, "OK"))
-                Answer(Function(f) f.GetType().Name = "DialogForm" AndAlso PressButton(f, "Cancel"))
+                AnswerDialog("OK")
+                AnswerDialog("Cancel")
                 attributes.fntslctButton.PerformClick()
                 Assert.Equal("Order now", canvas.Button1.Text)
                 Assert.Equal(14, CInt(canvas.Button1.Font.Size))
@@ -96,14 +91,14 @@ Public Class CanvasTests
 
                 attributes.ColorDialog1.Color = Color.Red
                 For i = 1 To 3
-                    Answer(Function(f) f.GetType().Name = "DialogForm" AndAlso PressButton(f, "OK"))
+                    AnswerDialog("OK")
                 Next
                 attributes.bckcolrButton.PerformClick()
                 Assert.Equal(Color.Red.ToArgb(), canvas.Button1.BackColor.ToArgb())
 
                 attributes.ColorDialog2.Color = Color.Blue
-                Answer(Function(f) f.GetType().Name = "DialogForm" AndAlso PressButton(f, "OK"))
-                Answer(Function(f) f.GetType().Name = "DialogForm" AndAlso PressButton(f, "OK"))
+                AnswerDialog("OK")
+                AnswerDialog("OK")
                 Answer(Function(f)
                            If f.GetType().Name <> "DialogForm" Then Return False
                            attributes.ColorDialog2.CustomColors = {ColorTranslator.ToWin32(Color.Blue)}

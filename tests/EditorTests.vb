@@ -8,12 +8,8 @@ Public Class EditorTests
     Private Shared Function OpenEditor() As EdtTxt
         Start()
         Click(Forms.tools.addtextLabel)
-        Return Application.OpenForms.OfType(Of EdtTxt)().Single()
+        Return Opened(Of EdtTxt)()
     End Function
-
-    Private Shared Sub AnswerDialog(ByVal button As String)
-        Answer(Function(f) f.GetType().Name = "DialogForm" AndAlso PressButton(f, button))
-    End Sub
 
     ''' <summary>Answers the next save dialog with that file, choosing the file type of that index.</summary>
     Private Shared Sub AnswerSave(ByVal fileName As String, ByVal typeIndex As Integer)
@@ -232,13 +228,11 @@ Public Class EditorTests
     Private Shared Function LinkWord(ByVal editor As EdtTxt, ByVal word As String, ByVal address As String) As EdtTxt
         editor.RichTextBox1.Select(editor.RichTextBox1.Text.IndexOf(word), word.Length)
         editor.HyperlinkTextToolStripMenuItem.PerformClick()
-        Pump()
-        Dim link = Application.OpenForms.OfType(Of richlink)().Single()
+        Dim link = Opened(Of richlink)()
         Assert.Equal(word, link.HyperlinkText.Text)
         link.PageAddressText.Text = address
         link.confirmButton.PerformClick()
-        Pump()
-        Return Application.OpenForms.OfType(Of EdtTxt)().Single()
+        Return Opened(Of EdtTxt)()
     End Function
 
     <Fact>
@@ -269,22 +263,18 @@ Public Class EditorTests
                 editor.RichTextBox1.Text = "Visit our shop today"
                 editor.RichTextBox1.Select(10, 4)
                 editor.HyperlinkTextToolStripMenuItem.PerformClick()
-                Pump()
-                Dim link = Application.OpenForms.OfType(Of richlink)().Single()
+                Dim link = Opened(Of richlink)()
                 Assert.Equal({"10", "4"}, {link.startposBox.Text, link.selLengthBox.Text})
                 link.frgetitButton.PerformClick()
-                Pump()
-                Dim back = Application.OpenForms.OfType(Of EdtTxt)().Single()
+                Dim back = Opened(Of EdtTxt)()
                 Assert.Equal("Visit our shop today", back.RichTextBox1.Text.TrimEnd())
                 Assert.Empty(back.ListBox1.Items)
 
                 Dim linked = LinkWord(back, "shop", "http://example.org/shop")
                 linked.RichTextBox1.Select(linked.RichTextBox1.Text.IndexOf("shop"), 4)
                 linked.RemoveHyperlinkToolStripMenuItem.PerformClick()
-                Pump()
-                Application.OpenForms.OfType(Of richlink)().Single().Button1.PerformClick()
-                Pump()
-                Dim unlinked = Application.OpenForms.OfType(Of EdtTxt)().Single()
+                Opened(Of richlink)().Button1.PerformClick()
+                Dim unlinked = Opened(Of EdtTxt)()
                 Assert.Empty(unlinked.ListBox1.Items)
                 Assert.Equal(CheckState.Unchecked, unlinked.linkedCheckBox.CheckState)
 

@@ -38,7 +38,7 @@ Public Class PaletteTests
         Run(Sub()
                 Dim canvas = Start()
                 Click(Forms.tools.addtextLabel)
-                Dim editor = Application.OpenForms.OfType(Of EdtTxt)().Single()
+                Dim editor = Opened(Of EdtTxt)()
                 Assert.Equal("RichTextBox1", editor.ActvCntrolBox.Text)
                 editor.RichTextBox1.Text = "Welcome to the page"
                 editor.ExitAndSaveToolStripMenuItem.PerformClick()

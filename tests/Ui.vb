@@ -111,6 +111,17 @@ Friend Module Ui
         pending.Enqueue(handler)
     End Sub
 
+    ''' <summary>The one open form of that type, once the forms have handled what is queued.</summary>
+    Public Function Opened(Of T As Form)() As T
+        Pump()
+        Return Application.OpenForms.OfType(Of T)().Single()
+    End Function
+
+    ''' <summary>Answers the next common dialog (file, font, colour) with the button of that text.</summary>
+    Public Sub AnswerDialog(ByVal button As String)
+        Answer(Function(f) f.GetType().Name = "DialogForm" AndAlso PressButton(f, button))
+    End Sub
+
     ''' <summary>Answers the next message box with the button of that text (OK, Yes, No).</summary>
     Public Sub AnswerMessage(ByVal button As String)
         Answer(Function(f)

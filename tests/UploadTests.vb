@@ -12,8 +12,7 @@ Public Class UploadTests
         Dim canvas = Start()
         AnswerMessage("No")
         canvas.UploadMenuItem.PerformClick()
-        Pump()
-        Return Application.OpenForms.OfType(Of Uploder)().Single()
+        Return Opened(Of Uploder)()
     End Function
 
     <Fact>
