@@ -522,9 +522,11 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
 
 
             Dim repllcvalue As String = repllist
-            ' Find selects only the first match, so one occurrence is replaced per entry.
-            RtbLinkBox.Find(repllist.ToString())
+            ' Find gives where the first match starts; that match is selected, so one occurrence
+            ' is replaced per entry.
+            Dim found As Integer = RtbLinkBox.Find(repllist.ToString())
             RtbLinkBox.Select()
+            If found >= 0 Then RtbLinkBox.Select(found, repllcvalue.Length)
             RtbLinkBox.SelectedText = ListBox1.Items(repllstitemno)
             repllstitemno += 1
 

@@ -4,12 +4,16 @@ Public Class Form1
 
     ''' <summary>
     ''' Creates the temp folder that every dialog writes its logs to, lets a click select any
-    ''' element of the canvas, then shows the HTML Objects palette over the canvas.
+    ''' element of the canvas and brings each element up when it is shown, then shows the HTML
+    ''' Objects palette over the canvas.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Not Directory.Exists(Application.StartupPath & "\temp") Then Directory.CreateDirectory(Application.StartupPath & "\temp")
         For Each slot As Control In Controls
-            If slot IsNot MenuStrip1 Then AddHandler slot.Click, AddressOf Slot_Click
+            If slot IsNot MenuStrip1 Then
+                AddHandler slot.Click, AddressOf Slot_Click
+                AddHandler slot.VisibleChanged, AddressOf Slot_VisibleChanged
+            End If
         Next
         HTMLObjectsMenuItem_Click(sender, e)
     End Sub
@@ -22,6 +26,13 @@ Public Class Form1
         CurrntCntrl.Text = sender.Name
         xposBox.Text = sender.Left
         yposBox.Text = sender.Top
+    End Sub
+
+    ''' <summary>
+    ''' Every element is shown at the same spot, so the one shown last comes up over the others.
+    ''' </summary>
+    Private Sub Slot_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If sender.Visible Then sender.BringToFront()
     End Sub
 
     Private Sub HTMLObjectsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HTMLObjectsMenuItem.Click

@@ -252,7 +252,7 @@ Public Class EditorTests
                 Assert.Contains(anchor, linked.RtbLinkBox.Text)
                 linked.ExitAndSaveToolStripMenuItem.PerformClick()
                 Pump()
-                Assert.Contains(anchor, File.ReadAllText(StartupFile("temp", "RichTextBox1.log")))
+                Assert.Contains("Visit our " & anchor & " today", File.ReadAllText(StartupFile("temp", "RichTextBox1.log")))
             End Sub)
     End Sub
 

@@ -23,6 +23,20 @@ Public Class PaletteTests
     End Sub
 
     <Fact>
+    Public Sub EachPlacedElementComesUpOverTheOnesBefore()
+        Run(Sub()
+                Dim canvas = Start()
+                Dim spot As New Point(40, 50)
+                Click(Forms.tools.Button2)
+                Assert.Same(canvas.Button1, canvas.GetChildAtPoint(spot))
+                Click(Forms.tools.Button2)
+                Assert.Same(canvas.Button2, canvas.GetChildAtPoint(spot))
+                Click(Forms.tools.CheckBox2)
+                Assert.Same(canvas.CheckBox1, canvas.GetChildAtPoint(spot))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CodeBlockShowsASizedMultiLineBox()
         Run(Sub()
                 Dim canvas = Start()
