@@ -26,7 +26,7 @@ Friend Module Ui
                                 Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
                                 Directory.SetCurrentDirectory(Path.GetDirectoryName(MadeFile("")))
                                 For Each folder In {"temp", "HTML", "Images", "Videos"}
-                                    If Directory.Exists(Path.Combine(Application.StartupPath, folder)) Then Directory.Delete(Path.Combine(Application.StartupPath, folder), True)
+                                    If Directory.Exists(StartupFile(folder)) Then Directory.Delete(StartupFile(folder), True)
                                 Next
                                 For Each log In Directory.GetFiles(Application.StartupPath, "*.log")
                                     File.Delete(log)
