@@ -19,7 +19,7 @@ Public Class richlink
 
         Application.DoEvents()
 
-        hyperListBox.Items.Add(HyperlinkText.Text.ToString)
+        hyperListBox.Items.Add(Trim(HyperlinkText.Text.ToString))
 
         ' The clipboard is cleared first so the paste below cannot pick up older content.
         Clipboard.Clear()

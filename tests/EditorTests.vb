@@ -244,7 +244,7 @@ Public Class EditorTests
                 editor.HyperlinkTextToolStripMenuItem.PerformClick()
                 Assert.Equal({"No text selected. Drag mouse over text to select it."}, Messages)
 
-                Dim linked = LinkWord(editor, "shop", "http://example.org/shop")
+                Dim linked = LinkWord(editor, "shop ", "http://example.org/shop")
                 Dim anchor = "<a href=""http://example.org/shop"">shop</a>"
                 Assert.Equal({anchor}, linked.ListBox1.Items.Cast(Of String)())
                 Assert.Equal({"shop"}, linked.hyperListBox.Items.Cast(Of String)())
