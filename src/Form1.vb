@@ -8,7 +8,7 @@ Public Class Form1
     ''' Objects palette over the canvas.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If Not Directory.Exists(Application.StartupPath & "\temp") Then Directory.CreateDirectory(Application.StartupPath & "\temp")
+        Directory.CreateDirectory(Application.StartupPath & "\temp")
         For Each slot As Control In Controls
             If slot IsNot MenuStrip1 Then
                 AddHandler slot.Click, AddressOf Slot_Click
