@@ -7,7 +7,7 @@ Public Class StartTests
                 Assert.Equal("Site Creator", canvas.Text)
                 Assert.True(Forms.tools.Visible)
                 Assert.Same(canvas, Forms.tools.Owner)
-                Assert.True(Directory.Exists(Path.Combine(Application.StartupPath, "temp")))
+                Assert.True(Directory.Exists(StartupFile("temp")))
             End Sub)
     End Sub
 End Class
