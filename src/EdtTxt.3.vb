@@ -289,10 +289,10 @@ Partial Public Class EdtTxt
                 stext = "</B>"
             End If
             If LastTag.Text.ToString = "<B><I>".ToString Then
-                stext = "</B></I>"
+                stext = "</I></B>"
             End If
             If LastTag.Text.ToString = "<B><I><U>".ToString Then
-                stext = "</B></I></U>"
+                stext = "</U></I></B>"
             End If
             If LastTag.Text.ToString = "<I>".ToString Then
                 stext = "</I>"
@@ -304,6 +304,7 @@ Partial Public Class EdtTxt
             If j = 0 Then
                 RichTextBox2.Text = totext.ToString + charct.ToString
                 LastTag.Text = totext.ToString
+                CheckBox1.Checked = (totext.ToString = "<B><I><U>".ToString)
                 Application.DoEvents()
 
             ElseIf j >= 1 And Not totext.ToString = "<B><I><U>".ToString And totext.ToString = LastTag.Text.ToString Then
@@ -312,7 +313,7 @@ Partial Public Class EdtTxt
                 Application.DoEvents()
             ElseIf j >= 1 And Not totext.ToString = LastTag.Text.ToString And totext.ToString = "<B><I><U>".ToString And CheckBox1.CheckState = CheckState.Unchecked Then
                 RichTextBox1.SelectionStart = j
-                RichTextBox2.Text += totext.ToString + RichTextBox1.SelectedText.ToString
+                RichTextBox2.Text += stext.ToString + totext.ToString + RichTextBox1.SelectedText.ToString
 
                 RichTextBox1.SelectionStart = j
                 LastTag.Text = totext.ToString
@@ -333,7 +334,7 @@ Partial Public Class EdtTxt
 
             ElseIf j >= 1 And Not LastTag.Text.ToString = "<B><I><U>".ToString And Not totext.ToString = LastTag.Text.ToString Then
                 RichTextBox1.SelectionStart = j
-                RichTextBox2.Text += RichTextBox1.SelectedText.ToString + stext.ToString + totext.ToString
+                RichTextBox2.Text += stext.ToString + totext.ToString + RichTextBox1.SelectedText.ToString
                 LastTag.Text = totext.ToString
                 Application.DoEvents()
 
@@ -341,8 +342,13 @@ Partial Public Class EdtTxt
 
             j = j + 1
         Next
-        ' The final tag of the last run is appended, followed by a CR LF.
-        RichTextBox2.Text += LastTag.Text.ToString + Chr(13) + Chr(10)
+        ' The last run is closed, followed by a CR LF.
+        stext = ""
+        If LastTag.Text.ToString = "<B>".ToString Then stext = "</B>"
+        If LastTag.Text.ToString = "<B><I>".ToString Then stext = "</I></B>"
+        If LastTag.Text.ToString = "<B><I><U>".ToString Then stext = "</U></I></B>"
+        If LastTag.Text.ToString = "<I>".ToString Then stext = "</I>"
+        RichTextBox2.Text += stext.ToString + Chr(13) + Chr(10)
 
     End Sub
 
@@ -361,7 +367,7 @@ Partial Public Class EdtTxt
             RTBoxFont = RichTextBox1.SelectionFont
             ' This toggles Bold and keeps the other flags by matching the style text exactly.
             ' "Italic" becomes Bold with Italic, and "Bold, Underline" becomes Underline.
-            ' Combinations not listed, such as all four flags, are left unchanged.
+            ' Combinations not listed, such as all four flags, take the Else.
             If RichTextBox1.SelectionFont.Style.ToString = "Bold".ToString Then
 
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, Drawing.FontStyle.Regular)
@@ -413,11 +419,14 @@ Partial Public Class EdtTxt
             ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, Drawing.FontStyle.Bold Or Drawing.FontStyle.Underline)
                 Exit Sub
+            Else
+                ' Any other combination has Bold flipped and the rest kept.
+                RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style Xor Drawing.FontStyle.Bold)
             End If
             Application.DoEvents()
         End If
-        ' Every matching case exits early, so the menu label is refreshed only when no case
-        ' matched.
+        ' Every listed case exits early, so the menu label is refreshed only for the other
+        ' combinations.
         If Not RichTextBox1.SelectionFont Is Nothing Then
             CrntFntMenu.Text = RichTextBox1.SelectionFont.ToString
         End If

@@ -61,15 +61,16 @@ Partial Public Class EdtTxt
             Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Underline + FontStyle.Strikeout)
             Exit Sub
         End If
-        ' Styles holding both Underline and Strikeout, such as "Underline, Strikeout", match no
-        ' case here and are left unchanged.
         If Me.RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
             Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Regular)
             Exit Sub
         End If
+        ' Styles with no case above, such as "Underline, Strikeout", have Underline flipped and the
+        ' rest kept.
+        Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, Me.RichTextBox1.SelectionFont.Style Xor FontStyle.Underline)
 
-        ' Each matched case exits early, so the menu text below is refreshed only when no case
-        ' matched or the font was Nothing.
+        ' Each listed case exits early, so the menu text below is refreshed only for the other
+        ' styles or when the font was Nothing.
         System.Windows.Forms.Application.DoEvents()
 lab1:
         If Not Me.RichTextBox1.SelectionFont Is Nothing Then Me.CrntFntMenu.Text = Me.RichTextBox1.SelectionFont.ToString
@@ -133,6 +134,10 @@ lab1:
                 Case Is = "Underline".ToString
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Italic + FontStyle.Underline)
                     Exit Sub
+
+                Case Else
+                    ' Any other style has Italic flipped and the rest kept.
+                    Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, Me.RichTextBox1.SelectionFont.Style Xor FontStyle.Italic)
 
             End Select
 
@@ -199,6 +204,10 @@ lab1:
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Underline + FontStyle.Strikeout)
                     Exit Sub
 
+                Case Else
+                    ' Any other style has Strikeout flipped and the rest kept.
+                    Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, Me.RichTextBox1.SelectionFont.Style Xor FontStyle.Strikeout)
+
             End Select
 
             Application.DoEvents()
@@ -223,13 +232,12 @@ lab1:
 
             KeepNameSimple = Me.OpenFileDialog1.FileName.ToString
 
-            ' The extension test is case sensitive. A name ending in "RTF" or "TXT" loads nothing,
-            ' but the path is still recorded.
-            If Microsoft.VisualBasic.Right(KeepNameSimple, 3) = "rtf" Then
+            ' The extension test ignores case, so "RTF" and "TXT" load too.
+            If LCase(Microsoft.VisualBasic.Right(KeepNameSimple, 3)) = "rtf" Then
                 Me.OpenFileDialog1.FilterIndex = 1
                 Me.RichTextBox1.LoadFile(Me.OpenFileDialog1.FileName, RichTextBoxStreamType.RichText)
             End If
-            If Microsoft.VisualBasic.Right(KeepNameSimple, 3) = "txt" Then
+            If LCase(Microsoft.VisualBasic.Right(KeepNameSimple, 3)) = "txt" Then
                 Me.OpenFileDialog1.FilterIndex = 2
                 Me.RichTextBox1.LoadFile(Me.OpenFileDialog1.FileName, RichTextBoxStreamType.PlainText)
             End If
@@ -319,6 +327,7 @@ lab1:
         Dim row As Integer = 0
 
         Dim mylastcutomcolors1 As Integer
+        Dim mylastcutomcolors() As Integer = {}
 
         Dim hcolor As String
         Dim gcolor As String
@@ -338,9 +347,10 @@ lab1:
 
             ' Each line must be a whole number or CInt throws.
             mylastcutomcolors1 = CInt(myStreamReader.ReadLine)
-            ' Each pass replaces the whole CustomColors array, so only the last number read ends
-            ' up in the dialog.
-            MyColorDialog.CustomColors = New Integer() {mylastcutomcolors1}
+            ' Each saved colour joins the ones read before it.
+            ReDim Preserve mylastcutomcolors(row)
+            mylastcutomcolors(row) = mylastcutomcolors1
+            MyColorDialog.CustomColors = mylastcutomcolors
 
 
             row = row + 1
@@ -361,13 +371,14 @@ lab1:
             hcolor = rcolor.B
 
 
-            ' The string is built as red, green, blue, each padded to two hex digits. For example,
-            ' R=255, G=128, B=0 gives "FF8000", which parses to 16744448.
+            ' The string is built as blue, green, red, each padded to two hex digits, the order the
+            ' dialog's custom colours take it back in. For example, R=255, G=128, B=0 gives
+            ' "0080FF", which parses to 33023.
             bcolor = Hex(bcolor).PadLeft(2, "0"c)
             gcolor = Hex(gcolor).PadLeft(2, "0"c)
             hcolor = Hex(hcolor).PadLeft(2, "0"c)
 
-            Dim c As String = bcolor & gcolor & hcolor
+            Dim c As String = hcolor & gcolor & bcolor
             txtData = c.ToString
 
 
@@ -417,23 +428,22 @@ lab1:
         If ChkCase = "" Then Me.SaveAsFileToolStripMenuItem.PerformClick() : GoTo lab1
 
         'test file exists and trim the file path if it does exist:
-        Dim mystringholder As String = StrReverse(Me.Text)
-        ' Reversing the title turns the last backslash into the first, so InStr minus 1 is the
-        ' length of the file name. For " - Open File - C:\a\b.rtf" InStr gives 6, so Right takes
-        ' the 5 characters "b.rtf".
-        Dim locofdot As Integer = InStr(mystringholder, Path.DirectorySeparatorChar) - 1         'get location of file name from the last folder separator in the window title
+        Dim mystringholder As String = StrReverse(ChkCase)
+        ' Reversing the recorded path turns the last backslash into the first, so InStr minus 1 is
+        ' the length of the file name. For "C:\a\b.rtf" InStr gives 6, so Right takes the 5
+        ' characters "b.rtf".
+        Dim locofdot As Integer = InStr(mystringholder, Path.DirectorySeparatorChar) - 1         'get location of file name from the last folder separator in the recorded path
         Dim locofdot_length_given_reversed As Integer = locofdot 'set return from instr() as the length of the desired string
         Dim revchars As String
-        ' With no backslash in the title the length is -1 and Right throws an ArgumentException.
-        revchars = Microsoft.VisualBasic.Right(Me.Text, locofdot_length_given_reversed)
+        revchars = Microsoft.VisualBasic.Right(ChkCase, locofdot_length_given_reversed)
 
-        ' Tfile stays at its default (None) when the file does not exist, so neither branch below
-        ' runs and nothing is saved.
+        ' Tfile stays at its default (None) when the file does not exist, so the file is written
+        ' without asking.
         If File.Exists(ChkCase.ToString) Then
             Tfile = MessageBox.Show("The file: " & revchars & " already exists." & Chr(13) & "Do you wish to replace it?", "File confirm replace: " & revchars.ToString, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         End If
 
-        If Tfile = Windows.Forms.DialogResult.Yes Then Me.SaveAsFileToolStripMenuItem.PerformClick() : GoTo lab1
+        If Tfile <> Windows.Forms.DialogResult.No Then Me.RichTextBox1.SaveFile(ChkCase, If(LCase(Microsoft.VisualBasic.Right(ChkCase, 3)) = "txt", RichTextBoxStreamType.PlainText, RichTextBoxStreamType.RichNoOleObjs)) : GoTo lab1
         If Tfile = Windows.Forms.DialogResult.No Then
             MsgBox("save cancelled.")
         End If

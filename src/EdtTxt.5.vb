@@ -15,29 +15,32 @@ Partial Public Class EdtTxt
         Dim strng1 As String = ""
         Dim cntr As Integer = 0
         ' An empty selection stops here, before the colour dialog is shown.
-        If RichTextBox1.SelectedText.Length = 0 Then MsgBox("Text not highlighted.") : Exit Sub
+        If RichTextBox1.SelectedText.Length = 0 Then MsgBox("Text not highlighted.") : myfile.Close() : Exit Sub
         Dim dlg As New ColorDialog
+        Dim mycustomcolors() As Integer = {}
         Do Until myfile.EndOfStream
             ' Every line must hold a whole number, because CInt throws on a blank or non-numeric
             ' line.
             Dim val As Integer = CInt(myfile.ReadLine())
-            Dim mycustomcolors() As Integer = {val}
+            ' Each saved colour joins the ones read before it.
+            ReDim Preserve mycustomcolors(cntr)
+            mycustomcolors(cntr) = val
             dlg.CustomColors = mycustomcolors
             cntr += 1
         Loop
-        If dlg.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        If dlg.ShowDialog() <> Windows.Forms.DialogResult.OK Then myfile.Close() : Exit Sub
         myfile.Close()
         Dim captre As System.Drawing.Color = dlg.Color
         Dim red As String = captre.R
         Dim green As String = captre.G
         Dim blue As String = captre.B
-        red = Hex(red)
-        green = Hex(green)
-        blue = Hex(blue)
-        ' For R=255, G=128, B=64 the composite is FF8040, which parses to 16744512.
-        strng1 = (red & green & blue).ToString 'colro string composite
-        ' With two-digit channels, red lands in the high byte and blue in the low byte of the
-        ' parsed value.
+        red = Hex(red).PadLeft(2, "0"c)
+        green = Hex(green).PadLeft(2, "0"c)
+        blue = Hex(blue).PadLeft(2, "0"c)
+        ' For R=255, G=128, B=64 the composite is 4080FF, which parses to 4227327.
+        strng1 = (blue & green & red).ToString 'colro string composite
+        ' Blue lands in the high byte and red in the low byte of the parsed value, the order the
+        ' dialog's custom colours take it back in.
         Dim dec_dig As Integer = Integer.Parse(strng1, System.Globalization.NumberStyles.HexNumber) 'decimal of hex
         'decimal value of composite hex from rgb
         RichTextBox1.SelectionColor = captre 'color
@@ -74,8 +77,7 @@ Partial Public Class EdtTxt
         If RichTextBox1.SelectionFont Is Nothing = False Then
             Dim sel_font As Font = RichTextBox1.SelectionFont 'current text font
             ' The strings match FontStyle.ToString, which lists set flags as Bold, Italic,
-            ' Underline, Strikeout in that order. A combination with no branch here leaves the
-            ' font unchanged.
+            ' Underline, Strikeout in that order. A combination with no branch here takes the Else.
             If RichTextBox1.SelectionFont.Style.ToString = "Bold".ToString Then
                 ' New Font(font, style) keeps the family and size and replaces only the style.
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
@@ -116,11 +118,13 @@ Partial Public Class EdtTxt
             ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Underline)
                 Exit Sub
+            Else
+                ' Any other combination has the same flag flipped, the rest kept.
+                RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style Xor FontStyle.Bold)
             End If
             Application.DoEvents()
         End If
-        ' This is reached only when no style branch matched, and it shows the font's description
-        ' in the menu.
+        ' This is reached only by the Else, and it shows the font's description in the menu.
         If RichTextBox1.SelectionFont Is Nothing = False Then CrntFntMenu.Text = CStr(RichTextBox1.SelectionFont.ToString)
     End Sub
     ''' <summary>
@@ -130,7 +134,7 @@ Partial Public Class EdtTxt
         If RichTextBox1.SelectionFont Is Nothing = False Then
             Dim sel_font As Font = RichTextBox1.SelectionFont 'current text font
             ' The matching relies on the same FontStyle.ToString order as the bold toggle, and an
-            ' unmatched combination is left unchanged.
+            ' unlisted combination takes the Else.
             If RichTextBox1.SelectionFont.Style.ToString = "Bold".ToString Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Italic)
                 Exit Sub
@@ -161,10 +165,13 @@ Partial Public Class EdtTxt
             ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic Or FontStyle.Underline)
                 Exit Sub
+            Else
+                ' Any other combination has the same flag flipped, the rest kept.
+                RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style Xor FontStyle.Italic)
             End If
             Application.DoEvents()
         End If
-        ' This is reached only when no style branch matched.
+        ' This is reached only by the Else.
         If RichTextBox1.SelectionFont Is Nothing = False Then CrntFntMenu.Text = CStr(RichTextBox1.SelectionFont.ToString)
     End Sub
     ''' <summary>

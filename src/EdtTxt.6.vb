@@ -55,13 +55,14 @@ Partial Public Class EdtTxt
             ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Underline Or FontStyle.Strikeout)
                 Exit Sub
+            Else
+                ' Any other combination has the same flag flipped, the rest kept.
+                RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style Xor FontStyle.Strikeout)
             End If
-            ' Only the style strings listed above are matched. Any other combination skips every
-            ' branch and leaves the font unchanged.
             Application.DoEvents()
         End If
-        ' Every matching branch exits early, so the menu text is refreshed here only when no
-        ' branch matched.
+        ' Every listed branch exits early, so the menu text is refreshed here only for the other
+        ' combinations.
         If RichTextBox1.SelectionFont IsNot Nothing Then
             CrntFntMenu.Text = RichTextBox1.SelectionFont.ToString
         End If
@@ -108,6 +109,9 @@ Partial Public Class EdtTxt
             ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
+            Else
+                ' Any other combination has the same flag flipped, the rest kept.
+                RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style Xor FontStyle.Underline)
             End If
             Application.DoEvents()
         End If
@@ -154,6 +158,9 @@ Partial Public Class EdtTxt
             ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic Or FontStyle.Underline)
                 Exit Sub
+            Else
+                ' Any other combination has the same flag flipped, the rest kept.
+                RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style Xor FontStyle.Italic)
             End If
             Application.DoEvents()
         End If
@@ -167,7 +174,7 @@ Partial Public Class EdtTxt
     End Sub
 
     Private Sub RichTextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        If Not RtbLinkBox Is Nothing Then
+        If RtbLinkBox Is Nothing Then
         Else
             Dim currentline As Integer
             Dim thisline As String
@@ -194,10 +201,9 @@ Partial Public Class EdtTxt
         Dim s As String = e.LinkText
         Dim sArr() As String
         sArr = s.Split("#"c)
-        ' The link text must contain a '#'. The part after the first '#' is started as the target,
-        ' and any text after a second '#' is dropped. Text without a '#' makes sArr(1) throw
-        ' IndexOutOfRangeException.
-        Process.Start(sArr(1))
+        ' The part after the first '#' is started as the target, and any text after a second '#' is
+        ' dropped. Text without a '#' is started as it is.
+        Process.Start(sArr(Math.Min(1, sArr.Length - 1)))
     End Sub
 
     ''' <summary>

@@ -160,10 +160,6 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
         ' With an empty list this declares arrays of length 0, and the loop below is skipped.
         Dim arraybackgrndfont(totbackcount) As Color
         Dim LoadcstmColor(arraybackgrndfont.Length - 1) As Integer
-        ' Cancelling here leaves the back colour and the saved palette untouched.
-        If ColorDialog1.ShowDialog = DialogResult.Cancel Then
-            Exit Sub
-        End If
         If bckcolorListBox.Items.Count >= 1 Then
             For listfileno = 0 To arraybackgrndfont.Length - 1
                 ' Each line read from Edtbck.log must convert to an Integer, or this assignment
@@ -174,6 +170,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
             Next listfileno
             ColorDialog1.CustomColors = LoadcstmColor
         End If
+        ' Cancelling here leaves the back colour untouched.
         If ColorDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             rtbfgcolor = ColorDialog1.Color
             Dim alphaText As String = CStr(rtbfgcolor.A)
@@ -182,9 +179,6 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
             Dim blueText As String = CStr(rtbfgcolor.B)
             ''load present color in next line
             returncolor = ColorTranslator.ToWin32(rtbfgcolor)
-            If ColorDialog1.ShowDialog = DialogResult.Cancel Then
-                Exit Sub
-            End If
 
             For Each custoutclr In ColorDialog1.CustomColors
                 returncolor = ColorTranslator.ToWin32(ColorDialog1.Color)
@@ -203,6 +197,8 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
             End If
             If bckcolorListBox.Items.Count >= 16 And Not rtbfgcolor.IsKnownColor Then
                 bckcolorListBox.Items.Insert(0, returncolor)
+                ' The oldest entry goes, so the list keeps its size.
+                bckcolorListBox.Items.RemoveAt(bckcolorListBox.Items.Count - 1)
             End If
             RichTextBox1.BackColor = rtbfgcolor
 
@@ -292,7 +288,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
         ' The hex text reaches the user only through cnvrthexBox.
         cnvrthexBox.Text = convrtvlu
         Application.DoEvents()
-        Return ColorToHexDecimal
+        Return convrtvlu
 
     End Function
 
@@ -379,25 +375,15 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
 
 
         Application.DoEvents()
-        RichTextBox1.SelectionColor = express
 
+        ' Cancelling leaves the text colour and the saved palette untouched.
         If ColorDialog2.ShowDialog = DialogResult.Cancel Then
             Exit Sub
         End If
+        RichTextBox1.SelectionColor = ColorDialog2.Color
+
+        ColorToHexDecimal(dsplaControl)
         Application.DoEvents()
-        If ColorDialog2.ShowDialog = Windows.Forms.DialogResult.OK Then
-            If ColorDialog2.ShowDialog = DialogResult.Cancel Then
-
-                Exit Sub
-
-            End If
-
-
-            RichTextBox1.SelectionColor = ColorDialog2.Color
-
-            ColorToHexDecimal(dsplaControl)
-            Application.DoEvents()
-        End If
 
         returncolor2 = ColorTranslator.ToWin32(ColorDialog2.Color)
         Application.DoEvents()
@@ -413,8 +399,10 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
         If storepos > ClrCounter And fntcolorListBox.Items.Count <> 16 Then
             fntcolorListBox.Items.Insert(ClrCounter, returncolor2)
         End If
-        If fntcolorListBox.Items.Count >= 16 And Not dsplaControl.IsKnownColor Then
+        If fntcolorListBox.Items.Count >= 16 And Not ColorDialog2.Color.IsKnownColor Then
             fntcolorListBox.Items.Insert(0, returncolor2)
+            ' The oldest entry goes, so the list keeps its size.
+            fntcolorListBox.Items.RemoveAt(fntcolorListBox.Items.Count - 1)
         End If
         If fntcolorListBox.Items.Count <= 0 Then
             Exit Sub
@@ -522,12 +510,11 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
 
 
             Dim repllcvalue As String = repllist
-            ' Find gives where the first match starts; that match is selected, so one occurrence
-            ' is replaced per entry.
-            Dim found As Integer = RtbLinkBox.Find(repllist.ToString())
+            ' Find gives where the first whole-word match starts; that match is selected, so one
+            ' occurrence is replaced per entry, and an entry not found replaces nothing.
+            Dim found As Integer = RtbLinkBox.Find(repllist.ToString(), RichTextBoxFinds.WholeWord)
             RtbLinkBox.Select()
-            If found >= 0 Then RtbLinkBox.Select(found, repllcvalue.Length)
-            RtbLinkBox.SelectedText = ListBox1.Items(repllstitemno)
+            If found >= 0 Then RtbLinkBox.Select(found, repllcvalue.Length) : RtbLinkBox.SelectedText = ListBox1.Items(repllstitemno)
             repllstitemno += 1
 
         Next repllist

@@ -119,15 +119,16 @@ Partial Public Class EdtTxt
             ' LastTag holds the opening tag of the previous run, and this picks its closing form.
             ' "<R>" has no closing form, so Lastag stays "".
             If LastTag.Text.ToString = "<B>".ToString Then Lastag = "</B>"
-            If LastTag.Text.ToString = "<B><I>".ToString Then Lastag = "</B></I>"
-            If LastTag.Text.ToString = "<B><I><U>".ToString Then Lastag = "</B></I></U>"
+            If LastTag.Text.ToString = "<B><I>".ToString Then Lastag = "</I></B>"
+            If LastTag.Text.ToString = "<B><I><U>".ToString Then Lastag = "</U></I></B>"
             If LastTag.Text.ToString = "<I>".ToString Then Lastag = "</I>"
             Me.RichTextBox1.SelectionStart = selstart
-            ' The first character replaces whatever RichTextBox2 holds and starts LastTag afresh.
-            ' CheckBox1 is not reset here, so its state from the last call carries over.
+            ' The first character replaces whatever RichTextBox2 holds and starts LastTag and
+            ' CheckBox1 afresh.
             If selstart = 0 Then
                 Me.RichTextBox2.Text = newtag.ToString & myChar.ToString
                 Me.LastTag.Text = newtag.ToString
+                Me.CheckBox1.Checked = (newtag.ToString = "<B><I><U>".ToString)
                 System.Windows.Forms.Application.DoEvents()
             ElseIf selstart >= 1 And newtag.ToString <> "<B><I><U>".ToString And newtag.ToString = LastTag.Text.ToString Then
                 Me.RichTextBox1.SelectionStart = selstart
@@ -136,7 +137,7 @@ Partial Public Class EdtTxt
             ElseIf selstart >= 1 And newtag.ToString <> LastTag.Text.ToString And newtag.ToString = "<B><I><U>".ToString And Me.CheckBox1.CheckState = CheckState.Unchecked Then
 
                 Me.RichTextBox1.SelectionStart = selstart
-                Me.RichTextBox2.Text = Me.RichTextBox2.Text & newtag.ToString.ToString & Me.RichTextBox1.SelectedText.ToString
+                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString.ToString & Me.RichTextBox1.SelectedText.ToString
                 Me.RichTextBox1.SelectionStart = selstart
                 Me.LastTag.Text = newtag.ToString
                 Me.CheckBox1.CheckState = CheckState.Checked
@@ -154,7 +155,7 @@ Partial Public Class EdtTxt
                 System.Windows.Forms.Application.DoEvents()
             ElseIf selstart >= 1 And LastTag.Text.ToString <> "<B><I><U>".ToString And newtag.ToString <> LastTag.Text.ToString Then
                 Me.RichTextBox1.SelectionStart = selstart
-                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Me.RichTextBox1.SelectedText.ToString & Lastag.ToString & newtag.ToString
+                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString & Me.RichTextBox1.SelectedText.ToString
                 Me.LastTag.Text = newtag.ToString
                 System.Windows.Forms.Application.DoEvents()
             End If
@@ -163,8 +164,13 @@ Partial Public Class EdtTxt
             session_offset += 1
 
         End While
-        ' The text of the last opening tag is added after the final character.
-        Me.RichTextBox2.Text = Me.RichTextBox2.Text & Me.LastTag.Text.ToString
+        ' The last run is closed after the final character.
+        Lastag = ""
+        If LastTag.Text.ToString = "<B>".ToString Then Lastag = "</B>"
+        If LastTag.Text.ToString = "<B><I>".ToString Then Lastag = "</I></B>"
+        If LastTag.Text.ToString = "<B><I><U>".ToString Then Lastag = "</U></I></B>"
+        If LastTag.Text.ToString = "<I>".ToString Then Lastag = "</I>"
+        Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString
         System.Windows.Forms.Application.DoEvents()
 
         ' The temp folder must already exist, or StreamWriter throws. An existing file is
@@ -178,8 +184,8 @@ Partial Public Class EdtTxt
                 If Not Microsoft.VisualBasic.Right(Str, 1) = " " Then Str &= " "
                 If Not Str.StartsWith(" ") Then sw.WriteLine(Str)
                 If Str.StartsWith(" ") Then
-                tabchk = Len(Str) - Len(Trim(Str))
-                    I = tabchk - 1
+                tabchk = Len(RTrim(Str)) - Len(Trim(Str))
+                    I = tabchk
 
                     If I = 1 Then Str = "&nbsp;" & Str
                     If I = 2 Then Str = "&nbsp;&nbsp;" & Str
@@ -267,13 +273,14 @@ Partial Public Class EdtTxt
             End If
 
             If LastTag.Text.ToString = "<B>".ToString Then Lastag = "</B>"
-            If LastTag.Text.ToString = "<B><I>".ToString Then Lastag = "</B></I>"
-            If LastTag.Text.ToString = "<B><I><U>".ToString Then Lastag = "</B></I></U>"
+            If LastTag.Text.ToString = "<B><I>".ToString Then Lastag = "</I></B>"
+            If LastTag.Text.ToString = "<B><I><U>".ToString Then Lastag = "</U></I></B>"
             If LastTag.Text.ToString = "<I>".ToString Then Lastag = "</I>"
             Me.RtbLinkBox.SelectionStart = selstart
             If selstart = 0 Then
                 Me.RichTextBox2.Text = newtag.ToString & myChar.ToString
                 Me.LastTag.Text = newtag.ToString
+                Me.CheckBox1.Checked = (newtag.ToString = "<B><I><U>".ToString)
                 System.Windows.Forms.Application.DoEvents()
             ElseIf selstart >= 1 And newtag.ToString <> "<B><I><U>".ToString And newtag.ToString = LastTag.Text.ToString Then
                 Me.RtbLinkBox.SelectionStart = selstart
@@ -282,7 +289,7 @@ Partial Public Class EdtTxt
             ElseIf selstart >= 1 And newtag.ToString <> LastTag.Text.ToString And newtag.ToString = "<B><I><U>".ToString And Me.CheckBox1.CheckState = CheckState.Unchecked Then
 
                 Me.RtbLinkBox.SelectionStart = selstart
-                Me.RichTextBox2.Text = Me.RichTextBox2.Text & newtag.ToString.ToString & Me.RtbLinkBox.SelectedText.ToString
+                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString.ToString & Me.RtbLinkBox.SelectedText.ToString
                 Me.RtbLinkBox.SelectionStart = selstart
                 Me.LastTag.Text = newtag.ToString
                 Me.CheckBox1.CheckState = CheckState.Checked
@@ -300,7 +307,7 @@ Partial Public Class EdtTxt
                 System.Windows.Forms.Application.DoEvents()
             ElseIf selstart >= 1 And LastTag.Text.ToString <> "<B><I><U>".ToString And newtag.ToString <> LastTag.Text.ToString Then
                 Me.RtbLinkBox.SelectionStart = selstart
-                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Me.RtbLinkBox.SelectedText.ToString & Lastag.ToString & newtag.ToString
+                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString & Me.RtbLinkBox.SelectedText.ToString
                 Me.LastTag.Text = newtag.ToString
                 System.Windows.Forms.Application.DoEvents()
             End If
@@ -310,7 +317,12 @@ Partial Public Class EdtTxt
 
         End While
 
-        Me.RichTextBox2.Text = Me.RichTextBox2.Text & Me.LastTag.Text.ToString
+        Lastag = ""
+        If LastTag.Text.ToString = "<B>".ToString Then Lastag = "</B>"
+        If LastTag.Text.ToString = "<B><I>".ToString Then Lastag = "</I></B>"
+        If LastTag.Text.ToString = "<B><I><U>".ToString Then Lastag = "</U></I></B>"
+        If LastTag.Text.ToString = "<I>".ToString Then Lastag = "</I>"
+        Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString
         System.Windows.Forms.Application.DoEvents()
 
 
@@ -327,8 +339,8 @@ Partial Public Class EdtTxt
             Next
 
             ' RichTextBox1 lines continue from index i, so its first i lines are left out. The
-            ' loop ends only when i equals its line count exactly.
-            While (i <> Me.RichTextBox1.Lines.Count)
+            ' loop ends at its line count, or at once when i is already past it.
+            While (i < Me.RichTextBox1.Lines.Count)
                 sw.WriteLine(Me.RichTextBox1.Lines(i))
                 i += 1
             End While

@@ -9,6 +9,7 @@ Public Class richlink
         ' An empty address stops here, before addlink, so neither the text nor the lists are
         ' changed.
         If PageAddressText.Text = "" Then
+            Me.WindowState = FormWindowState.Normal
             MsgBox("No Internet Provider address entered.")
             Exit Sub
         Else
@@ -110,21 +111,20 @@ Public Class richlink
 
             Case CheckState.Unchecked
 
-                ' String.Replace is case-sensitive and rewrites every occurrence in the page text.
-                RichTextBox2.Text = RichTextBox2.Text.Replace(stringHrLinkText.ToString, "<a href=" _
-                & quote & PageAddressText.Text.ToString & quote & ">" & stringHrLinkText.ToString _
-                & "</a>".ToString)
+                ' Only the first whole-word match found above is rewritten in the page text.
+                If recs >= 0 Then RichTextBox2.Select(recs, stringHrLinkText.Length) : RichTextBox2.SelectedText = linklink
 
             Case CheckState.Checked
 
-                RichTextBox2.Text = RichTextBox2.Text.Replace(stringHrLinkText.ToString, "<a href=" _
+                linklink = "<a href=" _
                 & quote & PageAddressText.Text.ToString & quote & " target=" & quote & "_blank" & quote & ">" _
                 & stringHrLinkText.ToString _
-                & "</a>".ToString)
+                & "</a>".ToString
+                If recs >= 0 Then RichTextBox2.Select(recs, stringHrLinkText.Length) : RichTextBox2.SelectedText = linklink
 
         End Select
 
-        ' ListBox1 always gets the anchor without a target, even when the new-window box is
+        ' ListBox1 gets the anchor as written, with the target when the new-window box is
         ' checked. removelink looks for both forms.
         ListBox1.Items.Add(linklink.ToString)
         ListBox2.Items.Add(PageAddressText.Text.ToString)
@@ -132,7 +132,7 @@ Public Class richlink
     End Sub
 
     Public Sub removelink()
-        Dim stringHrLinkText As String = HyperlinkText.Text.ToString
+        Dim stringHrLinkText As String = Trim(HyperlinkText.Text.ToString)
 
         Dim linklink As String = "<a href=" & quote & PageAddressText.Text.ToString & quote & ">" _
               & stringHrLinkText.ToString & "</a>".ToString
@@ -183,7 +183,7 @@ removeuri:
 
         recs = RichTextBox2.Find(stringHrLinkText, RichTextBoxFinds.WholeWord)
 
-        RichTextBox2.Text = RichTextBox2.Text.Replace(stringHrLinkText.ToString, HyperlinkText.Text.ToString)
+        RichTextBox2.Text = RichTextBox2.Text.Replace(stringHrLinkText.ToString, Trim(HyperlinkText.Text.ToString))
 
         Clipboard.Clear()
         Application.DoEvents()
@@ -277,7 +277,7 @@ removeuri:
         xEdtTxt.RichTextBox1.Paste()
         Application.DoEvents()
 
-        xEdtTxt.linkedCheckBox.CheckState = CheckState.Checked
+        If ListBox1.Items.Count > 0 Then xEdtTxt.linkedCheckBox.CheckState = CheckState.Checked
         Application.DoEvents()
         RichTextBox2.SelectAll()
         Application.DoEvents()

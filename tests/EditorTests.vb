@@ -36,6 +36,13 @@ Public Class EditorTests
                 editor.OpenToolStripMenuItem.PerformClick()
                 Assert.Equal("Plain note", editor.RichTextBox1.Text.TrimEnd())
                 Assert.Equal(txt, editor.extTxtBox.Text)
+                Dim upper = MadeFile("MEMO.TXT")
+                File.WriteAllText(upper, "Upper note")
+                AnswerFile(upper)
+                editor.OpenToolStripMenuItem.PerformClick()
+                Assert.Equal("Upper note", editor.RichTextBox1.Text.TrimEnd())
+                AnswerFile(txt)
+                editor.OpenToolStripMenuItem.PerformClick()
 
                 Dim savedRtf = MadeFile("saved.rtf"), savedTxt = MadeFile("saved.txt")
                 AnswerSave(savedRtf, 0)
@@ -61,12 +68,18 @@ Public Class EditorTests
                 editor.saveMenuItem3.PerformClick()
                 Assert.Equal("First draft", File.ReadAllText(txt))
                 AnswerMessage("Yes")
-                AnswerSave(txt, 1)
-                AnswerMessage("OK")
                 editor.saveMenuItem3.PerformClick()
                 Assert.Equal("Second draft", File.ReadAllText(txt).Trim())
-                Assert.StartsWith("The file: ", Messages(0))
+                Assert.StartsWith("The file: draft.txt already exists.", Messages(0))
                 Assert.Equal("save cancelled.", Messages(1))
+
+                ' A cancelled Open keeps the file; Save writes it again even once it is gone.
+                AnswerFile(Nothing)
+                editor.OpenToolStripMenuItem.PerformClick()
+                File.Delete(txt)
+                editor.RichTextBox1.Text = "Third draft"
+                editor.saveMenuItem3.PerformClick()
+                Assert.Equal("Third draft", File.ReadAllText(txt).Trim())
             End Sub)
     End Sub
 
@@ -150,6 +163,14 @@ Public Class EditorTests
                     Click(editor.plainLabel)
                     Assert.Equal(FontStyle.Regular, box.SelectionFont.Style)
                 Next
+                For Each toggle In {New With {.Item = editor.StrikeoutTextToolStripMenuItem, .Before = FontStyle.Underline Or FontStyle.Strikeout, .After = FontStyle.Underline},
+                                    New With {.Item = editor.UnderlineTextToolStripMenuItem, .Before = FontStyle.Underline Or FontStyle.Strikeout, .After = FontStyle.Strikeout},
+                                    New With {.Item = editor.ItalicToolMenuItem, .Before = FontStyle.Bold Or FontStyle.Strikeout, .After = FontStyle.Bold Or FontStyle.Italic Or FontStyle.Strikeout}}
+                    box.SelectAll()
+                    box.SelectionFont = New Font(box.Font, toggle.Before)
+                    toggle.Item.PerformClick()
+                    Assert.Equal(toggle.After, box.SelectionFont.Style)
+                Next
             End Sub)
     End Sub
 
@@ -206,12 +227,16 @@ Public Class EditorTests
                 editor.FontColorMenuItem3.PerformClick()
                 Assert.Equal(Color.Black.ToArgb(), box.SelectionColor.ToArgb())
                 editor.ColorDialog2.Color = Color.Blue
-                For i = 1 To 3 : AnswerDialog("OK") : Next
+                AnswerDialog("OK")
+                editor.FntcolorMenuItem.PerformClick()
+                Assert.Equal(Color.Blue.ToArgb(), box.SelectionColor.ToArgb())
+                editor.ColorDialog2.Color = Color.Green
+                AnswerDialog("Cancel")
                 editor.FntcolorMenuItem.PerformClick()
                 Assert.Equal(Color.Blue.ToArgb(), box.SelectionColor.ToArgb())
 
                 editor.ColorDialog1.Color = Color.Yellow
-                For i = 1 To 3 : AnswerDialog("OK") : Next
+                AnswerDialog("OK")
                 editor.bckclrMenuItem.PerformClick()
                 Assert.True(Answered)
                 Assert.Equal(Color.Yellow.ToArgb(), box.BackColor.ToArgb())
@@ -225,12 +250,13 @@ Public Class EditorTests
     End Sub
 
     ''' <summary>Selects the word in the editor and saves a link on it through the link dialog; returns the editor it reopens.</summary>
-    Private Shared Function LinkWord(ByVal editor As EdtTxt, ByVal word As String, ByVal address As String) As EdtTxt
+    Private Shared Function LinkWord(ByVal editor As EdtTxt, ByVal word As String, ByVal address As String, Optional ByVal newWindow As Boolean = False) As EdtTxt
         editor.RichTextBox1.Select(editor.RichTextBox1.Text.IndexOf(word), word.Length)
         editor.HyperlinkTextToolStripMenuItem.PerformClick()
         Dim link = Opened(Of richlink)()
         Assert.Equal(word, link.HyperlinkText.Text)
         link.PageAddressText.Text = address
+        link.nwwndowCheckBox.Checked = newWindow
         link.confirmButton.PerformClick()
         Return Opened(Of EdtTxt)()
     End Function
@@ -239,7 +265,13 @@ Public Class EditorTests
     Public Sub AHyperlinkIsKeptRestoredAndSaved()
         Run(Sub()
                 Dim editor = OpenEditor()
-                editor.RichTextBox1.Text = "Visit our shop today"
+                Dim box = editor.RichTextBox1
+                box.Text = "Visit our shop today"
+                For Each styled In {New With {.Start = 0, .Length = 20, .Style = FontStyle.Regular}, New With {.Start = 0, .Length = 5, .Style = FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline}, New With {.Start = 6, .Length = 3, .Style = FontStyle.Bold}}
+                    box.Select(styled.Start, styled.Length)
+                    box.SelectionFont = New Font(box.Font, styled.Style)
+                Next
+                box.Select(0, 0)
                 AnswerMessage("OK")
                 editor.HyperlinkTextToolStripMenuItem.PerformClick()
                 Assert.Equal({"No text selected. Drag mouse over text to select it."}, Messages)
@@ -252,7 +284,13 @@ Public Class EditorTests
                 Assert.Contains(anchor, linked.RtbLinkBox.Text)
                 linked.ExitAndSaveToolStripMenuItem.PerformClick()
                 Pump()
-                Assert.Contains("Visit our " & anchor & " today", File.ReadAllText(StartupFile("temp", "RichTextBox1.log")))
+                ' Each run is tagged from its first character, and each tag is closed, in reverse order.
+                ' (Mono's rich text paste moves each style change one character on.)
+                Dim saved = File.ReadAllText(StartupFile("temp", "RichTextBox1.log")).TrimEnd()
+                For Each part In {"<B><I><U>Visit ", "</U></I></B><B>our ", anchor, "</B><R> today"}
+                    Assert.Contains(part, saved)
+                Next
+                Assert.EndsWith("</B>", saved)
             End Sub)
     End Sub
 
@@ -270,17 +308,28 @@ Public Class EditorTests
                 Assert.Equal("Visit our shop today", back.RichTextBox1.Text.TrimEnd())
                 Assert.Empty(back.ListBox1.Items)
 
-                Dim linked = LinkWord(back, "shop", "http://example.org/shop")
+                Dim linked = LinkWord(back, "shop", "http://example.org/shop", True)
+                Pump(200)
+                Assert.Contains("<a href=""http://example.org/shop"" target=""_blank"">shop</a>", linked.RtbLinkBox.Text)
                 linked.RichTextBox1.Select(linked.RichTextBox1.Text.IndexOf("shop"), 4)
                 linked.RemoveHyperlinkToolStripMenuItem.PerformClick()
                 Opened(Of richlink)().Button1.PerformClick()
                 Dim unlinked = Opened(Of EdtTxt)()
                 Assert.Empty(unlinked.ListBox1.Items)
                 Assert.Equal(CheckState.Unchecked, unlinked.linkedCheckBox.CheckState)
+                Assert.Equal("Visit our shop today", unlinked.RtbLinkBox.Text.TrimEnd())
 
                 AnswerMessage("OK")
                 unlinked.VerifyLinkToolStripMenuItem.PerformClick()
                 Assert.StartsWith("To verify the word hyperlink", Messages.Single())
+
+                ' Only the whole word is linked, and a linked word since deleted links nothing.
+                Dim relinked = LinkWord(unlinked, "shop", "http://example.org/shop")
+                relinked.RichTextBox1.Text = "Visit the storeroom store today"
+                Dim stored = LinkWord(relinked, "store ", "http://example.org/store")
+                Pump(200)
+                Dim page = "Visit the storeroom <a href=""http://example.org/store"">store</a> today"
+                Assert.Equal({page, page}, {stored.lastRichTextBox.Text.TrimEnd(), stored.RtbLinkBox.Text.TrimEnd()})
             End Sub)
     End Sub
 End Class
