@@ -136,17 +136,14 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
 
         Else
 
-        End If
-        If (myfontdctool.ShowDialog = Windows.Forms.DialogResult.Cancel) Then
-
             myfontdctool.Reset()
-
+            Exit Sub
         End If
 
         For Each ctrol In Form1.Controls
 
             If ctrol.name = currntcntrol.Text Then
-                ctrol.backcolor = currntcntrol.Text
+                ctrol.Font = myfontdctool.Font
             End If
 
         Next
@@ -198,13 +195,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
 
             Else
 
-            End If
-            ' This opens the font dialog a second time. Only Cancel there resets it, and the font
-            ' applied from the first showing stays.
-            If (FontDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel) Then
-
                 FontDialog1.Reset()
-
 
             End If
             RichTextBox1.SelectAll()
@@ -303,6 +294,8 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
             myackcolor = myColorDialog.Color
             RichTextBox1.BackColor = (myackcolor)
 
+        Else
+            Exit Sub
         End If
 
 
@@ -358,9 +351,8 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
         Dim i As Integer
 
 
-        ' Cancel here leaves everything as it was. After OK the dialog opens again, and the color
-        ' used comes from that second showing. If the second is cancelled, mybackcolor stays the
-        ' default Color and that is what gets written.
+        ' Cancel here leaves everything as it was. After OK the chosen color is applied and
+        ' written.
         If (ColorDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel) Then
 
 
@@ -387,12 +379,8 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
                 sahlayln.Close()
             End If
 
-            If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-
-                mybackcolor = ColorDialog1.Color
-                RichTextBox1.BackColor = (mybackcolor)
-
-            End If
+            mybackcolor = ColorDialog1.Color
+            RichTextBox1.BackColor = (mybackcolor)
 
             Application.DoEvents()
 
@@ -423,12 +411,6 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
                 End If
             Next
 
-            ' This third showing can still end the handler after the target's back color has
-            ' changed but before any file is written.
-            If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
-                Exit Sub
-            End If
-
             ' scOloR is never assigned and stays 0, so the new value goes to the top of the list
             ' whenever any custom slot differs from 16777215 and the list does not hold exactly 16
             ' entries.
@@ -441,6 +423,8 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
             If btnbackcolorListBox.Items.Count >= 16 And mybackcolor.IsKnownColor = False Then
                 'because 16_custom colors max in ListBox
                 btnbackcolorListBox.Items.Insert(0, bckgrndcolrog)
+                ' The oldest entry goes, so the list keeps its size.
+                btnbackcolorListBox.Items.RemoveAt(btnbackcolorListBox.Items.Count - 1)
             End If
 
             ' This path has no "bc" suffix, unlike the files written by the font handler and the
@@ -575,28 +559,17 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
 
             RichTextBox1.SelectAll()
             Application.DoEvents()
-            ' mystrtcolor is never assigned, so the whole text takes the default Color until a
-            ' dialog returns OK.
-            RichTextBox1.SelectionColor = mystrtcolor
 
 
-            ' Cancel in the first dialog exits. The third opens only after OK in the second, and
-            ' Cancel there also exits. Otherwise the color from the last dialog shown is applied.
+            ' Cancel exits and leaves the text color as it was. Otherwise the chosen color is applied.
             If ColorDialog2.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                 Exit Sub
             Else
             End If
             Application.DoEvents()
-            If ColorDialog2.ShowDialog = Windows.Forms.DialogResult.OK Then
-
-                If ColorDialog2.ShowDialog = Windows.Forms.DialogResult.Cancel Then
-                    Exit Sub
-                End If
-
-                RichTextBox1.SelectionColor = (ColorDialog2.Color)
-                Call ColorToHexDecimal(myhexcolor)
-                Application.DoEvents()
-            End If
+            RichTextBox1.SelectionColor = (ColorDialog2.Color)
+            Call ColorToHexDecimal(myhexcolor)
+            Application.DoEvents()
 
             kcfklyfolfhh = System.Drawing.ColorTranslator.ToWin32(ColorDialog2.Color)
 
@@ -624,6 +597,8 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
             If fntcolorListBox.Items.Count >= 16 And myhexcolor.IsKnownColor = False Then
                 'because 16_custom colors max in ListBox
                 fntcolorListBox.Items.Insert(0, kcfklyfolfhh)
+                ' The oldest entry goes, so the list keeps its size.
+                fntcolorListBox.Items.RemoveAt(fntcolorListBox.Items.Count - 1)
             End If
 
 

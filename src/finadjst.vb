@@ -56,8 +56,7 @@ Public Class finadjst
         Application.DoEvents()
         xposi = xposi - 1
         Application.DoEvents()
-        ' Writing "-1" here trips the "-" check in XposBox_TextChanged, which shows the message
-        ' and puts hidnxpos back in this box, while the element and Form1.xposBox keep -1.
+        ' A leading "-" passes the check in XposBox_TextChanged, so "-1" stays in this box too.
         XposBox.Text = xposi
         For Each ctrl In Form1.Controls
             If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
@@ -99,8 +98,7 @@ Public Class finadjst
         Application.DoEvents()
         yposi = yposi - 1
         Application.DoEvents()
-        ' Writing a negative value here trips the "-" check in YposBox_TextChanged, which restores
-        ' hidnypos in this box only.
+        ' A leading "-" passes the check in YposBox_TextChanged, so a negative value stays here.
         YposBox.Text = yposi
         For Each ctrl In Form1.Controls
             If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
@@ -112,14 +110,13 @@ Public Class finadjst
     End Sub
 
     ''' <summary>
-    ''' Applies a typed Y on Enter. The value goes to the element and Form1.yposBox but not to
-    ''' hidnypos, so a later rejected character still restores the value loaded in fineadjust_Load.
+    ''' Applies a typed Y on Enter. The value goes to the element, Form1.yposBox and hidnypos, so a
+    ''' later rejected character restores the value last applied.
     ''' </summary>
     Private Sub YposBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles YposBox.KeyDown
-        ' Guards the conversion below, which would throw on an empty box.
-        If YposBox.Text.ToString = "" Then Exit Sub
-        ' The conversion runs on every key press, before the Enter test, so the text must already
-        ' convert to Integer whenever any key goes down in this box.
+        ' Guards the conversion below, which would throw on text that is not a number, such as an
+        ' empty box or a lone ".".
+        If Not IsNumeric(YposBox.Text) Then Exit Sub
         Dim poxi As Integer = YposBox.Text
         ' Only Enter applies the value; any other key leaves the element where it is.
         If e.KeyCode = Keys.Enter Then
@@ -128,18 +125,20 @@ Public Class finadjst
                     ctrl.top = poxi
                 End If
             Next
-            ' Updating Form1's box makes the next nudge start from the typed value.
+            ' Updating Form1's box makes the next nudge start from the typed value, and hidnypos
+            ' makes a later rejected character restore it.
             Form1.yposBox.Text = poxi
+            hidnypos.Text = poxi
             Application.DoEvents()
         End If
     End Sub
 
     ''' <summary>
-    ''' X counterpart of YposBox_KeyDown, with the same empty guard and the same conversion on every
-    ''' key. hidnxpos is likewise left unchanged.
+    ''' X counterpart of YposBox_KeyDown, with the same guard and the same conversion on every key.
+    ''' hidnxpos likewise takes the applied value.
     ''' </summary>
     Private Sub XposBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles XposBox.KeyDown
-        If XposBox.Text.ToString = "" Then Exit Sub
+        If Not IsNumeric(XposBox.Text) Then Exit Sub
         Dim poxi As Integer = XposBox.Text
         If e.KeyCode = Keys.Enter Then
             For Each ctrl In Form1.Controls
@@ -147,8 +146,10 @@ Public Class finadjst
                     ctrl.left = poxi
                 End If
             Next
-            ' Updating Form1's box makes the next nudge start from the typed value.
+            ' Updating Form1's box makes the next nudge start from the typed value, and hidnxpos
+            ' makes a later rejected character restore it.
             Form1.xposBox.Text = poxi
+            hidnxpos.Text = poxi
             Application.DoEvents()
         End If
 
@@ -171,20 +172,20 @@ Public Class finadjst
                 YposBox.Text = Form1.yposBox.Text.ToString
                 hidnxpos.Text = Form1.xposBox.Text.ToString
                 hidnypos.Text = Form1.yposBox.Text.ToString
-                ' Centers using Form1's size measured from the screen origin, not from Form1's
-                ' Location, so the dialog sits over Form1 only when Form1 is at 0,0. The /
-                ' operator gives a Double that is rounded to even on assignment: Form1.Width 801
-                ' and Me.Width 210 give 400.5 - 105 = 295.5, stored as 296.
-                Me.Left = Form1.Width / 2 - Me.Width / 2
-                Me.Top = Form1.Height / 2 - Me.Height / 2
+                ' Centers over Form1 from its Location and size. The / operator gives a Double
+                ' that is rounded to even on assignment: Form1 at 0 with Width 801 and Me.Width
+                ' 210 give 400.5 - 105 = 295.5, stored as 296.
+                Me.Left = Form1.Left + Form1.Width / 2 - Me.Width / 2
+                Me.Top = Form1.Top + Form1.Height / 2 - Me.Height / 2
             End If
         Next
         Me.WindowState = FormWindowState.Normal
     End Sub
 
     ''' <summary>
-    ''' Rejects ASCII letters and the listed punctuation, including "-" and "+", so a negative Y
-    ''' can't be typed. Digits, ".", spaces and any character not listed pass unchecked. Every check
+    ''' Rejects ASCII letters and the listed punctuation, including "+" and a "-" after the first
+    ''' character, so only a leading "-" marks a negative Y. Digits, ".", spaces and any character
+    ''' not listed pass unchecked. Every check
     ''' scans the whole text, so a pasted value is caught wherever the character sits.
     ''' </summary>
     Private Sub YposBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles YposBox.TextChanged
@@ -508,7 +509,7 @@ Public Class finadjst
         End If
         ' Besides typed input, this also rejects the negative value YdownPicture_Click writes when
         ' nudging below 0.
-        If InStr(1, YposBox.Text, "-") Then
+        If InStr(2, YposBox.Text, "-") Then
             MsgBox("You entered a invalid character")
             YposBox.Text = hidnypos.Text
         End If
@@ -850,7 +851,7 @@ Public Class finadjst
         End If
         ' Besides typed input, this also rejects the "-1" that XdownPicture_Click writes when
         ' nudging below 0.
-        If InStr(1, XposBox.Text, "-") Then
+        If InStr(2, XposBox.Text, "-") Then
             MsgBox("You entered a invalid character")
             XposBox.Text = hidnxpos.Text
         End If

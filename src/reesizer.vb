@@ -20,12 +20,9 @@ Public Class reesizer
             If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
 
                 MControl.width = MControl.width + 1
-                ' The control and the box are stepped separately: the control from its own Width,
-                ' the box from its text. If the box holds a typed value that was never entered,
-                ' the two stay apart: control 50 and box 40 become 51 and 41. An empty box makes
-                ' this conversion throw InvalidCastException after the control has already grown.
-                Dim x As Integer = wdthBox.Text.ToString
-                x = x + 1
+                ' The box takes the control's new Width, so the two always agree, whatever the
+                ' box held before.
+                Dim x As Integer = MControl.width
                 wdthBox.Text = x
 
             End If
@@ -44,12 +41,11 @@ Public Class reesizer
 
                 hghtBox.Text = MControl.height.ToString
                 wdthBox.Text = MControl.width.ToString
-                ' Only Form1's size is used, not its Location, so the dialog is centered on a
-                ' rectangle anchored at the screen's top-left corner. "/" gives a Double, and
-                ' assigning it to the Integer property rounds to even. With Form1 800 wide and the
-                ' dialog 241 wide, 400 - 120.5 = 279.5, stored as 280.
-                Me.Left = Form1.Width / 2 - Me.Width / 2
-                Me.Top = Form1.Height / 2 - Me.Height / 2
+                ' The dialog is centered over Form1 from its Location and size. "/" gives a Double,
+                ' and assigning it to the Integer property rounds to even. With Form1 at 0 and 800
+                ' wide and the dialog 241 wide, 400 - 120.5 = 279.5, stored as 280.
+                Me.Left = Form1.Left + Form1.Width / 2 - Me.Width / 2
+                Me.Top = Form1.Top + Form1.Height / 2 - Me.Height / 2
 
                 ' The hidden boxes hold the size as it was on opening, and the TextChanged
                 ' handlers restore from them. Nothing in this class updates them afterwards.
@@ -71,11 +67,9 @@ Public Class reesizer
 
                 MControl.width = MControl.width - 1
 
-                ' Same order as the plus button, so an empty box throws only after the control has
-                ' shrunk. When the box text is 0 it becomes "-1", which the TextChanged filter
-                ' rejects.
-                Dim x As Integer = wdthBox.Text.ToString
-                x = x - 1
+                ' As with the plus button, the box takes the control's new Width, which never goes
+                ' below 0.
+                Dim x As Integer = MControl.width
                 wdthBox.Text = x
 
             End If
@@ -94,9 +88,9 @@ Public Class reesizer
             If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
                 ' Unlike the width buttons, height is read from the box and written to the
                 ' control, so the box decides. With the control at 50 and the box showing 40, one
-                ' click leaves both at 41. An empty box throws InvalidCastException before
-                ' anything changes.
-                Dim x As Integer = hghtBox.Text.ToString
+                ' click leaves both at 41. An empty or non-numeric box steps from the control's
+                ' own Height instead.
+                Dim x As Integer = If(IsNumeric(hghtBox.Text), hghtBox.Text, MControl.height)
                 x = x + 1
                 hghtBox.Text = x
                 MControl.height = x
@@ -114,7 +108,7 @@ Public Class reesizer
                 ' The box is the source here too: a box showing 40 leaves box and control at 39.
                 ' At 0 the box gets "-1", which the TextChanged filter replaces with the load
                 ' value, while the control is still given x, which stays -1.
-                Dim x As Integer = hghtBox.Text.ToString
+                Dim x As Integer = If(IsNumeric(hghtBox.Text), hghtBox.Text, MControl.height)
                 x = x - 1
                 hghtBox.Text = x
                 MControl.height = x
@@ -126,14 +120,14 @@ Public Class reesizer
 
     ''' <summary>
     ''' KeyDown fires before the pressed key's character reaches the box, so the text read here is
-    ''' the value before this key. On Return that is the whole typed number. The conversion runs for
-    ''' every key, not only Return, so text that passed the filter but does not parse as a number
-    ''' throws InvalidCastException whichever key was pressed.
+    ''' the value before this key. On Return that is the whole typed number. Text that passed the
+    ''' filter but is not a number, such as a lone ".", is skipped whichever key was pressed.
     ''' </summary>
     Private Sub wdthBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles wdthBox.KeyDown
 
-        ' Empty text leaves the control as it is instead of reaching the conversion below.
-        If wdthBox.Text.ToString = "" Then Exit Sub
+        ' Empty or non-numeric text leaves the control as it is instead of reaching the conversion
+        ' below.
+        If Not IsNumeric(wdthBox.Text) Then Exit Sub
 
         Dim y As Integer = wdthBox.Text.ToString
         If e.KeyCode = Keys.Return Then
@@ -154,10 +148,10 @@ Public Class reesizer
 
     ''' <summary>
     ''' Same rules as the width box: the text as it was before this key is converted on every key
-    ''' and applied only on Return. An empty box is skipped.
+    ''' and applied only on Return. An empty or non-numeric box is skipped.
     ''' </summary>
     Private Sub hghtBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles hghtBox.KeyDown
-        If hghtBox.Text.ToString = "" Then Exit Sub
+        If Not IsNumeric(hghtBox.Text) Then Exit Sub
 
         Dim y As Integer = hghtBox.Text
         If e.KeyCode = Keys.Return Then

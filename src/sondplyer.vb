@@ -21,8 +21,7 @@ Public Class sondplyer
 
         Dim ctrl As Object
         Dim cnt As String
-        ' Counts placeholders already shown. With 3 visible, crntcntrlBox becomes 3 and the files
-        ' and counter use 4.
+        ' Counts placeholders already shown, for the page limit below.
         cnt = 0
         ' Form1.Controls holds only Form1's direct children, so "sound" controls inside a panel or
         ' other container are not counted.
@@ -38,8 +37,12 @@ Public Class sondplyer
             MsgBox("Page limit reached for sound playback controls")
             Exit Sub
         End If
-        ' This replaces the value set in Load, so the file number always comes from the
-        ' visible-control count rather than from cntsoundsBox.
+        ' This replaces the value set in Load: the file number is that of the lowest hidden
+        ' placeholder, the one shown below, rather than the visible count or cntsoundsBox.
+        cnt = 0
+        Do While Form1.Controls("soundPictureBox" & (cnt + 1)).Visible
+            cnt = cnt + 1
+        Loop
         Me.crntcntrlBox.Text = cnt
         ' Clears the designer's default name so the dialog opens with an empty file name.
         Me.OpenFileDialog1.FileName = ""
@@ -71,7 +74,7 @@ Public Class sondplyer
         Form1.cntsoundsBox.Text = cnt2
 
         ' Each block below shows the lowest-numbered hidden placeholder at (5, 25), 200 by 100,
-        ' then closes the dialog. This search is separate from the file number N.
+        ' then closes the dialog. It finds the same placeholder that gave the file number N.
         If Form1.soundPictureBox1.Visible = False Then
             Form1.soundPictureBox1.Visible = True
             Form1.soundPictureBox1.Left = 5

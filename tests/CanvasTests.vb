@@ -43,6 +43,15 @@ Public Class CanvasTests
                 Pump()
                 Assert.Equal({"You entered a invalid character"}, Messages)
                 Assert.Equal("70", adjust.YposBox.Text)
+                adjust.XposBox.Text = "."
+                Raise(adjust.XposBox, "OnKeyDown", New KeyEventArgs(Keys.A))
+                For Each box In {adjust.XposBox, adjust.YposBox}
+                    box.Text = "0"
+                    Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                Next
+                Click(adjust.XdownPicture) : Click(adjust.YdownPicture) : Click(adjust.XdownPicture) : Click(adjust.YdownPicture)
+                Assert.Equal(New Point(-2, -2), canvas.Button1.Location)
+                Assert.Single(Messages)
             End Sub)
     End Sub
 
@@ -63,6 +72,17 @@ Public Class CanvasTests
                 resize.hghtBox.Text = "40"
                 Raise(resize.hghtBox, "OnKeyDown", New KeyEventArgs(Keys.Return))
                 Assert.Equal(New Size(150, 40), canvas.Button1.Size)
+                For Each box In {resize.wdthBox, resize.hghtBox}
+                    box.Text = "."
+                    Raise(box, "OnKeyDown", New KeyEventArgs(Keys.A))
+                    box.Text = ""
+                Next
+                Click(resize.wdthplusPicture) : Click(resize.hghtplusPicture)
+                Assert.Equal(New Size(151, 41), canvas.Button1.Size)
+                Assert.Equal({"151", "41"}, {resize.wdthBox.Text, resize.hghtBox.Text})
+                resize.wdthBox.Text = ""
+                Click(resize.wdthminusPicture)
+                Assert.Equal({"150", "150"}, {CStr(canvas.Button1.Width), resize.wdthBox.Text})
             End Sub)
     End Sub
 
@@ -83,22 +103,35 @@ Public Class CanvasTests
                 attributes.RichTextBox1.SelectAll()
                 attributes.RichTextBox1.SelectionFont = New Font("Serif", 14)
                 AnswerDialog("OK")
-                AnswerDialog("Cancel")
                 attributes.fntslctButton.PerformClick()
                 Assert.Equal("Order now", canvas.Button1.Text)
                 Assert.Equal(14, CInt(canvas.Button1.Font.Size))
                 Assert.True(File.Exists(StartupFile("temp", "Button1bc.log")))
 
+                canvas.Button1.Font = New Font("Serif", 20)
+                AnswerDialog("OK")
+                attributes.FontToolStripMenuItem1.PerformClick()
+                Assert.True(Answered)
+                Assert.NotEqual(20, CInt(canvas.Button1.Font.Size))
+                AnswerDialog("OK")
+                attributes.BckColorMenuItem.PerformClick()
+                Dim backColour = File.ReadAllText(StartupFile("temp", "Button1bc.log"))
+                AnswerDialog("Cancel")
+                attributes.BckColorMenuItem.PerformClick()
+                Assert.Equal(backColour, File.ReadAllText(StartupFile("temp", "Button1bc.log")))
+
                 attributes.ColorDialog1.Color = Color.Red
-                For i = 1 To 3
-                    AnswerDialog("OK")
-                Next
+                AnswerDialog("OK")
                 attributes.bckcolrButton.PerformClick()
+                Assert.True(Answered)
                 Assert.Equal(Color.Red.ToArgb(), canvas.Button1.BackColor.ToArgb())
 
+                attributes.RichTextBox1.SelectAll()
+                attributes.RichTextBox1.SelectionColor = Color.Green
+                AnswerDialog("Cancel")
+                attributes.fntcolrButton.PerformClick()
+                Assert.Equal(Color.Green.ToArgb(), attributes.RichTextBox1.SelectionColor.ToArgb())
                 attributes.ColorDialog2.Color = Color.Blue
-                AnswerDialog("OK")
-                AnswerDialog("OK")
                 Answer(Function(f)
                            If f.GetType().Name <> "DialogForm" Then Return False
                            attributes.ColorDialog2.CustomColors = {ColorTranslator.ToWin32(Color.Blue)}
@@ -129,6 +162,19 @@ Public Class CanvasTests
                 Next
                 Assert.Equal(sound, File.ReadAllLines(StartupFile("soundPictureBox1loc.log"))(0))
                 Assert.Equal("1", canvas.cntsoundsBox.Text)
+
+                ' A placeholder hidden again gets the files of the next sound.
+                For Each name In {"bell.wav", "gong.wav"}
+                    If name = "gong.wav" Then canvas.soundPictureBox1.Visible = False
+                    Dim another = MadeFile(name)
+                    File.WriteAllText(another, name)
+                    canvas.AddSoundMenuItem.PerformClick()
+                    AnswerFile(another)
+                    Opened(Of sondplyer)().brwseButton.PerformClick()
+                    Pump()
+                Next
+                Assert.True(canvas.soundPictureBox1.Visible)
+                Assert.Equal({MadeFile("gong.wav"), MadeFile("bell.wav")}, {File.ReadAllLines(StartupFile("soundPictureBox1loc.log"))(0), File.ReadAllLines(StartupFile("soundPictureBox2loc.log"))(0)})
             End Sub)
     End Sub
 
