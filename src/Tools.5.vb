@@ -315,9 +315,8 @@ Partial Public Class tools
 
         ElseIf Form1.RadioButton30.Visible = False Then
 
-            ' This is the last slot. If RadioButton1 to RadioButton30 are all visible, no branch
-            ' runs and RadioButton2 stays disabled from then on. Nothing shown here enables it
-            ' again.
+            ' This is the last slot. If RadioButton1 to RadioButton30 are all visible, only the
+            ' Else runs and enables RadioButton2 again.
             Form1.RadioButton30.Left = 35
             Form1.RadioButton30.Top = 45
             Form1.RadioButton30.Visible = True
@@ -326,6 +325,9 @@ Partial Public Class tools
 
             RadioButton2.Enabled = True
 
+        Else
+            ' With every slot shown, the tool is enabled again for when one is hidden.
+            RadioButton2.Enabled = True
         End If
 
     End Sub
@@ -589,8 +591,8 @@ Partial Public Class tools
 
         ElseIf Form1.TextareaBox25.Visible = False Then
 
-            ' This is the last slot. Once TextareaBox1 to TextareaBox25 are all visible, no branch
-            ' matches, so txtAreaBox is left disabled.
+            ' This is the last slot. Once TextareaBox1 to TextareaBox25 are all visible, only the
+            ' Else runs and enables txtAreaBox again.
             Form1.TextareaBox25.Left = 35
             Form1.TextareaBox25.Top = 45
             Form1.TextareaBox25.Visible = True
@@ -599,6 +601,9 @@ Partial Public Class tools
 
             txtAreaBox.Enabled = True
 
+        Else
+            ' With every slot shown, the tool is enabled again for when one is hidden.
+            txtAreaBox.Enabled = True
         End If
 
     End Sub

@@ -80,12 +80,6 @@ Partial Public Class tools
         Form1.OpenFileDialog1.Title = "Select HTML"
 
         If Form1.OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' This opens the dialog a second time. Choosing Cancel here resets the dialog and
-            ' leaves without copying or drawing anything.
-            If Form1.OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
-                Form1.OpenFileDialog1.Reset()
-                Exit Sub
-            End If
             If Form1.OpenFileDialog1.FileName.ToString = "" Then
                 MsgBox("No html file selected")
                 Exit Sub
@@ -127,6 +121,7 @@ Partial Public Class tools
             Dim drawPoint As New PointF(14, 15)
 
             graphicImage.DrawString(TextToDraw, drawFont, drawBrush, drawPoint)
+            graphicImage.Dispose() : drawFont.Dispose() : drawBrush.Dispose()
 
 
             Application.DoEvents()

@@ -285,7 +285,7 @@ Partial Public Class tools
             Exit Sub
         End If
         ' This is the last slot. If Button1 to Button30 are all visible, the scan ends without
-        ' showing anything and without enabling Button2 again, so Button2 stays disabled.
+        ' showing anything and Button2 is enabled again below, for when a slot is hidden.
         If Form1.Button30.Visible = False Then
             Form1.Button30.Left = 35
             Form1.Button30.Top = 45
@@ -295,6 +295,7 @@ Partial Public Class tools
             Button2.Enabled = True
             Exit Sub
         End If
+        Button2.Enabled = True
 
 
     End Sub

@@ -19,16 +19,10 @@ Partial Public Class tools
         ' Clearing the name keeps a previous selection from being offered again.
         Form1.OpenFileDialog1.FileName = ""
         If IO.Directory.Exists(mdir) Then Form1.OpenFileDialog1.InitialDirectory = mdir
-        If Form1.OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' This lets the form repaint after the dialog closes before more work runs on the UI
-            ' thread.
-            Application.DoEvents()
-            ' The title is set only after the first dialog closes, so it applies to later
-            ' showings.
-            Form1.OpenFileDialog1.Title = "Open Picture".ToString
-        End If
-        ' The dialog opens a second time here, and only this second result decides whether
-        ' anything is copied, logged or placed.
+        ' This lets the form repaint before more work runs on the UI thread.
+        Application.DoEvents()
+        Form1.OpenFileDialog1.Title = "Open Picture".ToString
+        ' The dialog's result decides whether anything is copied, logged or placed.
         If Form1.OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
             ' Reset returns the filter, initial directory and title to their defaults. The next
             ' click sets them again.
@@ -114,6 +108,9 @@ Partial Public Class tools
                     Form1.CurrntCntrl.Text = "PictureBox29"
                 ElseIf Not Form1.PictureBox30.Visible Then
                     Form1.CurrntCntrl.Text = "PictureBox30"
+                Else
+                    ' With every slot shown, no slot's log is written over.
+                    Exit Sub
                 End If
                 ' The log is named after the chosen slot, e.g. slot PictureBox7 gives
                 ' StartupPath\temp\PictureBox7loc.log. The temp folder is not created here and
@@ -317,8 +314,6 @@ Partial Public Class tools
                     Form1.PictureBox30.Load(Form1.OpenFileDialog1.FileName.ToString)
                     Application.DoEvents()
                 Else
-                    If Form1.OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
-                    End If
                     Form1.OpenFileDialog1.OpenFile().Close()
                 End If
             End If

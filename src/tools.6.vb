@@ -4,8 +4,7 @@ Partial Public Class tools
     ''' <summary>
     ''' Shows the lowest-numbered hidden editor among Form1.multiTextBox1 through multiTextBox30,
     ''' and only one per click. Form1 here is Visual Basic's default instance of that form. If all
-    ''' thirty are already visible, no branch runs, and this box stays disabled because only the
-    ''' branches re-enable it.
+    ''' thirty are already visible, nothing is shown and the Else enables this box again.
     ''' </summary>
     Private Sub codblocTextBox_Click(sender As Object, e As EventArgs) Handles codblocTextBox.Click
         ' Kept disabled across Application.DoEvents below. A disabled control ignores mouse input,
@@ -235,6 +234,9 @@ Partial Public Class tools
             Me.codblocTextBox.Enabled = True
             Form1.multiTextBox30.Width = Me.Width - 300
             Form1.multiTextBox30.Height = 200
+        Else
+            ' With every slot shown, the tool is enabled again for when one is hidden.
+            Me.codblocTextBox.Enabled = True
         End If
 
     End Sub

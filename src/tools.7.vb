@@ -22,8 +22,8 @@ Partial Public Class tools
             ' This handles pending messages so the new box is drawn before the button accepts
             ' clicks again.
             Application.DoEvents()
-            ' The button is re-enabled only inside a branch. If all thirty boxes are already
-            ' visible, nothing is placed and the button stays disabled.
+            ' The button is re-enabled in every branch. If all thirty boxes are already visible,
+            ' nothing is placed and the Else enables it.
             FakeInptBox.Enabled = True
         ElseIf (Form1.TextBox2.Visible = False) Then
             Form1.TextBox2.Left = 35
@@ -199,6 +199,9 @@ Partial Public Class tools
             Form1.TextBox30.Visible = True
             Application.DoEvents()
             FakeInptBox.Enabled = True
+        Else
+            ' With every slot shown, the tool is enabled again for when one is hidden.
+            FakeInptBox.Enabled = True
         End If
 
 
@@ -206,7 +209,7 @@ Partial Public Class tools
 
     ''' <summary>
     ''' This works like the text box handler, but with only six slots, PasswordBox1 to PasswordBox6.
-    ''' After all six are visible, the button stays disabled.
+    ''' After all six are visible, a click places nothing and leaves the button enabled.
     ''' </summary>
     Private Sub fakpsswrdBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fakpsswrdBox.Click
         fakpsswrdBox.Enabled = False
@@ -247,6 +250,9 @@ Partial Public Class tools
             Form1.PasswordBox6.Top = 45
             Form1.PasswordBox6.Visible = True
             Application.DoEvents()
+            fakpsswrdBox.Enabled = True
+        Else
+            ' With every slot shown, the tool is enabled again for when one is hidden.
             fakpsswrdBox.Enabled = True
         End If
     End Sub

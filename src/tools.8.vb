@@ -65,14 +65,8 @@ Partial Public Class tools
                 Form1.OpenFileDialog1.InitialDirectory = FolderLocA
             End If
             Form1.OpenFileDialog1.Title = "Select HTML"
-            ' The dialog is shown again inside this branch. Only the file chosen in that second
-            ' showing is used, and cancelling it resets the dialog and leaves without copying
-            ' anything.
+            ' Cancelling the dialog leaves without copying anything.
             If Form1.OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                If Form1.OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then
-                    Form1.OpenFileDialog1.Reset()
-                    Exit Sub
-                End If
                 If Form1.OpenFileDialog1.FileName.ToString() = "" Then
                     MsgBox("No html file selected")
                     Exit Sub
@@ -104,6 +98,7 @@ Partial Public Class tools
                 Dim outtext As String
                 outtext = Form1.OpenFileDialog1.SafeFileName.ToString()
                 DrawArea.DrawString(outtext, setFont, stringBrush, stringPoint)
+                DrawArea.Dispose() : setFont.Dispose() : stringBrush.Dispose()
                 Application.DoEvents()
 
                 ' One log per slot, for example temp\pagframeBox4.log under the program folder.

@@ -27,13 +27,9 @@ Partial Public Class tools
         Dim a As Integer = CInt(CntrlsCnt.Text.ToString)
         Dim ofdealog = New OpenFileDialog()
 
-        OpenFileDialog1.ShowDialog()
-
+        ' The dialog is shown once; Cancel places nothing.
         If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
-        ElseIf OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            If OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
-                Exit Sub
-            End If
+        Else
 
             ' Only the first hidden PictureBox on Form1 gets the picture, and the method returns
             ' right after it. If every PictureBox is already visible, no picture is placed.
@@ -45,8 +41,6 @@ Partial Public Class tools
                 End If
             Next
             Application.DoEvents()
-            OpenFileDialog1.OpenFile().Close()
-        ElseIf OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then
             OpenFileDialog1.OpenFile().Close()
 
         End If

@@ -41,10 +41,14 @@ Public Class vdeoplayr
             MsgBox("Page limit reached for video playback controls.")
             Return
         End If
-        ' This overwrites the value set in Load with the number of visible controls whose names
-        ' start with "video". Every writer below adds one to this value to name its file, so three
-        ' visible controls give files named videoPictureBox4 with a suffix such as fs, hd or loc
-        ' and the extension .log.
+        ' This overwrites the value set in Load with the number of the lowest hidden picture box,
+        ' the one shown below, less one. Every writer below adds one to this value to name its
+        ' file, so with videoPictureBox1 to 3 visible the files are named videoPictureBox4 with a
+        ' suffix such as fs, hd or loc and the extension .log.
+        cntr = 0
+        Do While Form1.Controls("videoPictureBox" & (cntr + 1)).Visible
+            cntr = cntr + 1
+        Loop
         crntcntrlBox.Text = cntr
         ' Clearing the name means an empty FileName after OK shows that nothing was chosen.
         ' Without this, the last file picked would come back.

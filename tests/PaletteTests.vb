@@ -70,7 +70,7 @@ Public Class PaletteTests
         File.WriteAllText(page, "<p>about</p>")
         Run(Sub()
                 Dim canvas = Start()
-                AnswerFile(page) : AnswerFile(page)
+                AnswerFile(page)
                 Click(Forms.tools.hmltLabel)
                 Assert.Equal("<p>about</p>", File.ReadAllText(StartupFile("HTML", "about.html")))
                 Assert.Equal({page, "about.html"}, File.ReadAllText(StartupFile("temp", "pagframeBox1.log")).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries))
@@ -86,7 +86,7 @@ Public Class PaletteTests
         Using b As New Bitmap(8, 8) : b.Save(picture, Imaging.ImageFormat.Bmp) : End Using
         Run(Sub()
                 Dim canvas = Start()
-                AnswerFile(picture) : AnswerFile(picture)
+                AnswerFile(picture)
                 Click(Forms.tools.adPictureBox)
                 Assert.True(File.Exists(StartupFile("Images", "logo.bmp")))
                 Assert.Equal({Path.GetDirectoryName(picture) & "\logo.bmp", "logo.bmp"}, File.ReadAllLines(StartupFile("temp", "PictureBox1loc.log")))
@@ -120,6 +120,19 @@ Public Class PaletteTests
                 Assert.Equal(video, File.ReadAllLines(StartupFile("temp", "videoPictureBox1loc.log"))(0))
                 Assert.True(canvas.videoPictureBox1.Visible)
                 Assert.Equal("1", canvas.cntvideosBox.Text)
+
+                ' A box hidden again gets the settings of the next video.
+                For Each name In {"second.mp4", "third.mp4"}
+                    If name = "third.mp4" Then canvas.videoPictureBox1.Visible = False
+                    File.WriteAllText(StartupFile("Videos", name), name)
+                    Click(Forms.tools.advidPictureBox)
+                    Forms.vdeoplayr.ComboBox1.SelectedIndex = 0
+                    AnswerFile(StartupFile("Videos", name))
+                    Forms.vdeoplayr.browseButton.PerformClick()
+                    Pump()
+                Next
+                Assert.True(canvas.videoPictureBox1.Visible)
+                Assert.Equal({StartupFile("Videos", "third.mp4"), StartupFile("Videos", "second.mp4")}, {File.ReadAllLines(StartupFile("temp", "videoPictureBox1loc.log"))(0), File.ReadAllLines(StartupFile("temp", "videoPictureBox2loc.log"))(0)})
             End Sub)
     End Sub
 
@@ -134,6 +147,11 @@ Public Class PaletteTests
                 Assert.False(canvas.Button4.Visible)
                 For i = 1 To 7 : Click(Forms.tools.fakpsswrdBox) : Next
                 Assert.All(Enumerable.Range(1, 6), Sub(n) Assert.True(canvas.Controls("PasswordBox" & n).Visible))
+                ' A full family leaves its item enabled, for a slot hidden later.
+                For Each family In {New With {.Item = Forms.tools.RadioButton2, .Size = 30}, New With {.Item = CType(Forms.tools.txtAreaBox, Control), .Size = 25}}
+                    For i = 0 To family.Size : Click(family.Item) : Next
+                    Assert.True(family.Item.Enabled)
+                Next
             End Sub)
     End Sub
 
@@ -143,7 +161,7 @@ Public Class PaletteTests
         Using b As New Bitmap(8, 8) : b.Save(picture, Imaging.ImageFormat.Bmp) : End Using
         Run(Sub()
                 Dim canvas = Start()
-                AnswerFile(picture) : AnswerFile(Nothing)
+                AnswerFile(Nothing)
                 Click(Forms.tools.adPictureBox)
                 AnswerFile(Nothing)
                 Click(Forms.tools.hmltLabel)
