@@ -19,7 +19,7 @@ Public Class Uploder
             Exit Sub
         End If
 
-        If Microsoft.VisualBasic.Left(rmotefoldrBox.Text, 4) = "http" Then MsgBox("Host name must not include http://.")
+        If Microsoft.VisualBasic.Left(hostBox.Text, 4) = "http" Then MsgBox("Host name must not include http://.") : Exit Sub
         If hostBox.Text = "" Then
             MsgBox("No host name given, example: mysite.com")
             Exit Sub
@@ -83,7 +83,7 @@ Public Class Uploder
             hostBox.Text = sreader.ReadLine
             Application.DoEvents()
             sreader.ReadLine()
-            psswrdBox.Text = sreader.ReadLine
+            psswrdBox.Text = System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(sreader.ReadLine), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
             Application.DoEvents()
             sreader.ReadLine()
             usrnmBox.Text = sreader.ReadLine
@@ -183,7 +183,8 @@ Public Class Uploder
             ' Windows line breaks on every system, so that Load finds the blank lines it skips.
             swrite.NewLine = vbCrLf
             swrite.WriteLine(hostBox.Text & ControlChars.Cr)
-            swrite.WriteLine(psswrdBox.Text & ControlChars.Cr)
+            ' The password is kept encrypted for this user only, never as plain text.
+            swrite.WriteLine(Convert.ToBase64String(System.Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(psswrdBox.Text), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser)) & ControlChars.Cr)
             swrite.WriteLine(usrnmBox.Text & ControlChars.Cr)
             swrite.WriteLine(rmotefoldrBox.Text & ControlChars.Cr)
             Application.DoEvents()

@@ -48,7 +48,7 @@ Public Class UploadTests
                 upload.usrnmBox.Text = "site"
                 upload.rmotefoldrBox.Text = "www\public"
                 upload.svlgindataCheckBox.Checked = True
-                Assert.True(File.Exists(StartupFile("ftp.log")))
+                Assert.DoesNotContain("secret", File.ReadAllText(StartupFile("ftp.log")))
                 upload.Close()
                 Dim reopened = OpenUploader()
                 Assert.Equal({"example.org", "secret", "site", "www/public"}, {reopened.hostBox.Text, reopened.psswrdBox.Text, reopened.usrnmBox.Text, reopened.rmotefoldrBox.Text})
