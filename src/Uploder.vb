@@ -83,7 +83,13 @@ Public Class Uploder
             hostBox.Text = sreader.ReadLine
             Application.DoEvents()
             sreader.ReadLine()
-            psswrdBox.Text = System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(sreader.ReadLine), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+            Dim savedpassword As String = sreader.ReadLine
+            Try
+                psswrdBox.Text = System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(savedpassword), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+            Catch ex As Exception
+                ' A password saved before it was kept encrypted is read as it stands.
+                psswrdBox.Text = savedpassword
+            End Try
             Application.DoEvents()
             sreader.ReadLine()
             usrnmBox.Text = sreader.ReadLine
