@@ -304,7 +304,6 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
         Dim fileListStream As StreamReader
 
         Dim dsplaControl As Color
-        Dim express As Color
         Dim returncolor2 As Integer
 
         Dim listposit As Integer

@@ -479,7 +479,6 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
         Dim WtfdiohbLROm As Integer
         Dim kcfklyfolfhh As Integer
         Dim myhexcolor As System.Drawing.Color
-        Dim mystrtcolor As System.Drawing.Color
         Dim snUrks As System.IO.StreamReader
         Dim mypth As String
         Dim mydfpz_dlcm As Integer

@@ -313,8 +313,6 @@ Partial Public Class tools
                     Form1.PictureBox30.Visible = True
                     Form1.PictureBox30.Load(Form1.OpenFileDialog1.FileName.ToString)
                     Application.DoEvents()
-                Else
-                    Form1.OpenFileDialog1.OpenFile().Close()
                 End If
             End If
         End If
