@@ -7,11 +7,11 @@ Partial Public Class EdtTxt
     ''' it also passes its decimal value through colrNmbrBox to writethecolortofile.
     ''' </summary>
     Private Sub FontColorMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontColorMenuItem3.Click
-        Dim ok As String = Application.StartupPath & "\color choices.txt"
+        Dim choicesPath As String = Application.StartupPath & "\color choices.txt"
         Application.DoEvents()
         ' The file is opened before the selection check, so it must exist in the startup folder
         ' for this command to get any further, even when nothing is highlighted.
-        Dim myfile As New System.IO.StreamReader(ok)
+        Dim myfile As New System.IO.StreamReader(choicesPath)
         Dim strng1 As String = ""
         Dim cntr As Integer = 0
         ' An empty selection stops here, before the colour dialog is shown.

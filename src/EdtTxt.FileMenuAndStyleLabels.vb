@@ -223,21 +223,21 @@ lab1:
         ' The title is cleared first so it ends up as " - Open File - " plus the path, and the
         ' save handler relies on that path for the file name. On cancel the path part is empty.
         Me.Text = ""
-        Dim KeepNameSimple As String = ""
+        Dim openedFileName As String = ""
 
         Me.OpenFileDialog1.ShowReadOnly = True
         Me.OpenFileDialog1.Filter = "Rich Text Files (*.rtf)|*.rtf|Text Files(*.txt)|*.txt"
         Me.OpenFileDialog1.FileName = ""
         If Me.OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
 
-            KeepNameSimple = Me.OpenFileDialog1.FileName.ToString
+            openedFileName = Me.OpenFileDialog1.FileName.ToString
 
             ' The extension test ignores case, so "RTF" and "TXT" load too.
-            If LCase(Microsoft.VisualBasic.Right(KeepNameSimple, 3)) = "rtf" Then
+            If LCase(Microsoft.VisualBasic.Right(openedFileName, 3)) = "rtf" Then
                 Me.OpenFileDialog1.FilterIndex = 1
                 Me.RichTextBox1.LoadFile(Me.OpenFileDialog1.FileName, RichTextBoxStreamType.RichText)
             End If
-            If LCase(Microsoft.VisualBasic.Right(KeepNameSimple, 3)) = "txt" Then
+            If LCase(Microsoft.VisualBasic.Right(openedFileName, 3)) = "txt" Then
                 Me.OpenFileDialog1.FilterIndex = 2
                 Me.RichTextBox1.LoadFile(Me.OpenFileDialog1.FileName, RichTextBoxStreamType.PlainText)
             End If
@@ -249,7 +249,7 @@ lab1:
         End If
 
 
-        Me.Text = Me.Text & " - Open File - ".ToString & KeepNameSimple.ToString
+        Me.Text = Me.Text & " - Open File - ".ToString & openedFileName.ToString
 
     End Sub
 

@@ -263,25 +263,25 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
 
     Private Function ColorToHexDecimal(ByVal color As Color) As String
         Dim base As Integer = 16
-        Dim fgdecA As Integer
-        Dim fgdczero As Integer
-        Dim fgczerozero As Integer
+        Dim RHex As Integer
+        Dim GHex As Integer
+        Dim BHex As Integer
         Dim hexdigits As String() = New String(15) { _
        "0", "1", "2", "3", "4", "5", "6", "7", _
        "8", "9", "A", "B", "C", "D", "E", "F"}
 
 
         ' The digits come from RichTextBox1.SelectionColor.
-        fgdecA = RichTextBox1.SelectionColor.R()
-        fgdczero = RichTextBox1.SelectionColor.G()
-        fgczerozero = RichTextBox1.SelectionColor.B()
+        RHex = RichTextBox1.SelectionColor.R()
+        GHex = RichTextBox1.SelectionColor.G()
+        BHex = RichTextBox1.SelectionColor.B()
 
         Dim fullHex As String
         ' Each component is 0 to 255, so both the quotient and the remainder index 0 to 15. For
         ' R=255, G=128, B=0: F,F then 8,0 then 0,0 gives #FF8000. Alpha is not included.
-        fullHex = hexdigits(fgdecA \ base) & hexdigits(fgdecA Mod base) & _
-            hexdigits(fgdczero \ base) & hexdigits(fgdczero Mod base) & _
-            hexdigits(fgczerozero \ base) & hexdigits(fgczerozero Mod base)
+        fullHex = hexdigits(RHex \ base) & hexdigits(RHex Mod base) & _
+            hexdigits(GHex \ base) & hexdigits(GHex Mod base) & _
+            hexdigits(BHex \ base) & hexdigits(BHex Mod base)
         Application.DoEvents()
         Dim convrtvlu As String = ("#" + (fullHex)).ToString
         Application.DoEvents()

@@ -164,7 +164,7 @@ Partial Public Class EdtTxt
 
     End Sub
 
-    Private Sub TxtEditor_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub EdtTxt_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         Dim xpos, ypos As Integer
         Dim visl = MoseCntxt.Visible
         If visl = True Then
@@ -181,7 +181,7 @@ Partial Public Class EdtTxt
 
     End Sub
 
-    Private Sub TxtEditor_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub EdtTxt_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
 
         Dim xpos, ypos As Integer
         xpos = e.Location.X

@@ -35,7 +35,7 @@ Partial Public Class EdtTxt
         RichTextBox1.DeselectAll()
     End Sub
 
-  Private Sub ToolStripMenuItem2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles daleteMenuItem2.Click
+  Private Sub daleteMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles daleteMenuItem2.Click
     ' Replaces the selection with nothing. With no selection the text is unchanged.
     RichTextBox1.SelectedText = ""
   End Sub

@@ -77,7 +77,7 @@ Public Class Uploder
 
     Private Sub Uploder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim sp As String = Application.StartupPath & "\ftp.log"
-        Dim uo As DialogResult
+        Dim dlgResult As DialogResult
         If IO.File.Exists(sp) Then
             Dim sreader As New System.IO.StreamReader(sp) 'creates a new stream reader for reading the saved login data
             hostBox.Text = sreader.ReadLine
@@ -100,13 +100,13 @@ Public Class Uploder
             sreader.Close()
         End If
         If Not IO.Directory.Exists("C:\Program Files\WinSCP") Then
-            uo = MessageBox.Show("Can't find WinSCP. Would you like to" & vbCr _
+            dlgResult = MessageBox.Show("Can't find WinSCP. Would you like to" & vbCr _
                                  & "open the download page for WinSCP?" & vbCr _
                                  & "It's free and used by this program.", _
                                  "Download WinSCP", _
                                   MessageBoxButtons.YesNo, _
                                   MessageBoxIcon.Question)
-            If uo = Windows.Forms.DialogResult.No Then Exit Sub
+            If dlgResult = Windows.Forms.DialogResult.No Then Exit Sub
             If IO.File.Exists("C:\Program Files\Internet Explorer\iexplore.exe") Then
                 Shell("C:\Program Files\Internet Explorer\iexplore.exe http://winscp.net/download/winscp436setup-sponsored.exe", AppWinStyle.NormalFocus, False)
             End If
@@ -160,7 +160,7 @@ Public Class Uploder
         End If
     End Sub
 
-    Private Sub rmoteBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rmotefoldrBox.TextChanged
+    Private Sub rmotefoldrBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rmotefoldrBox.TextChanged
         If rmotefoldrBox.Text.Contains("\") Then
             rmotefoldrBox.Text = Replace(rmotefoldrBox.Text.ToString, "\", "/")
         End If

@@ -7,7 +7,7 @@ Imports System.Drawing
 Public Class bttnattrbs
     Public myCaller As Form1
 
-    Private Sub siznccolor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub bttnattrbs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Form1 here is the default instance of that form, not myCaller. Only buttons placed
         ' directly on it and visible at load are listed, because buttons inside containers are not
@@ -132,7 +132,6 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
         Application.DoEvents()
 
         If (myfontdctool.ShowDialog = Windows.Forms.DialogResult.OK) Then
-            Dim fmly As String = myfontdctool.Font.ToString
 
         Else
 
@@ -164,13 +163,11 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
 
     Private Sub fntslctButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fntslctButton.Click
 
-        Dim fontbrady As String
-
         Dim Backcolor As New System.Drawing.Color
         Dim bkcolorA As String
-        Dim bkcLORG As String
-        Dim bkcLORB As String
-        Dim bkcLORf As String
+        Dim bkcolorG As String
+        Dim bkcolorB As String
+        Dim bkcolorR As String
         Dim myStreamWrtrOTpflOG As System.IO.StreamWriter
         Dim savefilepathog As String
 
@@ -184,7 +181,6 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
             FontDialog1.Font = RichTextBox1.SelectionFont
 
             If (FontDialog1.ShowDialog = Windows.Forms.DialogResult.OK) Then
-                fontbrady = FontDialog1.Font.ToString
 
                 ' Selecting all before reading back makes SelectedText the whole text and
                 ' SelectionFont the font of all of it. SelectionFont is Nothing when the text
@@ -234,9 +230,9 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
             Application.DoEvents()
 
             bkcolorA = Backcolor.A
-            bkcLORf = Backcolor.R
-            bkcLORG = Backcolor.G
-            bkcLORB = Backcolor.B
+            bkcolorR = Backcolor.R
+            bkcolorG = Backcolor.G
+            bkcolorB = Backcolor.B
             ' The temp folder under the startup path must already exist, because StreamWriter does
             ' not create directories.
             myStreamWrtrOTpflOG = New System.IO.StreamWriter(savefilepathog)
@@ -247,9 +243,9 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
                 ' ends in CR followed by CR LF, so a reader splitting on lines sees an extra CR on
                 ' them. Values are decimal bytes, such as "255".
                 myStreamWrtrOTpflOG.WriteLine(bkcolorA.ToString + vbCr)
-                myStreamWrtrOTpflOG.WriteLine(bkcLORf.ToString + vbCr)
-                myStreamWrtrOTpflOG.WriteLine(bkcLORG.ToString + vbCr)
-                myStreamWrtrOTpflOG.WriteLine(bkcLORB.ToString)
+                myStreamWrtrOTpflOG.WriteLine(bkcolorR.ToString + vbCr)
+                myStreamWrtrOTpflOG.WriteLine(bkcolorG.ToString + vbCr)
+                myStreamWrtrOTpflOG.WriteLine(bkcolorB.ToString)
                 Application.DoEvents()
                 myStreamWrtrOTpflOG.Close()
 
@@ -334,12 +330,12 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
     End Sub
 
     Private Sub bckcolrButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bckcolrButton.Click
-        Dim mskO As String
+        Dim mypth As String
         Dim mybackcolor As New System.Drawing.Color
-        Dim rominjfcolor As Integer
+        Dim filledAfter As Integer
         Dim colorindx As Integer
-        Dim scOloR As Integer
-        Dim sahlayln As System.IO.StreamReader
+        Dim filledBefore As Integer
+        Dim logReader As System.IO.StreamReader
         Dim sbackcolorA As String
         Dim sbackcolorRED As String
         Dim sbackcolorGreen As String
@@ -365,18 +361,18 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
 
             colorindx = 0
             '*****************************************************
-            mskO = Application.StartupPath.ToString + "\" + "mnbtnbck.log".ToString
+            mypth = Application.StartupPath.ToString + "\" + "mnbtnbck.log".ToString
             ' Without the file the list starts empty.
-            If Not IO.File.Exists(mskO) = True Then
+            If Not IO.File.Exists(mypth) = True Then
 
             Else
 
-                sahlayln = New System.IO.StreamReader(mskO)
-                Do While sahlayln.EndOfStream = False
-                    btnbackcolorListBox.Items.Insert(colorindx, sahlayln.ReadLine())
+                logReader = New System.IO.StreamReader(mypth)
+                Do While logReader.EndOfStream = False
+                    btnbackcolorListBox.Items.Insert(colorindx, logReader.ReadLine())
                     colorindx = colorindx + 1
                 Loop
-                sahlayln.Close()
+                logReader.Close()
             End If
 
             mybackcolor = ColorDialog1.Color
@@ -407,16 +403,16 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
                 bckgrndcolrog = System.Drawing.ColorTranslator.ToWin32(ColorDialog1.Color)
 
                 If forecolors <> 16777215 Then
-                    rominjfcolor = rominjfcolor + 1
+                    filledAfter = filledAfter + 1
                 End If
             Next
 
-            ' scOloR is never assigned and stays 0, so the new value goes to the top of the list
+            ' filledBefore is never assigned and stays 0, so the new value goes to the top of the list
             ' whenever any custom slot differs from 16777215 and the list does not hold exactly 16
             ' entries.
-            If rominjfcolor > scOloR And btnbackcolorListBox.Items.Count <> 16 Then
+            If filledAfter > filledBefore And btnbackcolorListBox.Items.Count <> 16 Then
                 'this is to setmaximum of 16 colors in listbox from user 
-                btnbackcolorListBox.Items.Insert(scOloR, bckgrndcolrog)
+                btnbackcolorListBox.Items.Insert(filledBefore, bckgrndcolrog)
             End If
             ' A list of 16 or more also takes the value at the top, but only for a color that is
             ' not a known color.
@@ -454,13 +450,13 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
             '*****************************************************
 
             i = 0
-            mskO = Application.StartupPath.ToString + "\" + "mnbtnbck.log".ToString
-            If IO.File.Exists(mskO) = True Then
-                IO.File.Delete(mskO)
+            mypth = Application.StartupPath.ToString + "\" + "mnbtnbck.log".ToString
+            If IO.File.Exists(mypth) = True Then
+                IO.File.Delete(mypth)
             End If
             Application.DoEvents()
 
-            myStreamWrtrIOpfl = New System.IO.StreamWriter(mskO)
+            myStreamWrtrIOpfl = New System.IO.StreamWriter(mypth)
             For Each MnfnLst As Object In btnbackcolorListBox.Items
 
                 myStreamWrtrIOpfl.WriteLine(btnbackcolorListBox.Items.Item(i).ToString)
@@ -475,20 +471,20 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
     End Sub
 
     Private Sub fntcolrButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fntcolrButton.Click
-        Dim kjfhggfppp As Integer
-        Dim WtfdiohbLROm As Integer
-        Dim kcfklyfolfhh As Integer
+        Dim colorindx As Integer
+        Dim filledAfter As Integer
+        Dim win32Color As Integer
         Dim myhexcolor As System.Drawing.Color
-        Dim snUrks As System.IO.StreamReader
+        Dim logReader As System.IO.StreamReader
         Dim mypth As String
-        Dim mydfpz_dlcm As Integer
+        Dim savedColor As Integer
         Dim myoldelements() As Integer
-        Dim myelrpum As Integer
-        Dim mynewelrpum As Integer
+        Dim listIndex As Integer
+        Dim lastIndex As Integer
         Dim myStreamWrtrIOpfl As System.IO.StreamWriter
         Dim myForecolor() As Color
 
-        Dim scOloRbitz As Integer
+        Dim filledBefore As Integer
 
         If ComboBox1.Text = "Select Button" Then
 
@@ -501,52 +497,52 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
 
             End If
             '*****************************************************
-            kjfhggfppp = 0
+            colorindx = 0
             mypth = Application.StartupPath.ToString + "\" + "mnbtnfnt.log".ToString
             If Not IO.File.Exists(mypth) = True Then
 
             Else
 
-                snUrks = New System.IO.StreamReader(mypth)
-                Do While snUrks.EndOfStream = False
-                    fntcolorListBox.Items.Insert(kjfhggfppp, snUrks.ReadLine())
-                    kjfhggfppp = kjfhggfppp + 1
+                logReader = New System.IO.StreamReader(mypth)
+                Do While logReader.EndOfStream = False
+                    fntcolorListBox.Items.Insert(colorindx, logReader.ReadLine())
+                    colorindx = colorindx + 1
                 Loop
-                snUrks.Close()
+                logReader.Close()
             End If
 
 
             '*****************************************************
 
-            WtfdiohbLROm = 0
-            scOloRbitz = 0
+            filledAfter = 0
+            filledBefore = 0
             For Each forbitcolors As Integer In ColorDialog2.CustomColors
                 '--*****this is to avoid the windows default custom colors*****-------
 
 
-                kcfklyfolfhh = System.Drawing.ColorTranslator.ToWin32(ColorDialog2.Color)
+                win32Color = System.Drawing.ColorTranslator.ToWin32(ColorDialog2.Color)
                 If forbitcolors <> 16777215 Then
-                    scOloRbitz = scOloRbitz + 1
+                    filledBefore = filledBefore + 1
 
                 End If
 
             Next
-            myelrpum = 0
-            mynewelrpum = fntcolorListBox.Items.Count - 1
+            listIndex = 0
+            lastIndex = fntcolorListBox.Items.Count - 1
 
-            ' With an empty list mynewelrpum is -1, so both arrays get zero length and the If
+            ' With an empty list lastIndex is -1, so both arrays get zero length and the If
             ' below leaves the dialog's custom colors as they were.
-            ReDim myForecolor(mynewelrpum)
+            ReDim myForecolor(lastIndex)
             ReDim myoldelements((myForecolor.Length - 1))
             If fntcolorListBox.Items.Count >= 1 Then
                 For myowncolors As Integer = 0 To myForecolor.Length - 1
 
                     ' Each list line is converted to Integer here, and a line that is not a number
                     ' throws InvalidCastException.
-                    mydfpz_dlcm = fntcolorListBox.Items(myelrpum)
-                    myoldelements(myowncolors) = mydfpz_dlcm
+                    savedColor = fntcolorListBox.Items(listIndex)
+                    myoldelements(myowncolors) = savedColor
 
-                    myelrpum = myelrpum + 1
+                    listIndex = listIndex + 1
 
                 Next
                 ColorDialog2.CustomColors = myoldelements
@@ -570,32 +566,32 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
             Call ColorToHexDecimal(myhexcolor)
             Application.DoEvents()
 
-            kcfklyfolfhh = System.Drawing.ColorTranslator.ToWin32(ColorDialog2.Color)
+            win32Color = System.Drawing.ColorTranslator.ToWin32(ColorDialog2.Color)
 
             Application.DoEvents()
 
 
             For Each forbitcolors As Integer In ColorDialog2.CustomColors
-                kcfklyfolfhh = System.Drawing.ColorTranslator.ToWin32(ColorDialog2.Color)
+                win32Color = System.Drawing.ColorTranslator.ToWin32(ColorDialog2.Color)
                 '--*****this is to avoid the windows default custom colors*****-------
                 If forbitcolors <> 16777215 Then
-                    WtfdiohbLROm = WtfdiohbLROm + 1
+                    filledAfter = filledAfter + 1
                 End If
 
 
             Next
 
-            ' scOloRbitz was counted before the dialog and WtfdiohbLROm after it, so a value is
+            ' filledBefore was counted before the dialog and filledAfter after it, so a value is
             ' added only when the user filled more custom slots than before.
-            If WtfdiohbLROm > scOloRbitz And fntcolorListBox.Items.Count <> 16 Then
+            If filledAfter > filledBefore And fntcolorListBox.Items.Count <> 16 Then
                 'this is to setmaximum of 16 colors in listbox from user's forecolor additions
-                fntcolorListBox.Items.Insert(scOloRbitz, kcfklyfolfhh)
+                fntcolorListBox.Items.Insert(filledBefore, win32Color)
             End If
             ' myhexcolor is never assigned, and a default Color is not a known color, so this
             ' check rests on the count alone.
             If fntcolorListBox.Items.Count >= 16 And myhexcolor.IsKnownColor = False Then
                 'because 16_custom colors max in ListBox
-                fntcolorListBox.Items.Insert(0, kcfklyfolfhh)
+                fntcolorListBox.Items.Insert(0, win32Color)
                 ' The oldest entry goes, so the list keeps its size.
                 fntcolorListBox.Items.RemoveAt(fntcolorListBox.Items.Count - 1)
             End If
@@ -616,7 +612,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
                 Exit Sub
             End If
 
-            myelrpum = 0
+            listIndex = 0
             mypth = Application.StartupPath.ToString + "\" + "mnbtnfnt.log".ToString
             If IO.File.Exists(mypth) = True Then
                 IO.File.Delete(mypth)
@@ -625,9 +621,9 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
             myStreamWrtrIOpfl = New System.IO.StreamWriter(mypth)
 
             For Each MnfnLst As Object In fntcolorListBox.Items
-                myStreamWrtrIOpfl.WriteLine(fntcolorListBox.Items.Item(myelrpum).ToString)
+                myStreamWrtrIOpfl.WriteLine(fntcolorListBox.Items.Item(listIndex).ToString)
                 Application.DoEvents()
-                myelrpum = myelrpum + 1
+                listIndex = listIndex + 1
             Next
             myStreamWrtrIOpfl.Close()
 

@@ -90,7 +90,7 @@ Partial Public Class tools
     ''' Opens a new editor on every click and minimizes the palette. The target box is named only
     ''' after Show, so the editor's Load runs before ActvCntrolBox holds the choice.
     ''' </summary>
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addtextLabel.Click
+    Private Sub addtextLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles addtextLabel.Click
         Me.WindowState = FormWindowState.Minimized
         Dim etxt As New EdtTxt
         etxt.Show()

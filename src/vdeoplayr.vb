@@ -6,11 +6,11 @@ Public Class vdeoplayr
 
     Public myCaller As Form1
 
-    Private Sub cnclButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles canclButton.Click
+    Private Sub canclButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles canclButton.Click
         Me.Close()
     End Sub
 
-    Private Sub brwseButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles browseButton.Click
+    Private Sub browseButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles browseButton.Click
 
         ' writTyptofile looks up an item by SelectedIndex. The placeholder text in the combo box
         ' is not an item, so the index stays -1 until the user picks a player.
@@ -442,7 +442,7 @@ Public Class vdeoplayr
     ''' Sound only turns off full screen and visible controls. Clearing sound only does not turn
     ''' them back on, and nothing here stops the user from checking them again.
     ''' </summary>
-    Private Sub sndonlyCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sondonlyCheckBox.CheckedChanged
+    Private Sub sondonlyCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sondonlyCheckBox.CheckedChanged
         'if sound control on and full screen then turn off full screen
         If sondonlyCheckBox.CheckState = CheckState.Checked And fullscrnCheckBox.CheckState = CheckState.Checked Then
             fullscrnCheckBox.CheckState = CheckState.Unchecked
