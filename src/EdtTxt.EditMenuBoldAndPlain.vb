@@ -78,44 +78,44 @@ Partial Public Class EdtTxt
             Dim sel_font As Font = RichTextBox1.SelectionFont 'current text font
             ' The strings match FontStyle.ToString, which lists set flags as Bold, Italic,
             ' Underline, Strikeout in that order. A combination with no branch here takes the Else.
-            If RichTextBox1.SelectionFont.Style.ToString = "Bold".ToString Then
+            If RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
                 ' New Font(font, style) keeps the family and size and replaces only the style.
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic Or FontStyle.Underline)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Underline)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Underline Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Italic)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Italic Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Underline)
                 Exit Sub
             Else
@@ -135,34 +135,34 @@ Partial Public Class EdtTxt
             Dim sel_font As Font = RichTextBox1.SelectionFont 'current text font
             ' The matching relies on the same FontStyle.ToString order as the bold toggle, and an
             ' unlisted combination takes the Else.
-            If RichTextBox1.SelectionFont.Style.ToString = "Bold".ToString Then
+            If RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Italic)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Underline)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Underline)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic Or FontStyle.Underline)
                 Exit Sub
             Else
@@ -183,43 +183,43 @@ Partial Public Class EdtTxt
             Dim sel_font As Font = RichTextBox1.SelectionFont 'current text font
             ' Every listed style maps to Regular, and a combination not listed leaves the font as
             ' it is.
-            If RichTextBox1.SelectionFont.Style.ToString = "Bold".ToString Then
+            If RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
             End If
@@ -234,43 +234,43 @@ Partial Public Class EdtTxt
         ' A selection spanning several fonts gives Nothing here, so nothing changes.
         If RichTextBox1.SelectionFont Is Nothing = False Then
             Dim sel_font As Font = RichTextBox1.SelectionFont 'current text font
-            If RichTextBox1.SelectionFont.Style.ToString = "Bold".ToString Then
+            If RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
             End If

@@ -15,53 +15,53 @@ Partial Public Class EdtTxt
         ' Styles are matched by the enum's ToString, which lists set flags in value order (Bold,
         ' Italic, Underline, Strikeout) joined by ", ". A new name must follow that order or it
         ' never matches.
-        If Me.RichTextBox1.SelectionFont.Style.ToString = "Bold".ToString Then
+        If Me.RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
             ' Adding FontStyle values works like Or because each flag is a separate bit: Bold (1)
             ' + Underline (4) = 5.
             Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Underline + FontStyle.Bold)
             Exit Sub
         End If
-        If Me.RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic".ToString Then
+        If Me.RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
             Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Bold + FontStyle.Italic + FontStyle.Underline)
             Exit Sub
         End If
-        If Me.RichTextBox1.SelectionFont.Style.ToString = "Bold, Strikeout".ToString Then
+        If Me.RichTextBox1.SelectionFont.Style.ToString = "Bold, Strikeout" Then
             Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Underline + FontStyle.Strikeout + FontStyle.Bold)
             Exit Sub
         End If
-        If Me.RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout".ToString Then
+        If Me.RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout" Then
             Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Bold + FontStyle.Italic + FontStyle.Underline + FontStyle.Strikeout)
             Exit Sub
         End If
-        If Me.RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline".ToString Then
+        If Me.RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline" Then
             Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Bold + FontStyle.Italic)
             Exit Sub
         End If
-        If Me.RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline".ToString Then
+        If Me.RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline" Then
             Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Bold)
             Exit Sub
         End If
-        If Me.RichTextBox1.SelectionFont.Style.ToString = "Italic".ToString Then
+        If Me.RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
             Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Underline + FontStyle.Italic)
             Exit Sub
         End If
-        If Me.RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout".ToString Then
+        If Me.RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout" Then
             Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Italic + FontStyle.Underline + FontStyle.Strikeout)
             Exit Sub
         End If
-        If Me.RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline".ToString Then
+        If Me.RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline" Then
             Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Italic)
             Exit Sub
         End If
-        If Me.RichTextBox1.SelectionFont.Style.ToString = "Regular".ToString Then
+        If Me.RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
             Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Underline)
             Exit Sub
         End If
-        If Me.RichTextBox1.SelectionFont.Style.ToString = "Strikeout".ToString Then
+        If Me.RichTextBox1.SelectionFont.Style.ToString = "Strikeout" Then
             Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Underline + FontStyle.Strikeout)
             Exit Sub
         End If
-        If Me.RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
+        If Me.RichTextBox1.SelectionFont.Style.ToString = "Underline" Then
             Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Regular)
             Exit Sub
         End If
@@ -87,51 +87,51 @@ lab1:
             ' flags kept.
             Select Case Me.RichTextBox1.SelectionFont.Style.ToString
 
-                Case Is = "Bold".ToString
+                Case Is = "Bold"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Bold + FontStyle.Italic)
                     Exit Sub
 
-                Case Is = "Bold, Italic".ToString
+                Case Is = "Bold, Italic"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Bold)
                     Exit Sub
 
-                Case Is = "Bold, Strikeout".ToString
+                Case Is = "Bold, Strikeout"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Bold + FontStyle.Italic + FontStyle.Strikeout)
                     Exit Sub
 
-                Case Is = "Bold, Italic, Strikeout".ToString
+                Case Is = "Bold, Italic, Strikeout"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Bold + FontStyle.Strikeout)
                     Exit Sub
 
-                Case Is = "Bold, Italic, Underline".ToString
+                Case Is = "Bold, Italic, Underline"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Bold + FontStyle.Underline)
                     Exit Sub
 
-                Case Is = "Bold, Underline".ToString
+                Case Is = "Bold, Underline"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Bold + FontStyle.Italic + FontStyle.Underline)
                     Exit Sub
 
-                Case Is = "Italic".ToString
+                Case Is = "Italic"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Regular)
                     Exit Sub
 
-                Case Is = "Italic, Strikeout".ToString
+                Case Is = "Italic, Strikeout"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Strikeout)
                     Exit Sub
 
-                Case Is = "Italic, Underline".ToString
+                Case Is = "Italic, Underline"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Underline)
                     Exit Sub
 
-                Case Is = "Regular".ToString
+                Case Is = "Regular"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Italic)
                     Exit Sub
 
-                Case Is = "Strikeout".ToString
+                Case Is = "Strikeout"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Italic + FontStyle.Strikeout)
                     Exit Sub
 
-                Case Is = "Underline".ToString
+                Case Is = "Underline"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Italic + FontStyle.Underline)
                     Exit Sub
 
@@ -156,51 +156,51 @@ lab1:
             ' Same ToString matching, with Strikeout toggled and the other flags kept.
             Select Case Me.RichTextBox1.SelectionFont.Style.ToString
 
-                Case Is = "Bold".ToString
+                Case Is = "Bold"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Bold + FontStyle.Strikeout)
                     Exit Sub
 
-                Case Is = "Bold, Italic".ToString
+                Case Is = "Bold, Italic"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Bold + FontStyle.Italic + FontStyle.Strikeout)
                     Exit Sub
 
-                Case Is = "Bold, Strikeout".ToString
+                Case Is = "Bold, Strikeout"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Bold)
                     Exit Sub
 
-                Case Is = "Bold, Italic, Strikeout".ToString
+                Case Is = "Bold, Italic, Strikeout"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Italic + FontStyle.Bold)
                     Exit Sub
 
-                Case Is = "Bold, Italic, Underline".ToString
+                Case Is = "Bold, Italic, Underline"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Bold + FontStyle.Strikeout + FontStyle.Underline + FontStyle.Italic)
                     Exit Sub
 
-                Case Is = "Bold, Underline".ToString
+                Case Is = "Bold, Underline"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Bold + FontStyle.Underline + FontStyle.Strikeout)
                     Exit Sub
 
-                Case Is = "Italic".ToString
+                Case Is = "Italic"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Italic + FontStyle.Strikeout)
                     Exit Sub
 
-                Case Is = "Italic, Strikeout".ToString
+                Case Is = "Italic, Strikeout"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Italic)
                     Exit Sub
 
-                Case Is = "Italic, Underline".ToString
+                Case Is = "Italic, Underline"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Italic + FontStyle.Underline + FontStyle.Strikeout)
                     Exit Sub
 
-                Case Is = "Regular".ToString
+                Case Is = "Regular"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Strikeout)
                     Exit Sub
 
-                Case Is = "Strikeout".ToString
+                Case Is = "Strikeout"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Regular)
                     Exit Sub
 
-                Case Is = "Underline".ToString
+                Case Is = "Underline"
                     Me.RichTextBox1.SelectionFont = New Drawing.Font(Me.RichTextBox1.SelectionFont, FontStyle.Underline + FontStyle.Strikeout)
                     Exit Sub
 
@@ -230,7 +230,7 @@ lab1:
         Me.OpenFileDialog1.FileName = ""
         If Me.OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
 
-            openedFileName = Me.OpenFileDialog1.FileName.ToString
+            openedFileName = Me.OpenFileDialog1.FileName
 
             ' The extension test ignores case, so "RTF" and "TXT" load too.
             If LCase(Microsoft.VisualBasic.Right(openedFileName, 3)) = "rtf" Then
@@ -242,14 +242,14 @@ lab1:
                 Me.RichTextBox1.LoadFile(Me.OpenFileDialog1.FileName, RichTextBoxStreamType.PlainText)
             End If
             ' The save handler reads this box to know the current file.
-            Me.extTxtBox.Text = Me.OpenFileDialog1.FileName.ToString
+            Me.extTxtBox.Text = Me.OpenFileDialog1.FileName
 
         Else
             Me.OpenFileDialog1.Dispose()
         End If
 
 
-        Me.Text = Me.Text & " - Open File - ".ToString & openedFileName.ToString
+        Me.Text = Me.Text & " - Open File - " & openedFileName.ToString
 
     End Sub
 
@@ -263,7 +263,7 @@ lab1:
             MsgBox("Nothing to print.")
         Else
             ' ... Get document path.
-            Dim path As String = System.Windows.Forms.Application.StartupPath & "\" & "Print".ToString & ".txt"
+            Dim path As String = System.Windows.Forms.Application.StartupPath & "\" & "Print" & ".txt"
             Dim writer As New StreamWriter(path)
             Using writer
                 ' ... Loop through each line in textbox.
@@ -414,7 +414,7 @@ lab1:
         Dim myStreamWriter As New StreamWriter(fileName)
 
         ' An empty box leaves the file empty.
-        If colrNmbrBox.Text.ToString <> "" Then myStreamWriter.WriteLine(colrNmbrBox.Text.ToString)
+        If colrNmbrBox.Text <> "" Then myStreamWriter.WriteLine(colrNmbrBox.Text)
 
         myStreamWriter.Close()
 
@@ -422,7 +422,7 @@ lab1:
 
     Private Sub saveMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveMenuItem3.Click
         Dim Tfile As DialogResult
-        Dim ChkCase As String = Me.extTxtBox.Text.ToString
+        Dim ChkCase As String = Me.extTxtBox.Text
 
         ' With no file path recorded, Save behaves as Save As.
         If ChkCase = "" Then Me.SaveAsFileToolStripMenuItem.PerformClick() : GoTo lab1
@@ -481,11 +481,11 @@ lab1:
         If fntResult = System.Windows.Forms.DialogResult.OK Then
 
             Me.RichTextBox1.SelectionFont = clickedFntDlg.Font
-            If FntsComboBox1.Items.Contains(clickedFntDlg.Font.Name.ToString) = True Then
+            If FntsComboBox1.Items.Contains(clickedFntDlg.Font.Name) = True Then
             End If
             ' IndexOf returns -1 for a font not in the list, and SelectedIndex -1 clears the combo
             ' box selection.
-            FntPick = Me.FntsComboBox1.Items.IndexOf(clickedFntDlg.Font.Name.ToString)
+            FntPick = Me.FntsComboBox1.Items.IndexOf(clickedFntDlg.Font.Name)
             Me.FntsComboBox1.SelectedIndex = FntPick
             Me.CrntFntMenu.Text = clickedFntDlg.Font.ToString
             Me.RichTextBox1.SelectionFont = clickedFntDlg.Font

@@ -130,7 +130,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
             bckcolorListBox.Items.Clear()
         End If
         drectcount = 0
-        listfileload = Application.StartupPath.ToString + "\" + ("Edtbck.log").ToString
+        listfileload = Application.StartupPath + "\" + ("Edtbck.log").ToString
         If File.Exists(listfileload) Then
             fileListStream = New StreamReader(listfileload)
             Do While Not fileListStream.EndOfStream
@@ -206,8 +206,8 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
             Dim tclrstoragefile As String
             ' The file name is temp\ plus ActvCntrolBox.Text plus "bc.log"; the temp folder must
             ' already exist or StreamWriter throws.
-            tclrstoragefile = Application.StartupPath.ToString + "\" + "temp\" + ActvCntrolBox.Text.ToString + _
-           "bc".ToString + ".log".ToString
+            tclrstoragefile = Application.StartupPath + "\" + "temp\" + ActvCntrolBox.Text + _
+           "bc" + ".log"
             Dim tclrstorgfilestream As StreamWriter = New StreamWriter(tclrstoragefile)
             Try
                 ' Alpha, red, green, blue go on four lines; the first three also carry an extra
@@ -222,7 +222,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
                 tclrstorgfilestream.Close()
             Finally
                 If Not tclrstorgfilestream Is Nothing Then
-                    CType(tclrstorgfilestream, IDisposable).Dispose()
+                    tclrstorgfilestream.Dispose()
                 End If
             End Try
         End If
@@ -234,7 +234,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
 
         listposit = 0
 
-        listfilestore = Application.StartupPath.ToString + "\" + "Edtbck.log".ToString
+        listfilestore = Application.StartupPath + "\" + "Edtbck.log"
         If File.Exists(listfilestore) Then
             ' The palette file is rewritten whole, one Win32 colour value per line, in list order,
             ' so the next load restores the same slot order.
@@ -283,7 +283,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
             hexdigits(GHex \ base) & hexdigits(GHex Mod base) & _
             hexdigits(BHex \ base) & hexdigits(BHex Mod base)
         Application.DoEvents()
-        Dim convrtvlu As String = ("#" + (fullHex)).ToString
+        Dim convrtvlu As String = "#" + fullHex
         Application.DoEvents()
         ' The hex text reaches the user only through cnvrthexBox.
         cnvrthexBox.Text = convrtvlu
@@ -325,7 +325,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
 
         ' Text colours keep their own palette in EdtFnt.log and their own ColorDialog2, apart from
         ' the back colours.
-        listfileload = Application.StartupPath.ToString + "\" + "EdtFnt.log".ToString
+        listfileload = Application.StartupPath + "\" + "EdtFnt.log"
         If File.Exists(listfileload) Then
             fileListStream = New StreamReader(listfileload)
             Do While Not fileListStream.EndOfStream
@@ -408,7 +408,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
         End If
 
         listposit = 0
-        listfilestore = Application.StartupPath.ToString + "\" + "EdtFnt.log".ToString
+        listfilestore = Application.StartupPath + "\" + "EdtFnt.log"
         If File.Exists(listfilestore) Then
 
             File.Delete(listfilestore)
@@ -445,7 +445,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
     Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         ' The file's presence is the saved state: checked writes it, unchecked deletes it. The
         ' Indeterminate state changes nothing.
-        Dim switchon As String = Application.StartupPath.ToString + "\temp\" + ActvCntrolBox.Text.ToString + "spbc.log"
+        Dim switchon As String = Application.StartupPath + "\temp\" + ActvCntrolBox.Text + "spbc.log"
 
         If CheckBox2.CheckState = CheckState.Checked Then
             ' StreamWriter overwrites an existing file, so checking again keeps a single "Checked"
@@ -497,7 +497,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
         If timerCount = 3 Then
             Timer1.Stop()
             Timer1.Enabled = False
-            txtTime.Text = "0".ToString
+            txtTime.Text = "0"
         End If
     End Sub
 
@@ -519,7 +519,7 @@ ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveHyperl
         Next repllist
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim tmercnt As String = txtTime.Text.ToString
+        Dim tmercnt As String = txtTime.Text
         Dim curcnt As Integer = tmercnt
         ' Each tick advances the count shown in txtTime, which drives txtTime_TextChanged.
         Dim newcnt As Integer = curcnt + 1

@@ -16,7 +16,7 @@ Partial Public Class EdtTxt
         ' Len returns 0 for both an empty string and Nothing, so neither reaches the save helpers.
         If Len(RichTextBox1.Text) = 0 Then
             MsgBox("Nothing to save.")
-        ElseIf Microsoft.VisualBasic.Left(ActvCntrolBox.Text, 6) = "Button".ToString Then
+        ElseIf Microsoft.VisualBasic.Left(ActvCntrolBox.Text, 6) = "Button" Then
             savbutton()
         Else
             ' After this step the text always ends with a space. Text is never empty here, because
@@ -101,13 +101,13 @@ Partial Public Class EdtTxt
             Application.DoEvents()
 
             ' bring over
-            Form1.CurrntCntrl.Text = ActvCntrolBox.Text.ToString
+            Form1.CurrntCntrl.Text = ActvCntrolBox.Text
 
             ' Each block matches the full name exactly, so "RichTextBox1" never matches
             ' "RichTextBox10" to "RichTextBox19". A name outside RichTextBox1 to RichTextBox30
             ' copies no size, colour or text, but the clipboard is still cleared and the dialog
             ' still closes.
-            If ActvCntrolBox.Text = "RichTextBox1".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox1" Then
                 ' Width, height and background colour come from this dialog's own RichTextBox1,
                 ' not from the design window's box of the same name.
                 Form1.RichTextBox1.Width = RichTextBox1.Width
@@ -115,175 +115,175 @@ Partial Public Class EdtTxt
                 Form1.RichTextBox1.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox2".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox2" Then
                 Form1.RichTextBox2.Width = RichTextBox1.Width
                 Form1.RichTextBox2.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox2.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox3".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox3" Then
                 Form1.RichTextBox3.Width = RichTextBox1.Width
                 Form1.RichTextBox3.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox3.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox4".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox4" Then
                 Form1.RichTextBox4.Width = RichTextBox1.Width
                 Form1.RichTextBox4.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox4.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox5".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox5" Then
                 Form1.RichTextBox5.Width = RichTextBox1.Width
                 Form1.RichTextBox5.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox5.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox6".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox6" Then
                 Form1.RichTextBox6.Width = RichTextBox1.Width
                 Form1.RichTextBox6.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox6.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox7".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox7" Then
                 Form1.RichTextBox7.Width = RichTextBox1.Width
                 Form1.RichTextBox7.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox7.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox8".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox8" Then
                 Form1.RichTextBox8.Width = RichTextBox1.Width
                 Form1.RichTextBox8.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox8.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox9".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox9" Then
                 Form1.RichTextBox9.Width = RichTextBox1.Width
                 Form1.RichTextBox9.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox9.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox10".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox10" Then
                 Form1.RichTextBox10.Width = RichTextBox1.Width
                 Form1.RichTextBox10.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox10.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox11".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox11" Then
                 Form1.RichTextBox11.Width = RichTextBox1.Width
                 Form1.RichTextBox11.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox11.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox12".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox12" Then
                 Form1.RichTextBox12.Width = RichTextBox1.Width
                 Form1.RichTextBox12.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox12.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox13".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox13" Then
                 Form1.RichTextBox13.Width = RichTextBox1.Width
                 Form1.RichTextBox13.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox13.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox14".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox14" Then
                 Form1.RichTextBox14.Width = RichTextBox1.Width
                 Form1.RichTextBox14.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox14.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox15".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox15" Then
                 Form1.RichTextBox15.Width = RichTextBox1.Width
                 Form1.RichTextBox15.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox15.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox16".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox16" Then
                 Form1.RichTextBox16.Width = RichTextBox1.Width
                 Form1.RichTextBox16.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox16.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox17".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox17" Then
                 Form1.RichTextBox17.Width = RichTextBox1.Width
                 Form1.RichTextBox17.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox17.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox18".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox18" Then
                 Form1.RichTextBox18.Width = RichTextBox1.Width
                 Form1.RichTextBox18.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox18.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox19".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox19" Then
                 Form1.RichTextBox19.Width = RichTextBox1.Width
                 Form1.RichTextBox19.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox19.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox20".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox20" Then
                 Form1.RichTextBox20.Width = RichTextBox1.Width
                 Form1.RichTextBox20.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox20.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox21".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox21" Then
                 Form1.RichTextBox21.Width = RichTextBox1.Width
                 Form1.RichTextBox21.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox21.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox22".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox22" Then
                 Form1.RichTextBox22.Width = RichTextBox1.Width
                 Form1.RichTextBox22.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox22.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox23".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox23" Then
                 Form1.RichTextBox23.Width = RichTextBox1.Width
                 Form1.RichTextBox23.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox23.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox24".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox24" Then
                 Form1.RichTextBox24.Width = RichTextBox1.Width
                 Form1.RichTextBox24.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox24.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox25".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox25" Then
                 Form1.RichTextBox25.Width = RichTextBox1.Width
                 Form1.RichTextBox25.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox25.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox26".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox26" Then
                 Form1.RichTextBox26.Width = RichTextBox1.Width
                 Form1.RichTextBox26.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox26.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox27".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox27" Then
                 Form1.RichTextBox27.Width = RichTextBox1.Width
                 Form1.RichTextBox27.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox27.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox28".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox28" Then
                 Form1.RichTextBox28.Width = RichTextBox1.Width
                 Form1.RichTextBox28.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox28.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox29".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox29" Then
                 Form1.RichTextBox29.Width = RichTextBox1.Width
                 Form1.RichTextBox29.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox29.Height = RichTextBox1.Height
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox30".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox30" Then
                 Form1.RichTextBox30.Width = RichTextBox1.Width
                 Form1.RichTextBox30.BackColor = RichTextBox1.BackColor
                 Form1.RichTextBox30.Height = RichTextBox1.Height
@@ -302,124 +302,124 @@ Partial Public Class EdtTxt
 
             ' The target box is emptied before the paste. Paste inserts at the caret, so without
             ' this the new text would be added to the old text instead of replacing it.
-            If ActvCntrolBox.Text = "RichTextBox1".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox1" Then
                 Form1.RichTextBox1.Clear()
                 Application.DoEvents()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox2".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox2" Then
                 Form1.RichTextBox2.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox3".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox3" Then
                 Form1.RichTextBox3.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox4".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox4" Then
                 Form1.RichTextBox4.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox5".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox5" Then
                 Form1.RichTextBox5.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox6".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox6" Then
                 Form1.RichTextBox6.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox7".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox7" Then
                 Form1.RichTextBox7.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox8".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox8" Then
                 Form1.RichTextBox8.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox9".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox9" Then
                 Form1.RichTextBox9.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox10".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox10" Then
                 Form1.RichTextBox10.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox11".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox11" Then
                 Form1.RichTextBox11.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox12".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox12" Then
                 Form1.RichTextBox12.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox13".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox13" Then
                 Form1.RichTextBox13.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox14".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox14" Then
                 Form1.RichTextBox14.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox15".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox15" Then
                 Form1.RichTextBox15.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox16".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox16" Then
                 Form1.RichTextBox16.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox17".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox17" Then
                 Form1.RichTextBox17.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox18".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox18" Then
                 Form1.RichTextBox18.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox19".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox19" Then
                 Form1.RichTextBox19.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox20".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox20" Then
                 Form1.RichTextBox20.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox21".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox21" Then
                 Form1.RichTextBox21.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox22".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox22" Then
                 Form1.RichTextBox22.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox23".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox23" Then
                 Form1.RichTextBox23.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox24".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox24" Then
                 Form1.RichTextBox24.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox25".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox25" Then
                 Form1.RichTextBox25.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox26".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox26" Then
                 Form1.RichTextBox26.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox27".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox27" Then
                 Form1.RichTextBox27.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox28".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox28" Then
                 Form1.RichTextBox28.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox29".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox29" Then
                 Form1.RichTextBox29.Clear()
             End If
 
-            If ActvCntrolBox.Text = "RichTextBox30".ToString Then
+            If ActvCntrolBox.Text = "RichTextBox30" Then
                 Form1.RichTextBox30.Clear()
             End If
             Application.DoEvents()
@@ -428,7 +428,7 @@ Partial Public Class EdtTxt
             ' The paste happens only when the data object holds text and the name matches. VB's
             ' And evaluates both sides, so ClipData is always queried, even for boxes that do not
             ' match.
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox1".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox1" Then
                 Form1.RichTextBox1.Paste()
                 ' The target box is made visible here, even if it was hidden before.
                 Form1.RichTextBox1.Visible = True
@@ -437,203 +437,203 @@ Partial Public Class EdtTxt
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox2".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox2" Then
                 Form1.RichTextBox2.Paste()
                 Form1.RichTextBox2.Visible = True
                 Form1.RichTextBox2.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox3".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox3" Then
                 Form1.RichTextBox3.Paste()
                 Form1.RichTextBox3.Visible = True
                 Form1.RichTextBox3.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox4".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox4" Then
                 Form1.RichTextBox4.Paste()
                 Form1.RichTextBox4.Visible = True
                 Form1.RichTextBox4.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox5".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox5" Then
                 Form1.RichTextBox5.Paste()
                 Form1.RichTextBox5.Visible = True
                 Form1.RichTextBox5.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox6".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox6" Then
                 Form1.RichTextBox6.Paste()
                 Form1.RichTextBox6.Visible = True
                 Form1.RichTextBox6.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox7".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox7" Then
                 Form1.RichTextBox7.Paste()
                 Form1.RichTextBox7.Visible = True
                 Form1.RichTextBox7.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox8".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox8" Then
                 Form1.RichTextBox8.Paste()
                 Form1.RichTextBox8.Visible = True
                 Form1.RichTextBox8.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox9".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox9" Then
                 Form1.RichTextBox9.Paste()
                 Form1.RichTextBox9.Visible = True
                 Form1.RichTextBox9.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox10".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox10" Then
                 Form1.RichTextBox10.Paste()
                 Form1.RichTextBox10.Visible = True
                 Form1.RichTextBox10.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox11".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox11" Then
                 Form1.RichTextBox11.Paste()
                 Form1.RichTextBox11.Visible = True
                 Form1.RichTextBox11.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox12".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox12" Then
                 Form1.RichTextBox12.Paste()
                 Form1.RichTextBox12.Visible = True
                 Form1.RichTextBox12.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox13".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox13" Then
                 Form1.RichTextBox13.Paste()
                 Form1.RichTextBox13.Visible = True
                 Form1.RichTextBox13.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox14".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox14" Then
                 Form1.RichTextBox14.Paste()
                 Form1.RichTextBox14.Visible = True
                 Form1.RichTextBox14.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox15".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox15" Then
                 Form1.RichTextBox15.Paste()
                 Form1.RichTextBox15.Visible = True
                 Form1.RichTextBox15.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox16".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox16" Then
                 Form1.RichTextBox16.Paste()
                 Form1.RichTextBox16.Visible = True
                 Form1.RichTextBox16.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox17".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox17" Then
                 Form1.RichTextBox17.Paste()
                 Form1.RichTextBox17.Visible = True
                 Form1.RichTextBox17.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox18".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox18" Then
                 Form1.RichTextBox18.Paste()
                 Form1.RichTextBox18.Visible = True
                 Form1.RichTextBox18.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox19".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox19" Then
                 Form1.RichTextBox19.Paste()
                 Form1.RichTextBox19.Visible = True
                 Form1.RichTextBox19.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox20".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox20" Then
                 Form1.RichTextBox20.Paste()
                 Form1.RichTextBox20.Visible = True
                 Form1.RichTextBox20.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox21".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox21" Then
                 Form1.RichTextBox21.Paste()
                 Form1.RichTextBox21.Visible = True
                 Form1.RichTextBox21.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox22".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox22" Then
                 Form1.RichTextBox22.Paste()
                 Form1.RichTextBox22.Visible = True
                 Form1.RichTextBox22.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox23".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox23" Then
                 Form1.RichTextBox23.Paste()
                 Form1.RichTextBox23.Visible = True
                 Form1.RichTextBox23.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox24".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox24" Then
                 Form1.RichTextBox24.Paste()
                 Form1.RichTextBox24.Visible = True
                 Form1.RichTextBox24.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox25".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox25" Then
                 Form1.RichTextBox25.Paste()
                 Form1.RichTextBox25.Visible = True
                 Form1.RichTextBox25.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox26".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox26" Then
                 Form1.RichTextBox26.Paste()
                 Form1.RichTextBox26.Visible = True
                 Form1.RichTextBox26.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox27".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox27" Then
                 Form1.RichTextBox27.Paste()
                 Form1.RichTextBox27.Visible = True
                 Form1.RichTextBox27.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox28".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox28" Then
                 Form1.RichTextBox28.Paste()
                 Form1.RichTextBox28.Visible = True
                 Form1.RichTextBox28.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox29".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox29" Then
                 Form1.RichTextBox29.Paste()
                 Form1.RichTextBox29.Visible = True
                 Form1.RichTextBox29.ReadOnly = True
 
             End If
 
-            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox30".ToString Then
+            If ClipData.GetDataPresent(DataFormats.Text) And ActvCntrolBox.Text = "RichTextBox30" Then
                 Form1.RichTextBox30.Paste()
                 Form1.RichTextBox30.Visible = True
                 Form1.RichTextBox30.ReadOnly = True

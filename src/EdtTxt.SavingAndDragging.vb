@@ -32,7 +32,7 @@ Partial Public Class EdtTxt
 
         ' ActvCntrolBox.Text is the file stem shared by every save method: <name>.log,
         ' <name>mn.rtf, <name>last.rtf, <name>one.log and <name>two.log in the temp folder.
-        Dim fpath As String = ((Application.StartupPath.ToString() & "\temp\" & ActvCntrolBox.Text.ToString & ".log"))
+        Dim fpath As String = ((Application.StartupPath & "\temp\" & ActvCntrolBox.Text & ".log"))
 
         Application.DoEvents()
 
@@ -81,7 +81,7 @@ Partial Public Class EdtTxt
     End Sub
 
     Public Sub savrchtxtbox1()
-        Dim fpath As String = ((Application.StartupPath.ToString() & "\temp\" & ActvCntrolBox.Text.ToString & "mn.rtf".ToString))
+        Dim fpath As String = ((Application.StartupPath & "\temp\" & ActvCntrolBox.Text & "mn.rtf"))
 
         ' RichNoOleObjs writes the formatted text without embedded OLE objects.
         RichTextBox1.SaveFile(fpath, RichTextBoxStreamType.RichNoOleObjs)
@@ -90,7 +90,7 @@ Partial Public Class EdtTxt
     End Sub
 
     Public Sub savlastrchlinks()
-        Dim fpath As String = ((Application.StartupPath.ToString() & "\temp\" & ActvCntrolBox.Text.ToString & "last.rtf".ToString))
+        Dim fpath As String = ((Application.StartupPath & "\temp\" & ActvCntrolBox.Text & "last.rtf"))
 
         RtbLinkBox.SaveFile(fpath, RichTextBoxStreamType.RichNoOleObjs)
 
@@ -99,7 +99,7 @@ Partial Public Class EdtTxt
 
     Public Sub savlstbxone()
 
-        Dim fpathone As String = ((Application.StartupPath.ToString() & "\temp\" & ActvCntrolBox.Text.ToString & "one.log".ToString))
+        Dim fpathone As String = ((Application.StartupPath & "\temp\" & ActvCntrolBox.Text & "one.log"))
 
         ' StreamWriter replaces any earlier file. Each item is written through ToString, one per
         ' line, and an empty list gives an empty file.
@@ -114,7 +114,7 @@ Partial Public Class EdtTxt
     Public Sub savlstbxtwo()
         Dim fpath As String
 
-        fpath = ((Application.StartupPath.ToString() & "\temp\" & ActvCntrolBox.Text.ToString & "two.log".ToString))
+        fpath = ((Application.StartupPath & "\temp\" & ActvCntrolBox.Text & "two.log"))
 
         Using sw As System.IO.StreamWriter = New System.IO.StreamWriter(fpath)
             For Each dbItems In ListBox2.Items
@@ -194,7 +194,7 @@ Partial Public Class EdtTxt
 
     Private Sub HorizontalRuleLine1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HorizontalRuleLine1.MouseDown
         Dim xpos As String
-        xpos = xposBox.Text.ToString
+        xpos = xposBox.Text
 
         ' The ruler's mouse position sets both the marker and the editor width. A click at x = 300
         ' puts the marker at 290 and makes both text boxes 283 wide.
@@ -229,7 +229,7 @@ Partial Public Class EdtTxt
     Private Sub VerticalRuleLine1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles VerticalRuleLine1.MouseDown
         Dim ypos As String
 
-        ypos = yposBox.Text.ToString
+        ypos = yposBox.Text
 
         ' A click at y = 400 puts the marker at top 401 and sets the editor height to 365.
         PictureBox2.Top = CDbl(ypos) + 1
@@ -253,7 +253,6 @@ Partial Public Class EdtTxt
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         RichTextBox2.Clear()
-        Dim Weasel As String = RichTextBox2.Text
         Dim j As Integer = 0
         Dim totext As String
         Dim stext As String
@@ -268,33 +267,33 @@ Partial Public Class EdtTxt
             ' Strikeout. A style not listed below, such as "Underline", stays as that raw text and
             ' is written as it is.
             totext = RichTextBox1.SelectionFont.Style.ToString
-            If totext.ToString = "Bold".ToString Then
+            If totext.ToString = "Bold" Then
                 totext = "<B>"
             End If
-            If totext.ToString = "Bold, Italic".ToString Then
+            If totext.ToString = "Bold, Italic" Then
                 totext = "<B><I>"
             End If
-            If totext.ToString = "Bold, Italic, Underline".ToString Then
+            If totext.ToString = "Bold, Italic, Underline" Then
                 totext = "<B><I><U>"
             End If
-            If totext.ToString = "Italic".ToString Then
+            If totext.ToString = "Italic" Then
                 totext = "<I>"
             End If
 
-            If totext.ToString = "Regular".ToString Then
+            If totext.ToString = "Regular" Then
                 totext = "<R>"
             End If
             ' Closing tags come only from LastTag, so "<R>" and unlisted styles never get one.
-            If LastTag.Text.ToString = "<B>".ToString Then
+            If LastTag.Text = "<B>" Then
                 stext = "</B>"
             End If
-            If LastTag.Text.ToString = "<B><I>".ToString Then
+            If LastTag.Text = "<B><I>" Then
                 stext = "</I></B>"
             End If
-            If LastTag.Text.ToString = "<B><I><U>".ToString Then
+            If LastTag.Text = "<B><I><U>" Then
                 stext = "</U></I></B>"
             End If
-            If LastTag.Text.ToString = "<I>".ToString Then
+            If LastTag.Text = "<I>" Then
                 stext = "</I>"
             End If
 
@@ -304,37 +303,37 @@ Partial Public Class EdtTxt
             If j = 0 Then
                 RichTextBox2.Text = totext.ToString + charct.ToString
                 LastTag.Text = totext.ToString
-                CheckBox1.Checked = (totext.ToString = "<B><I><U>".ToString)
+                CheckBox1.Checked = (totext.ToString = "<B><I><U>")
                 Application.DoEvents()
 
-            ElseIf j >= 1 And Not totext.ToString = "<B><I><U>".ToString And totext.ToString = LastTag.Text.ToString Then
+            ElseIf j >= 1 And Not totext.ToString = "<B><I><U>" And totext.ToString = LastTag.Text Then
                 RichTextBox1.SelectionStart = j
-                RichTextBox2.Text += RichTextBox1.SelectedText.ToString
+                RichTextBox2.Text += RichTextBox1.SelectedText
                 Application.DoEvents()
-            ElseIf j >= 1 And Not totext.ToString = LastTag.Text.ToString And totext.ToString = "<B><I><U>".ToString And CheckBox1.CheckState = CheckState.Unchecked Then
+            ElseIf j >= 1 And Not totext.ToString = LastTag.Text And totext.ToString = "<B><I><U>" And CheckBox1.CheckState = CheckState.Unchecked Then
                 RichTextBox1.SelectionStart = j
-                RichTextBox2.Text += stext.ToString + totext.ToString + RichTextBox1.SelectedText.ToString
+                RichTextBox2.Text += stext.ToString + totext.ToString + RichTextBox1.SelectedText
 
                 RichTextBox1.SelectionStart = j
                 LastTag.Text = totext.ToString
                 CheckBox1.CheckState = CheckState.Checked
                 Application.DoEvents()
 
-            ElseIf j >= 1 And totext.ToString = LastTag.Text.ToString And LastTag.Text.ToString = "<B><I><U>".ToString And CheckBox1.CheckState = CheckState.Checked Then
+            ElseIf j >= 1 And totext.ToString = LastTag.Text And LastTag.Text = "<B><I><U>" And CheckBox1.CheckState = CheckState.Checked Then
                 RichTextBox1.SelectionStart = j
-                RichTextBox2.Text += RichTextBox1.SelectedText.ToString
+                RichTextBox2.Text += RichTextBox1.SelectedText
                 Application.DoEvents()
 
-            ElseIf j >= 1 And Not totext.ToString = "<B><I><U>".ToString And CheckBox1.CheckState = CheckState.Checked Then
+            ElseIf j >= 1 And Not totext.ToString = "<B><I><U>" And CheckBox1.CheckState = CheckState.Checked Then
                 RichTextBox1.SelectionStart = j
-                RichTextBox2.Text += stext.ToString + totext.ToString + RichTextBox1.SelectedText.ToString
+                RichTextBox2.Text += stext.ToString + totext.ToString + RichTextBox1.SelectedText
                 LastTag.Text = totext.ToString
                 CheckBox1.CheckState = CheckState.Unchecked
                 Application.DoEvents()
 
-            ElseIf j >= 1 And Not LastTag.Text.ToString = "<B><I><U>".ToString And Not totext.ToString = LastTag.Text.ToString Then
+            ElseIf j >= 1 And Not LastTag.Text = "<B><I><U>" And Not totext.ToString = LastTag.Text Then
                 RichTextBox1.SelectionStart = j
-                RichTextBox2.Text += stext.ToString + totext.ToString + RichTextBox1.SelectedText.ToString
+                RichTextBox2.Text += stext.ToString + totext.ToString + RichTextBox1.SelectedText
                 LastTag.Text = totext.ToString
                 Application.DoEvents()
 
@@ -344,10 +343,10 @@ Partial Public Class EdtTxt
         Next
         ' The last run is closed, followed by a CR LF.
         stext = ""
-        If LastTag.Text.ToString = "<B>".ToString Then stext = "</B>"
-        If LastTag.Text.ToString = "<B><I>".ToString Then stext = "</I></B>"
-        If LastTag.Text.ToString = "<B><I><U>".ToString Then stext = "</U></I></B>"
-        If LastTag.Text.ToString = "<I>".ToString Then stext = "</I>"
+        If LastTag.Text = "<B>" Then stext = "</B>"
+        If LastTag.Text = "<B><I>" Then stext = "</I></B>"
+        If LastTag.Text = "<B><I><U>" Then stext = "</U></I></B>"
+        If LastTag.Text = "<I>" Then stext = "</I>"
         RichTextBox2.Text += stext.ToString + Chr(13) + Chr(10)
 
     End Sub
@@ -368,55 +367,55 @@ Partial Public Class EdtTxt
             ' This toggles Bold and keeps the other flags by matching the style text exactly.
             ' "Italic" becomes Bold with Italic, and "Bold, Underline" becomes Underline.
             ' Combinations not listed, such as all four flags, take the Else.
-            If RichTextBox1.SelectionFont.Style.ToString = "Bold".ToString Then
+            If RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
 
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, Drawing.FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, Drawing.FontStyle.Italic)
                 Exit Sub
 
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, Drawing.FontStyle.Italic Or Drawing.FontStyle.Underline)
                 Exit Sub
 
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, Drawing.FontStyle.Italic Or Drawing.FontStyle.Strikeout)
                 Exit Sub
 
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, Drawing.FontStyle.Strikeout)
                 Exit Sub
 
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, Drawing.FontStyle.Underline)
                 Exit Sub
 
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, Drawing.FontStyle.Underline Or Drawing.FontStyle.Strikeout)
                 Exit Sub
 
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, Drawing.FontStyle.Bold Or Drawing.FontStyle.Italic)
                 Exit Sub
 
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, Drawing.FontStyle.Bold Or Drawing.FontStyle.Italic Or Drawing.FontStyle.Strikeout)
                 Exit Sub
 
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, Drawing.FontStyle.Bold Or Drawing.FontStyle.Italic Or Drawing.FontStyle.Underline)
                 Exit Sub
 
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, Drawing.FontStyle.Bold)
                 Exit Sub
 
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, Drawing.FontStyle.Bold Or Drawing.FontStyle.Strikeout)
                 Exit Sub
 
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, Drawing.FontStyle.Bold Or Drawing.FontStyle.Underline)
                 Exit Sub
             Else

@@ -16,43 +16,43 @@ Partial Public Class EdtTxt
             ' Italic, Underline, Strikeout), joined by ", ". Bold with Underline (value 5) gives
             ' "Bold, Underline", never "Underline, Bold", so every literal here must keep that
             ' order to match.
-            If RichTextBox1.SelectionFont.Style.ToString = "Bold".ToString Then
+            If RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
                 ' New Font(prototype, style) keeps the family and size but replaces the whole
                 ' style. Each branch therefore lists every flag to keep, with Strikeout added or
                 ' dropped.
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Italic Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Italic)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Underline Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic Or FontStyle.Underline Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Underline Or FontStyle.Strikeout)
                 Exit Sub
             Else
@@ -73,40 +73,40 @@ Partial Public Class EdtTxt
             Dim currentFont As System.Drawing.Font = RichTextBox1.SelectionFont
             ' This uses the same flag-order matching as the strikeout handler, but each branch
             ' flips only Underline.
-            If RichTextBox1.SelectionFont.Style.ToString = "Bold".ToString Then
+            If RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Underline)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Underline Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Italic)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic Or FontStyle.Underline)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic Or FontStyle.Underline Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Underline)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Underline Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
             Else
@@ -125,37 +125,37 @@ Partial Public Class EdtTxt
             Dim currentFont As System.Drawing.Font = RichTextBox1.SelectionFont
             ' This uses the same flag-order matching as the strikeout handler, but each branch
             ' flips only Italic.
-            If RichTextBox1.SelectionFont.Style.ToString = "Bold".ToString Then
+            If RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Italic)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Underline)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Bold, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Regular)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Italic, Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Underline)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Strikeout" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic Or FontStyle.Strikeout)
                 Exit Sub
-            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline".ToString Then
+            ElseIf RichTextBox1.SelectionFont.Style.ToString = "Underline" Then
                 RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, FontStyle.Italic Or FontStyle.Underline)
                 Exit Sub
             Else
@@ -190,8 +190,6 @@ Partial Public Class EdtTxt
             textline = RichTextBox1.Lines(currentline).ToString
             Dim pos As Integer = 0
             Dim pos2 As Integer
-            Dim link As String
-            Dim index As Integer
             pos2 = Len(linkline)
             Application.DoEvents()
         End If

@@ -42,7 +42,6 @@ Partial Public Class EdtTxt
 
  
     Private Sub SaveAsFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsFileToolStripMenuItem.Click
-        Dim sFileName As String
         Dim a As String = StrReverse(Me.Text)
         Dim fpos As Integer = (InStr(a, "\")) - 1
         SaveFileDialog1.RestoreDirectory = True
@@ -63,7 +62,7 @@ Partial Public Class EdtTxt
 
         ' Plain text is saved only when the name ends in "txt". With filter 2 and any other
         ' ending, nothing is written.
-        If dlgResult = Windows.Forms.DialogResult.OK And SaveFileDialog1.FileName <> "" And Microsoft.VisualBasic.Right(SaveFileDialog1.FileName.ToString, 3) = "txt".ToString Then
+        If dlgResult = Windows.Forms.DialogResult.OK And SaveFileDialog1.FileName <> "" And Microsoft.VisualBasic.Right(SaveFileDialog1.FileName, 3) = "txt" Then
 
             Me.RichTextBox1.SaveFile(SaveFileDialog1.FileName, RichTextBoxStreamType.PlainText)
         End If
@@ -77,7 +76,6 @@ Partial Public Class EdtTxt
     ''' </summary>
     Public Sub saverichtextbx()
         RichTextBox2.Clear()
-        Dim szer As String = RichTextBox2.Text
         Dim Lastag As String
 
         Dim tabchk As Integer
@@ -100,62 +98,62 @@ Partial Public Class EdtTxt
             ' Only the five combinations below become tags; any other, such as "Underline", stays
             ' as that text.
             newtag = Me.RichTextBox1.SelectionFont.Style.ToString
-            If newtag.ToString = "Bold".ToString Then
+            If newtag.ToString = "Bold" Then
                 newtag = "<B>"
             End If
-            If newtag.ToString = "Bold, Italic".ToString Then
+            If newtag.ToString = "Bold, Italic" Then
                 newtag = "<B><I>"
             End If
-            If newtag.ToString = "Bold, Italic, Underline".ToString Then
+            If newtag.ToString = "Bold, Italic, Underline" Then
                 newtag = "<B><I><U>"
             End If
-            If newtag.ToString = "Italic".ToString Then
+            If newtag.ToString = "Italic" Then
                 newtag = "<I>"
             End If
-            If newtag.ToString = "Regular".ToString Then
+            If newtag.ToString = "Regular" Then
                 newtag = "<R>"
             End If
 
             ' LastTag holds the opening tag of the previous run, and this picks its closing form.
             ' "<R>" has no closing form, so Lastag stays "".
-            If LastTag.Text.ToString = "<B>".ToString Then Lastag = "</B>"
-            If LastTag.Text.ToString = "<B><I>".ToString Then Lastag = "</I></B>"
-            If LastTag.Text.ToString = "<B><I><U>".ToString Then Lastag = "</U></I></B>"
-            If LastTag.Text.ToString = "<I>".ToString Then Lastag = "</I>"
+            If LastTag.Text = "<B>" Then Lastag = "</B>"
+            If LastTag.Text = "<B><I>" Then Lastag = "</I></B>"
+            If LastTag.Text = "<B><I><U>" Then Lastag = "</U></I></B>"
+            If LastTag.Text = "<I>" Then Lastag = "</I>"
             Me.RichTextBox1.SelectionStart = selstart
             ' The first character replaces whatever RichTextBox2 holds and starts LastTag and
             ' CheckBox1 afresh.
             If selstart = 0 Then
                 Me.RichTextBox2.Text = newtag.ToString & myChar.ToString
                 Me.LastTag.Text = newtag.ToString
-                Me.CheckBox1.Checked = (newtag.ToString = "<B><I><U>".ToString)
+                Me.CheckBox1.Checked = (newtag.ToString = "<B><I><U>")
                 System.Windows.Forms.Application.DoEvents()
-            ElseIf selstart >= 1 And newtag.ToString <> "<B><I><U>".ToString And newtag.ToString = LastTag.Text.ToString Then
+            ElseIf selstart >= 1 And newtag.ToString <> "<B><I><U>" And newtag.ToString = LastTag.Text Then
                 Me.RichTextBox1.SelectionStart = selstart
-                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Me.RichTextBox1.SelectedText.ToString
+                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Me.RichTextBox1.SelectedText
                 System.Windows.Forms.Application.DoEvents()
-            ElseIf selstart >= 1 And newtag.ToString <> LastTag.Text.ToString And newtag.ToString = "<B><I><U>".ToString And Me.CheckBox1.CheckState = CheckState.Unchecked Then
+            ElseIf selstart >= 1 And newtag.ToString <> LastTag.Text And newtag.ToString = "<B><I><U>" And Me.CheckBox1.CheckState = CheckState.Unchecked Then
 
                 Me.RichTextBox1.SelectionStart = selstart
-                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString.ToString & Me.RichTextBox1.SelectedText.ToString
+                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString & Me.RichTextBox1.SelectedText
                 Me.RichTextBox1.SelectionStart = selstart
                 Me.LastTag.Text = newtag.ToString
                 Me.CheckBox1.CheckState = CheckState.Checked
                 System.Windows.Forms.Application.DoEvents()
-            ElseIf selstart >= 1 And newtag.ToString = LastTag.Text.ToString And LastTag.Text.ToString = "<B><I><U>".ToString And Me.CheckBox1.CheckState = CheckState.Checked Then
+            ElseIf selstart >= 1 And newtag.ToString = LastTag.Text And LastTag.Text = "<B><I><U>" And Me.CheckBox1.CheckState = CheckState.Checked Then
 
                 Me.RichTextBox1.SelectionStart = selstart
-                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Me.RichTextBox1.SelectedText.ToString
+                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Me.RichTextBox1.SelectedText
                 System.Windows.Forms.Application.DoEvents()
-            ElseIf selstart >= 1 And newtag.ToString <> "<B><I><U>".ToString And Me.CheckBox1.CheckState = CheckState.Checked Then
+            ElseIf selstart >= 1 And newtag.ToString <> "<B><I><U>" And Me.CheckBox1.CheckState = CheckState.Checked Then
                 Me.RichTextBox1.SelectionStart = selstart
-                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString & Me.RichTextBox1.SelectedText.ToString
+                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString & Me.RichTextBox1.SelectedText
                 Me.LastTag.Text = newtag.ToString
                 Me.CheckBox1.CheckState = CheckState.Unchecked
                 System.Windows.Forms.Application.DoEvents()
-            ElseIf selstart >= 1 And LastTag.Text.ToString <> "<B><I><U>".ToString And newtag.ToString <> LastTag.Text.ToString Then
+            ElseIf selstart >= 1 And LastTag.Text <> "<B><I><U>" And newtag.ToString <> LastTag.Text Then
                 Me.RichTextBox1.SelectionStart = selstart
-                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString & Me.RichTextBox1.SelectedText.ToString
+                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString & Me.RichTextBox1.SelectedText
                 Me.LastTag.Text = newtag.ToString
                 System.Windows.Forms.Application.DoEvents()
             End If
@@ -166,16 +164,16 @@ Partial Public Class EdtTxt
         End While
         ' The last run is closed after the final character.
         Lastag = ""
-        If LastTag.Text.ToString = "<B>".ToString Then Lastag = "</B>"
-        If LastTag.Text.ToString = "<B><I>".ToString Then Lastag = "</I></B>"
-        If LastTag.Text.ToString = "<B><I><U>".ToString Then Lastag = "</U></I></B>"
-        If LastTag.Text.ToString = "<I>".ToString Then Lastag = "</I>"
+        If LastTag.Text = "<B>" Then Lastag = "</B>"
+        If LastTag.Text = "<B><I>" Then Lastag = "</I></B>"
+        If LastTag.Text = "<B><I><U>" Then Lastag = "</U></I></B>"
+        If LastTag.Text = "<I>" Then Lastag = "</I>"
         Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString
         System.Windows.Forms.Application.DoEvents()
 
         ' The temp folder must already exist, or StreamWriter throws. An existing file is
         ' overwritten.
-        filename = Application.StartupPath.ToString & "\temp\" & Me.ActvCntrolBox.Text.ToString & ".log"
+        filename = Application.StartupPath & "\temp\" & Me.ActvCntrolBox.Text & ".log"
         Using sw As New System.IO.StreamWriter(filename)
             ' The file takes the plain lines of RichTextBox1, not the tagged text in RichTextBox2.
             For Each Str As String In Me.RichTextBox1.Lines()
@@ -240,7 +238,6 @@ Partial Public Class EdtTxt
     ''' </summary>
     Public Sub savertbandlinks()
         RichTextBox2.Clear()
-        Dim szer As String = RichTextBox2.Text
         Dim Lastag As String
         Dim newitemnum As Integer
         Dim SourceStr, newtag, filename As String
@@ -256,58 +253,58 @@ Partial Public Class EdtTxt
             Me.RtbLinkBox.SelectionLength = 1
             Lastag = ""
             newtag = Me.RtbLinkBox.SelectionFont.Style.ToString
-            If newtag.ToString = "Bold".ToString Then
+            If newtag.ToString = "Bold" Then
                 newtag = "<B>"
             End If
-            If newtag.ToString = "Bold, Italic".ToString Then
+            If newtag.ToString = "Bold, Italic" Then
                 newtag = "<B><I>"
             End If
-            If newtag.ToString = "Bold, Italic, Underline".ToString Then
+            If newtag.ToString = "Bold, Italic, Underline" Then
                 newtag = "<B><I><U>"
             End If
-            If newtag.ToString = "Italic".ToString Then
+            If newtag.ToString = "Italic" Then
                 newtag = "<I>"
             End If
-            If newtag.ToString = "Regular".ToString Then
+            If newtag.ToString = "Regular" Then
                 newtag = "<R>"
             End If
 
-            If LastTag.Text.ToString = "<B>".ToString Then Lastag = "</B>"
-            If LastTag.Text.ToString = "<B><I>".ToString Then Lastag = "</I></B>"
-            If LastTag.Text.ToString = "<B><I><U>".ToString Then Lastag = "</U></I></B>"
-            If LastTag.Text.ToString = "<I>".ToString Then Lastag = "</I>"
+            If LastTag.Text = "<B>" Then Lastag = "</B>"
+            If LastTag.Text = "<B><I>" Then Lastag = "</I></B>"
+            If LastTag.Text = "<B><I><U>" Then Lastag = "</U></I></B>"
+            If LastTag.Text = "<I>" Then Lastag = "</I>"
             Me.RtbLinkBox.SelectionStart = selstart
             If selstart = 0 Then
                 Me.RichTextBox2.Text = newtag.ToString & myChar.ToString
                 Me.LastTag.Text = newtag.ToString
-                Me.CheckBox1.Checked = (newtag.ToString = "<B><I><U>".ToString)
+                Me.CheckBox1.Checked = (newtag.ToString = "<B><I><U>")
                 System.Windows.Forms.Application.DoEvents()
-            ElseIf selstart >= 1 And newtag.ToString <> "<B><I><U>".ToString And newtag.ToString = LastTag.Text.ToString Then
+            ElseIf selstart >= 1 And newtag.ToString <> "<B><I><U>" And newtag.ToString = LastTag.Text Then
                 Me.RtbLinkBox.SelectionStart = selstart
-                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Me.RtbLinkBox.SelectedText.ToString
+                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Me.RtbLinkBox.SelectedText
                 System.Windows.Forms.Application.DoEvents()
-            ElseIf selstart >= 1 And newtag.ToString <> LastTag.Text.ToString And newtag.ToString = "<B><I><U>".ToString And Me.CheckBox1.CheckState = CheckState.Unchecked Then
+            ElseIf selstart >= 1 And newtag.ToString <> LastTag.Text And newtag.ToString = "<B><I><U>" And Me.CheckBox1.CheckState = CheckState.Unchecked Then
 
                 Me.RtbLinkBox.SelectionStart = selstart
-                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString.ToString & Me.RtbLinkBox.SelectedText.ToString
+                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString & Me.RtbLinkBox.SelectedText
                 Me.RtbLinkBox.SelectionStart = selstart
                 Me.LastTag.Text = newtag.ToString
                 Me.CheckBox1.CheckState = CheckState.Checked
                 System.Windows.Forms.Application.DoEvents()
-            ElseIf selstart >= 1 And newtag.ToString = LastTag.Text.ToString And LastTag.Text.ToString = "<B><I><U>".ToString And Me.CheckBox1.CheckState = CheckState.Checked Then
+            ElseIf selstart >= 1 And newtag.ToString = LastTag.Text And LastTag.Text = "<B><I><U>" And Me.CheckBox1.CheckState = CheckState.Checked Then
 
                 Me.RtbLinkBox.SelectionStart = selstart
-                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Me.RtbLinkBox.SelectedText.ToString
+                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Me.RtbLinkBox.SelectedText
                 System.Windows.Forms.Application.DoEvents()
-            ElseIf selstart >= 1 And newtag.ToString <> "<B><I><U>".ToString And Me.CheckBox1.CheckState = CheckState.Checked Then
+            ElseIf selstart >= 1 And newtag.ToString <> "<B><I><U>" And Me.CheckBox1.CheckState = CheckState.Checked Then
                 Me.RtbLinkBox.SelectionStart = selstart
-                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString & Me.RtbLinkBox.SelectedText.ToString
+                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString & Me.RtbLinkBox.SelectedText
                 Me.LastTag.Text = newtag.ToString
                 Me.CheckBox1.CheckState = CheckState.Unchecked
                 System.Windows.Forms.Application.DoEvents()
-            ElseIf selstart >= 1 And LastTag.Text.ToString <> "<B><I><U>".ToString And newtag.ToString <> LastTag.Text.ToString Then
+            ElseIf selstart >= 1 And LastTag.Text <> "<B><I><U>" And newtag.ToString <> LastTag.Text Then
                 Me.RtbLinkBox.SelectionStart = selstart
-                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString & Me.RtbLinkBox.SelectedText.ToString
+                Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString & newtag.ToString & Me.RtbLinkBox.SelectedText
                 Me.LastTag.Text = newtag.ToString
                 System.Windows.Forms.Application.DoEvents()
             End If
@@ -318,16 +315,16 @@ Partial Public Class EdtTxt
         End While
 
         Lastag = ""
-        If LastTag.Text.ToString = "<B>".ToString Then Lastag = "</B>"
-        If LastTag.Text.ToString = "<B><I>".ToString Then Lastag = "</I></B>"
-        If LastTag.Text.ToString = "<B><I><U>".ToString Then Lastag = "</U></I></B>"
-        If LastTag.Text.ToString = "<I>".ToString Then Lastag = "</I>"
+        If LastTag.Text = "<B>" Then Lastag = "</B>"
+        If LastTag.Text = "<B><I>" Then Lastag = "</I></B>"
+        If LastTag.Text = "<B><I><U>" Then Lastag = "</U></I></B>"
+        If LastTag.Text = "<I>" Then Lastag = "</I>"
         Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString
         System.Windows.Forms.Application.DoEvents()
 
 
         Dim i As Integer = 0, tag As String
-        filename = Application.StartupPath.ToString & "\temp\" & Me.ActvCntrolBox.Text.ToString & ".log"
+        filename = Application.StartupPath & "\temp\" & Me.ActvCntrolBox.Text & ".log"
         i = 0
         tag = RichTextBox2.Text
         Using sw As New System.IO.StreamWriter(filename)
@@ -369,7 +366,7 @@ Partial Public Class EdtTxt
     Public Sub savbckcolor()
         Dim A, R, G, B As Integer
         Dim filename As String
-        filename = Application.StartupPath.ToString & "\temp\" & Me.ActvCntrolBox.Text.ToString & "bc.log".ToString
+        filename = Application.StartupPath & "\temp\" & Me.ActvCntrolBox.Text & "bc.log"
         Dim sw As New System.IO.StreamWriter(filename)
 
 
@@ -406,7 +403,7 @@ Partial Public Class EdtTxt
     Public Sub savfntcolor()
         Dim fntcolor As String
         Dim filename As String
-        filename = Application.StartupPath.ToString & "\temp\" & Me.ActvCntrolBox.Text.ToString & "ft.log".ToString
+        filename = Application.StartupPath & "\temp\" & Me.ActvCntrolBox.Text & "ft.log"
         Dim sw As New System.IO.StreamWriter(filename)
         fntcolor = Me.cnvrthexBox.Text
         sw.WriteLine(fntcolor)

@@ -56,7 +56,7 @@ Public Class GenTag
         If TextBox1.Text.Contains(quote) Then
             MsgBox("Not allowed  - "" -")
             Application.DoEvents()
-            TextBox1.Text = Replace(TextBox1.Text, """", "")
+            TextBox1.Text = Replace(TextBox1.Text, quote, "")
         End If
 
     End Sub
@@ -65,7 +65,7 @@ Public Class GenTag
         If TextBox2.Text.Contains(quote) Then
             MsgBox("Not allowed  - "" -")
             Application.DoEvents()
-            TextBox2.Text = Replace(TextBox2.Text, """", "")
+            TextBox2.Text = Replace(TextBox2.Text, quote, "")
         End If
     End Sub
 

@@ -39,13 +39,11 @@ Public Class Uploder
         strtuploadButton.Enabled = False
         Dim psop As String = "C:\Program Files\PuTTY\pscp.exe"
         Dim psopts As String
-        Dim pslctn As String
         Dim psuser As String = usrnmBox.Text
         Dim pspss As String = psswrdBox.Text
         Dim pspth As String = rmotefoldrBox.Text
         Dim pshst As String = hostBox.Text
         Dim lcltrget As String
-        Dim nmbcrap As Integer = 0
         Dim dlgResult As DialogResult
         OpenFileDialog1.FileName = ""
         With OpenFileDialog1
@@ -156,13 +154,13 @@ Public Class Uploder
 
     Private Sub hostBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hostBox.TextChanged
         If hostBox.Text.Contains("\") Then
-            hostBox.Text = Replace(hostBox.Text.ToString, "\", "/")
+            hostBox.Text = Replace(hostBox.Text, "\", "/")
         End If
     End Sub
 
     Private Sub rmotefoldrBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rmotefoldrBox.TextChanged
         If rmotefoldrBox.Text.Contains("\") Then
-            rmotefoldrBox.Text = Replace(rmotefoldrBox.Text.ToString, "\", "/")
+            rmotefoldrBox.Text = Replace(rmotefoldrBox.Text, "\", "/")
         End If
     End Sub
 
@@ -199,18 +197,13 @@ Public Class Uploder
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim psop As String = """" & "C:\Program Files\PuTTY\pscp.exe" & """"
+        Dim psop As String = quote & "C:\Program Files\PuTTY\pscp.exe" & quote
         Dim psopts As String
-        Dim pslctn As String
-        Dim pslto As String
         Dim psuser As String = usrnmBox.Text
         Dim pspss As String = psswrdBox.Text
         Dim pspth As String = rmotefoldrBox.Text
         Dim pshst As String = hostBox.Text
         Dim hstpth As String
-        Dim lcltrget As String
-        Dim nmbcrap As Integer = 0
-        pslctn = """C:\Program Files\PuTTY\pscp.exe"""
         hstpth = "C:\Users\siteuser\Desktop\Graphics\"
 
         psopts = psop.ToString & " -sftp -l " & psuser.ToString & " -pw " & quote & pspss.ToString & quote & " put -r " & hstpth.ToString & " " & pshst.ToString & ":" & pspth.ToString

@@ -99,8 +99,6 @@ Public Class bttnattrbs
     Private Sub wdthBox_KeyDown(ByVal sender As Object, _
    ByVal e As System.Windows.Forms.KeyEventArgs)
 
-        Dim wdthbxintr As Integer
-
         If e.KeyCode = Keys.Enter Then
 
             For Each ctrl In Form1.Controls
@@ -113,8 +111,6 @@ Public Class bttnattrbs
 
     Private Sub hghtBox_KeyDown(ByVal sender As Object, _
 ByVal e As System.Windows.Forms.KeyEventArgs)
-
-        Dim hgtbxntr As Integer
 
         If e.KeyCode = Keys.Enter Then
 
@@ -204,7 +200,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
             Backcolor = RichTextBox1.BackColor
             ' The file name follows Form1.currntCntrl's text, while the control changed below is
             ' the one named in ComboBox1.
-            savefilepathog = Application.StartupPath.ToString + "\temp\" + Form1.currntCntrl.Text.ToString + "bc.log"
+            savefilepathog = Application.StartupPath + "\temp\" + Form1.currntCntrl.Text + "bc.log"
 
             Application.DoEvents()
 
@@ -267,7 +263,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
 
     Sub savrchtxtbox1()
         Dim txtpth As String
-        txtpth = Application.StartupPath.ToString + "\temp\" + Form1.CurrntCntrl.Text.ToString + "mn.rtf"
+        txtpth = Application.StartupPath + "\temp\" + Form1.CurrntCntrl.Text + "mn.rtf"
         ' RichNoOleObjs writes the RTF without OLE objects and overwrites any file of that name.
         RichTextBox1.SaveFile(txtpth, RichTextBoxStreamType.RichNoOleObjs)
 
@@ -311,7 +307,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
         sbackcolorRED = myackcolor.R
         sbackcolorGreen = myackcolor.G
         sbackcolorblue = myackcolor.B
-        savefileplBCog = Application.StartupPath.ToString + "\temp\" + Form1.currntCntrl.Text.ToString + "bc.log"
+        savefileplBCog = Application.StartupPath + "\temp\" + Form1.currntCntrl.Text + "bc.log"
 
 
         myStreamWrtrOTpflBCog = New System.IO.StreamWriter(savefileplBCog)
@@ -361,7 +357,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
 
             colorindx = 0
             '*****************************************************
-            mypth = Application.StartupPath.ToString + "\" + "mnbtnbck.log".ToString
+            mypth = Application.StartupPath + "\" + "mnbtnbck.log"
             ' Without the file the list starts empty.
             If Not IO.File.Exists(mypth) = True Then
 
@@ -425,7 +421,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
 
             ' This path has no "bc" suffix, unlike the files written by the font handler and the
             ' Backcolor menu.
-            savefileplog = Application.StartupPath.ToString + "\temp\" + Form1.currntCntrl.Text.ToString + ".log"
+            savefileplog = Application.StartupPath + "\temp\" + Form1.currntCntrl.Text + ".log"
             myStreamWrtrOTpfl = New System.IO.StreamWriter(savefileplog)
 
             Using myStreamWrtrOTpfl
@@ -450,7 +446,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
             '*****************************************************
 
             i = 0
-            mypth = Application.StartupPath.ToString + "\" + "mnbtnbck.log".ToString
+            mypth = Application.StartupPath + "\" + "mnbtnbck.log"
             If IO.File.Exists(mypth) = True Then
                 IO.File.Delete(mypth)
             End If
@@ -498,7 +494,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
             End If
             '*****************************************************
             colorindx = 0
-            mypth = Application.StartupPath.ToString + "\" + "mnbtnfnt.log".ToString
+            mypth = Application.StartupPath + "\" + "mnbtnfnt.log"
             If Not IO.File.Exists(mypth) = True Then
 
             Else
@@ -613,7 +609,7 @@ ByVal e As System.Windows.Forms.KeyEventArgs)
             End If
 
             listIndex = 0
-            mypth = Application.StartupPath.ToString + "\" + "mnbtnfnt.log".ToString
+            mypth = Application.StartupPath + "\" + "mnbtnfnt.log"
             If IO.File.Exists(mypth) = True Then
                 IO.File.Delete(mypth)
             End If

@@ -35,7 +35,7 @@ Public Class finadjst
         ' container is never found. Hidden controls are skipped, and every visible one with the
         ' matching Name moves.
         For Each ctrl In Form1.Controls
-            If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
+            If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text Then
                 ctrl.left = xposi
             End If
         Next
@@ -59,7 +59,7 @@ Public Class finadjst
         ' A leading "-" passes the check in XposBox_TextChanged, so "-1" stays in this box too.
         XposBox.Text = xposi
         For Each ctrl In Form1.Controls
-            If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
+            If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text Then
                 ctrl.left = xposi
             End If
         Next
@@ -79,7 +79,7 @@ Public Class finadjst
         Application.DoEvents()
         YposBox.Text = yposi
         For Each ctrl In Form1.Controls
-            If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
+            If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text Then
                 ctrl.top = yposi
             End If
         Next
@@ -101,7 +101,7 @@ Public Class finadjst
         ' A leading "-" passes the check in YposBox_TextChanged, so a negative value stays here.
         YposBox.Text = yposi
         For Each ctrl In Form1.Controls
-            If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
+            If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text Then
                 ctrl.top = yposi
             End If
         Next
@@ -121,7 +121,7 @@ Public Class finadjst
         ' Only Enter applies the value; any other key leaves the element where it is.
         If e.KeyCode = Keys.Enter Then
             For Each ctrl In Form1.Controls
-                If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
+                If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text Then
                     ctrl.top = poxi
                 End If
             Next
@@ -142,7 +142,7 @@ Public Class finadjst
         Dim poxi As Integer = XposBox.Text
         If e.KeyCode = Keys.Enter Then
             For Each ctrl In Form1.Controls
-                If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
+                If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text Then
                     ctrl.left = poxi
                 End If
             Next
@@ -165,13 +165,13 @@ Public Class finadjst
         ' The loop only decides whether the boxes are filled; with several matches the same values
         ' are written again.
         For Each ctrl In Form1.Controls
-            If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
+            If ctrl.visible = True And ctrl.name.ToString = Form1.CurrntCntrl.Text Then
                 ' XposBox is filled before hidnxpos, so if Form1's text holds a rejected character
                 ' the restore falls back to the designer default "25". The same order holds for Y.
                 XposBox.Text = Form1.xposBox.Text
-                YposBox.Text = Form1.yposBox.Text.ToString
-                hidnxpos.Text = Form1.xposBox.Text.ToString
-                hidnypos.Text = Form1.yposBox.Text.ToString
+                YposBox.Text = Form1.yposBox.Text
+                hidnxpos.Text = Form1.xposBox.Text
+                hidnypos.Text = Form1.yposBox.Text
                 ' Centers over Form1 from its Location and size. The / operator gives a Double
                 ' that is rounded to even on assignment: Form1 at 0 with Width 801 and Me.Width
                 ' 210 give 400.5 - 105 = 295.5, stored as 296.

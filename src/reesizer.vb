@@ -17,7 +17,7 @@ Public Class reesizer
         ' found, and the click then does nothing. Every match is changed, so two visible children
         ' with the same name both grow.
         For Each MControl In Form1.Controls
-            If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
+            If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text Then
 
                 MControl.width = MControl.width + 1
                 ' The box takes the control's new Width, so the two always agree, whatever the
@@ -37,7 +37,7 @@ Public Class reesizer
     Private Sub reesizer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         For Each MControl In Form1.Controls
-            If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
+            If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text Then
 
                 hghtBox.Text = MControl.height.ToString
                 wdthBox.Text = MControl.width.ToString
@@ -63,7 +63,7 @@ Public Class reesizer
 
 
         For Each MControl In Form1.Controls
-            If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
+            If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text Then
 
                 MControl.width = MControl.width - 1
 
@@ -85,7 +85,7 @@ Public Class reesizer
 
 
         For Each MControl In Form1.Controls
-            If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
+            If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text Then
                 ' Unlike the width buttons, height is read from the box and written to the
                 ' control, so the box decides. With the control at 50 and the box showing 40, one
                 ' click leaves both at 41. An empty or non-numeric box steps from the control's
@@ -104,7 +104,7 @@ Public Class reesizer
 
 
         For Each MControl In Form1.Controls
-            If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
+            If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text Then
                 ' The box is the source here too: a box showing 40 leaves box and control at 39.
                 ' At 0 the box gets "-1", which the TextChanged filter replaces with the load
                 ' value, while the control is still given x, which stays -1.
@@ -129,10 +129,10 @@ Public Class reesizer
         ' below.
         If Not IsNumeric(wdthBox.Text) Then Exit Sub
 
-        Dim y As Integer = wdthBox.Text.ToString
+        Dim y As Integer = wdthBox.Text
         If e.KeyCode = Keys.Return Then
             For Each MControl In Form1.Controls
-                If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
+                If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text Then
 
                     MControl.width = y
 
@@ -156,7 +156,7 @@ Public Class reesizer
         Dim y As Integer = hghtBox.Text
         If e.KeyCode = Keys.Return Then
             For Each MControl In Form1.Controls
-                If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text.ToString Then
+                If MControl.visible = True And MControl.name.ToString = Form1.CurrntCntrl.Text Then
 
                     MControl.height = y
 

@@ -20,7 +20,7 @@ Public Class richlink
 
         Application.DoEvents()
 
-        hyperListBox.Items.Add(Trim(HyperlinkText.Text.ToString))
+        hyperListBox.Items.Add(Trim(HyperlinkText.Text))
 
         ' The clipboard is cleared first so the paste below cannot pick up older content.
         Clipboard.Clear()
@@ -100,10 +100,10 @@ Public Class richlink
 
         Dim recs As String
 
-        Dim stringHrLinkText As String = Trim(HyperlinkText.Text.ToString)
+        Dim stringHrLinkText As String = Trim(HyperlinkText.Text)
 
-        Dim linklink = "<a href=" & quote & PageAddressText.Text.ToString & quote & ">" _
-              & stringHrLinkText.ToString & "</a>".ToString
+        Dim linklink = "<a href=" & quote & PageAddressText.Text & quote & ">" _
+              & stringHrLinkText.ToString & "</a>"
 
         recs = RichTextBox2.Find(stringHrLinkText, RichTextBoxFinds.WholeWord)
 
@@ -117,9 +117,9 @@ Public Class richlink
             Case CheckState.Checked
 
                 linklink = "<a href=" _
-                & quote & PageAddressText.Text.ToString & quote & " target=" & quote & "_blank" & quote & ">" _
+                & quote & PageAddressText.Text & quote & " target=" & quote & "_blank" & quote & ">" _
                 & stringHrLinkText.ToString _
-                & "</a>".ToString
+                & "</a>"
                 If recs >= 0 Then RichTextBox2.Select(recs, stringHrLinkText.Length) : RichTextBox2.SelectedText = linklink
 
         End Select
@@ -127,19 +127,19 @@ Public Class richlink
         ' ListBox1 gets the anchor as written, with the target when the new-window box is
         ' checked. removelink looks for both forms.
         ListBox1.Items.Add(linklink.ToString)
-        ListBox2.Items.Add(PageAddressText.Text.ToString)
+        ListBox2.Items.Add(PageAddressText.Text)
 
     End Sub
 
     Public Sub removelink()
-        Dim stringHrLinkText As String = Trim(HyperlinkText.Text.ToString)
+        Dim stringHrLinkText As String = Trim(HyperlinkText.Text)
 
-        Dim linklink As String = "<a href=" & quote & PageAddressText.Text.ToString & quote & ">" _
-              & stringHrLinkText.ToString & "</a>".ToString
+        Dim linklink As String = "<a href=" & quote & PageAddressText.Text & quote & ">" _
+              & stringHrLinkText.ToString & "</a>"
 
-        Dim targlinklink As String = "<a href=" & quote & PageAddressText.Text.ToString _
+        Dim targlinklink As String = "<a href=" & quote & PageAddressText.Text _
              & quote & " target=" & quote & "_blank" & quote & ">" _
-            & stringHrLinkText.ToString & "</a>".ToString
+            & stringHrLinkText.ToString & "</a>"
 
         'remove the link
         'remove link from ListBox1
@@ -183,7 +183,7 @@ removeuri:
 
         recs = RichTextBox2.Find(stringHrLinkText, RichTextBoxFinds.WholeWord)
 
-        RichTextBox2.Text = RichTextBox2.Text.Replace(stringHrLinkText.ToString, Trim(HyperlinkText.Text.ToString))
+        RichTextBox2.Text = RichTextBox2.Text.Replace(stringHrLinkText.ToString, Trim(HyperlinkText.Text))
 
         Clipboard.Clear()
         Application.DoEvents()

@@ -52,7 +52,7 @@ Public Class sondplyer
         If dlgResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
 
         If dlgResult = Windows.Forms.DialogResult.OK Then
-            Me.TextBox1.Text = OpenFileDialog1.FileName.ToString
+            Me.TextBox1.Text = OpenFileDialog1.FileName
             Application.DoEvents()
         End If
         ' Settings files are written before the path file. FileMode.Create replaces any earlier
@@ -67,7 +67,7 @@ Public Class sondplyer
         Dim cnt2 As Integer
         Application.DoEvents()
         ' The same N the four writers used: crntcntrlBox plus one.
-        cnt2 = CInt(Me.crntcntrlBox.Text.ToString)
+        cnt2 = CInt(Me.crntcntrlBox.Text)
         cnt2 = cnt2 + 1
         ' Both writfilpathtofile and writvisibilitytofile have already set this same value; it is
         ' set once more here.
@@ -486,7 +486,7 @@ Public Class sondplyer
         Dim outputStream1 As FileStream 'declares an output stream which can be attached to a file
         Dim cntns As Integer
         ' crntcntrlBox must hold an integer; CInt throws on empty or non-numeric text.
-        cntns = CInt(Me.crntcntrlBox.Text.ToString)
+        cntns = CInt(Me.crntcntrlBox.Text)
         cntns = cntns + 1
         Dim file1 As String 'a string to hold the file path
 
@@ -518,7 +518,7 @@ Public Class sondplyer
 
         Dim outputStream1 As FileStream 'declares an output stream which can be attached to a file
         Dim cntns As Integer
-        cntns = CInt(Me.crntcntrlBox.Text.ToString)
+        cntns = CInt(Me.crntcntrlBox.Text)
         cntns = cntns + 1
         Dim file1 As String 'a string to hold the file path
         Dim file1txt As String   ' a string to hold the contents of the text box
@@ -555,7 +555,7 @@ Public Class sondplyer
 
         Dim outputStream1 As FileStream 'declares an output stream which can be attached to a file
         Dim cntns As Integer
-        cntns = CInt(Me.crntcntrlBox.Text.ToString)
+        cntns = CInt(Me.crntcntrlBox.Text)
         cntns = cntns + 1
         Application.DoEvents()
 
@@ -592,7 +592,7 @@ Public Class sondplyer
 
         Dim outputStream1 As FileStream 'declares an output stream which can be attached to a file
         Dim cntns As Integer
-        cntns = CInt(Me.crntcntrlBox.Text.ToString)
+        cntns = CInt(Me.crntcntrlBox.Text)
         cntns = cntns + 1
         Application.DoEvents()
         Dim file1 As String 'a string to hold the file path
@@ -629,7 +629,7 @@ Public Class sondplyer
         ' cntsoundsBox must hold an integer when the dialog opens, since the implicit
         ' String-to-Integer conversion throws on empty or non-numeric text. For "2", the box shows
         ' 3.
-        cnt2 = Form1.cntsoundsBox.Text.ToString
+        cnt2 = Form1.cntsoundsBox.Text
         cnt2 = cnt2 + 1
         crntcntrlBox.Text = cnt2
 

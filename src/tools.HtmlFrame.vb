@@ -50,7 +50,7 @@ Partial Public Class tools
             Dim FolderLocA As String
             ' The menu folder sits under the program folder and is named after the menu item text
             ' box.
-            FolderLocA = Application.StartupPath.ToString + "\" + Form1.HTMLMenuItemTextBox.Text
+            FolderLocA = Application.StartupPath + "\" + Form1.HTMLMenuItemTextBox.Text
             If Directory.Exists(FolderLocA) = False Then
                 Directory.CreateDirectory(FolderLocA)
             End If
@@ -67,7 +67,7 @@ Partial Public Class tools
             Form1.OpenFileDialog1.Title = "Select HTML"
             ' Cancelling the dialog leaves without copying anything.
             If Form1.OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                If Form1.OpenFileDialog1.FileName.ToString() = "" Then
+                If Form1.OpenFileDialog1.FileName = "" Then
                     MsgBox("No html file selected")
                     Exit Sub
                 End If
@@ -108,7 +108,7 @@ Partial Public Class tools
                 Dim sw As StreamWriter = New StreamWriter(text)
                 ' The line holds the full source path. The added vbCr plus WriteLine's own line
                 ' break makes it end in CR CR LF. The second line holds the bare file name.
-                sw.WriteLine(Form1.OpenFileDialog1.FileName.ToString() + vbCr)
+                sw.WriteLine(Form1.OpenFileDialog1.FileName + vbCr)
                 Application.DoEvents()
                 sw.WriteLine(outtext)
                 sw.Close()

@@ -59,7 +59,7 @@ Partial Public Class tools
 
         ' The page folder sits under the startup folder and is named by the text in
         ' HTMLMenuItemTextBox. It is created if it is missing.
-        Dim PagIgDir As String = Application.StartupPath.ToString & "\" & Form1.HTMLMenuItemTextBox.Text
+        Dim PagIgDir As String = Application.StartupPath & "\" & Form1.HTMLMenuItemTextBox.Text
 
         If Directory.Exists(PagIgDir) = False Then
             Directory.CreateDirectory(PagIgDir)
@@ -68,7 +68,7 @@ Partial Public Class tools
         Form1.OpenFileDialog1.ShowReadOnly = False
         Form1.OpenFileDialog1.Filter = "HTML Files(*.html)|*.html"
         Form1.OpenFileDialog1.FileName = ""
-        Form1.OpenFileDialog1.Title = "Embed HTML".ToString
+        Form1.OpenFileDialog1.Title = "Embed HTML"
         ' RestoreDirectory puts the process's current directory back after the dialog closes.
         Form1.OpenFileDialog1.RestoreDirectory = True
 
@@ -80,7 +80,7 @@ Partial Public Class tools
         Form1.OpenFileDialog1.Title = "Select HTML"
 
         If Form1.OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            If Form1.OpenFileDialog1.FileName.ToString = "" Then
+            If Form1.OpenFileDialog1.FileName = "" Then
                 MsgBox("No html file selected")
                 Exit Sub
 
@@ -133,7 +133,7 @@ Partial Public Class tools
 
             ' The first line is the full path followed by an extra carriage return, so it ends in
             ' CR CR LF. The second line holds the bare file name.
-            logFile.WriteLine(Form1.OpenFileDialog1.FileName.ToString & vbCr)
+            logFile.WriteLine(Form1.OpenFileDialog1.FileName & vbCr)
             Application.DoEvents()
             logFile.WriteLine(TextToDraw)
             logFile.Close()
@@ -145,7 +145,7 @@ Partial Public Class tools
             ' pagframeBox12, 13 - 11 = 2 and Right returns "12".
             J = Len(Form1.CurrntCntrl.Text) - 11
             Dim filenme As String = Microsoft.VisualBasic.Right(Form1.CurrntCntrl.Text, J)
-            PagIgDir = Application.StartupPath & "\temp\" & "pagframeBox".ToString & filenme.ToString & ".log".ToString
+            PagIgDir = Application.StartupPath & "\temp\" & "pagframeBox" & filenme.ToString & ".log"
 
 
             ' Frames are tested in numeric order. The first hidden one is moved to (35, 45), shown

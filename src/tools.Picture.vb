@@ -10,7 +10,7 @@ Partial Public Class tools
         Dim mdir As String
         ' The target folder is the startup folder plus the folder name typed in Form1's image menu
         ' text box.
-        mdir = Application.StartupPath.ToString & "\" & Form1.imgmenutextBox.Text
+        mdir = Application.StartupPath & "\" & Form1.imgmenutextBox.Text
         ' The folder is created first so it can serve as the initial directory and as the copy
         ' target.
         If Not IO.Directory.Exists(mdir) Then IO.Directory.CreateDirectory(mdir)
@@ -21,7 +21,7 @@ Partial Public Class tools
         If IO.Directory.Exists(mdir) Then Form1.OpenFileDialog1.InitialDirectory = mdir
         ' This lets the form repaint before more work runs on the UI thread.
         Application.DoEvents()
-        Form1.OpenFileDialog1.Title = "Open Picture".ToString
+        Form1.OpenFileDialog1.Title = "Open Picture"
         ' The dialog's result decides whether anything is copied, logged or placed.
         If Form1.OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
             ' Reset returns the filter, initial directory and title to their defaults. The next
@@ -29,7 +29,7 @@ Partial Public Class tools
             Form1.OpenFileDialog1.Reset()
         Else
             ' An OK result with an empty name is reported rather than copied.
-            If Form1.OpenFileDialog1.FileName.ToString = "" Then
+            If Form1.OpenFileDialog1.FileName = "" Then
                 MsgBox("No image selected")
             Else
                 Application.DoEvents()
@@ -115,7 +115,7 @@ Partial Public Class tools
                 ' The log is named after the chosen slot, e.g. slot PictureBox7 gives
                 ' StartupPath\temp\PictureBox7loc.log. The temp folder is not created here and
                 ' must already exist, or the writer throws.
-                Dim recfname As String = Application.StartupPath.ToString & "\temp\" & Form1.CurrntCntrl.Text.ToString & "loc.log".ToString
+                Dim recfname As String = Application.StartupPath & "\temp\" & Form1.CurrntCntrl.Text & "loc.log"
                 Application.DoEvents()
                 ' This StreamWriter constructor overwrites an existing file, so each slot's log
                 ' holds only the last image recorded for it.
@@ -137,181 +137,181 @@ Partial Public Class tools
                     Form1.PictureBox1.Visible = True
                     ' The image loads from the original location, not from the copy in the project
                     ' image folder.
-                    Form1.PictureBox1.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox1.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox2.Visible Then
                     Form1.PictureBox2.Left = 35
                     Form1.PictureBox2.Top = 45
                     Form1.PictureBox2.Visible = True
-                    Form1.PictureBox2.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox2.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox3.Visible Then
                     Form1.PictureBox3.Left = 35
                     Form1.PictureBox3.Top = 45
                     Form1.PictureBox3.Visible = True
-                    Form1.PictureBox3.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox3.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox4.Visible Then
                     Form1.PictureBox4.Left = 35
                     Form1.PictureBox4.Top = 45
                     Form1.PictureBox4.Visible = True
-                    Form1.PictureBox4.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox4.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox5.Visible Then
                     Form1.PictureBox5.Left = 35
                     Form1.PictureBox5.Top = 45
                     Form1.PictureBox5.Visible = True
-                    Form1.PictureBox5.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox5.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox6.Visible Then
                     Form1.PictureBox6.Left = 35
                     Form1.PictureBox6.Top = 45
                     Form1.PictureBox6.Visible = True
-                    Form1.PictureBox6.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox6.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox7.Visible Then
                     Form1.PictureBox7.Left = 35
                     Form1.PictureBox7.Top = 45
                     Form1.PictureBox7.Visible = True
-                    Form1.PictureBox7.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox7.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox8.Visible Then
                     Form1.PictureBox8.Left = 35
                     Form1.PictureBox8.Top = 45
                     Form1.PictureBox8.Visible = True
-                    Form1.PictureBox8.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox8.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox9.Visible Then
                     Form1.PictureBox9.Left = 35
                     Form1.PictureBox9.Top = 45
                     Form1.PictureBox9.Visible = True
-                    Form1.PictureBox9.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox9.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox10.Visible Then
                     Form1.PictureBox10.Left = 35
                     Form1.PictureBox10.Top = 45
                     Form1.PictureBox10.Visible = True
-                    Form1.PictureBox10.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox10.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox11.Visible Then
                     Form1.PictureBox11.Left = 35
                     Form1.PictureBox11.Top = 45
                     Form1.PictureBox11.Visible = True
-                    Form1.PictureBox11.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox11.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox12.Visible Then
                     Form1.PictureBox12.Left = 35
                     Form1.PictureBox12.Top = 45
                     Form1.PictureBox12.Visible = True
-                    Form1.PictureBox12.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox12.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox13.Visible Then
                     Form1.PictureBox13.Left = 35
                     Form1.PictureBox13.Top = 45
                     Form1.PictureBox13.Visible = True
-                    Form1.PictureBox13.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox13.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox14.Visible Then
                     Form1.PictureBox14.Left = 35
                     Form1.PictureBox14.Top = 45
                     Form1.PictureBox14.Visible = True
-                    Form1.PictureBox14.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox14.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox15.Visible Then
                     Form1.PictureBox15.Left = 35
                     Form1.PictureBox15.Top = 45
                     Form1.PictureBox15.Visible = True
-                    Form1.PictureBox15.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox15.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox16.Visible Then
                     Form1.PictureBox16.Left = 35
                     Form1.PictureBox16.Top = 45
                     Form1.PictureBox16.Visible = True
-                    Form1.PictureBox16.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox16.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox17.Visible Then
                     Form1.PictureBox17.Left = 35
                     Form1.PictureBox17.Top = 45
                     Form1.PictureBox17.Visible = True
-                    Form1.PictureBox17.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox17.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox18.Visible Then
                     Form1.PictureBox18.Left = 35
                     Form1.PictureBox18.Top = 45
                     Form1.PictureBox18.Visible = True
-                    Form1.PictureBox18.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox18.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox19.Visible Then
                     Form1.PictureBox19.Left = 35
                     Form1.PictureBox19.Top = 45
                     Form1.PictureBox19.Visible = True
-                    Form1.PictureBox19.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox19.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox20.Visible Then
                     Form1.PictureBox20.Left = 35
                     Form1.PictureBox20.Top = 45
                     Form1.PictureBox20.Visible = True
-                    Form1.PictureBox20.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox20.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox21.Visible Then
                     Form1.PictureBox21.Left = 35
                     Form1.PictureBox21.Top = 45
                     Form1.PictureBox21.Visible = True
-                    Form1.PictureBox21.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox21.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox22.Visible Then
                     Form1.PictureBox22.Left = 35
                     Form1.PictureBox22.Top = 45
                     Form1.PictureBox22.Visible = True
-                    Form1.PictureBox22.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox22.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox23.Visible Then
                     Form1.PictureBox23.Left = 35
                     Form1.PictureBox23.Top = 45
                     Form1.PictureBox23.Visible = True
-                    Form1.PictureBox23.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox23.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox24.Visible Then
                     Form1.PictureBox24.Left = 35
                     Form1.PictureBox24.Top = 45
                     Form1.PictureBox24.Visible = True
-                    Form1.PictureBox24.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox24.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox25.Visible Then
                     Form1.PictureBox25.Left = 35
                     Form1.PictureBox25.Top = 45
                     Form1.PictureBox25.Visible = True
-                    Form1.PictureBox25.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox25.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox26.Visible Then
                     Form1.PictureBox26.Left = 35
                     Form1.PictureBox26.Top = 45
                     Form1.PictureBox26.Visible = True
-                    Form1.PictureBox26.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox26.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox27.Visible Then
                     Form1.PictureBox27.Left = 35
                     Form1.PictureBox27.Top = 45
                     Form1.PictureBox27.Visible = True
-                    Form1.PictureBox27.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox27.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox28.Visible Then
                     Form1.PictureBox28.Left = 35
                     Form1.PictureBox28.Top = 45
                     Form1.PictureBox28.Visible = True
-                    Form1.PictureBox28.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox28.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox29.Visible Then
                     Form1.PictureBox29.Left = 35
                     Form1.PictureBox29.Top = 45
                     Form1.PictureBox29.Visible = True
-                    Form1.PictureBox29.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox29.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 ElseIf Not Form1.PictureBox30.Visible Then
                     Form1.PictureBox30.Left = 35
                     Form1.PictureBox30.Top = 45
                     Form1.PictureBox30.Visible = True
-                    Form1.PictureBox30.Load(Form1.OpenFileDialog1.FileName.ToString)
+                    Form1.PictureBox30.Load(Form1.OpenFileDialog1.FileName)
                     Application.DoEvents()
                 End If
             End If

@@ -16,7 +16,7 @@ Partial Public Class tools
     Private Sub photolabel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim PicPath As String = ""
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            PicPath = OpenFileDialog1.FileName.ToString()
+            PicPath = OpenFileDialog1.FileName
         End If
         Form1.picpathTxt.Text = PicPath.ToString()
     End Sub
@@ -24,7 +24,7 @@ Partial Public Class tools
     Sub openthefile()
         ' CInt throws on text that is not a whole number, so the method stops before any dialog
         ' opens.
-        Dim a As Integer = CInt(CntrlsCnt.Text.ToString)
+        Dim a As Integer = CInt(CntrlsCnt.Text)
         Dim ofdealog = New OpenFileDialog()
 
         ' The dialog is shown once; Cancel places nothing.
@@ -36,7 +36,7 @@ Partial Public Class tools
             For Each Photos As Object In Form1.Controls
                 If TypeOf (Photos) Is PictureBox And Photos.Visible = False Then
                     Photos.visible = True
-                    Photos.load(OpenFileDialog1.FileName.ToString)
+                    Photos.load(OpenFileDialog1.FileName)
                     Exit Sub
                 End If
             Next

@@ -18,7 +18,7 @@ Public Class vdeoplayr
 
         ' This folder name is read from Form1 and used only if the folder exists. Otherwise the
         ' dialog opens in its default folder.
-        Dim pth As String = Application.StartupPath.ToString & "\" & Form1.vidsMenuItemtextbox.Text
+        Dim pth As String = Application.StartupPath & "\" & Form1.vidsMenuItemtextbox.Text
         If System.IO.Directory.Exists(pth) Then
             OpenFileDialog1.InitialDirectory = pth
         End If
@@ -60,7 +60,7 @@ Public Class vdeoplayr
             'incase of no file selected
             If OpenFileDialog1.FileName = "" Then MsgBox("No file selected.") : Exit Sub
             'show file path and write others to file
-            TxtBox1.Text = OpenFileDialog1.FileName.ToString
+            TxtBox1.Text = OpenFileDialog1.FileName
             ' DoEvents lets pending messages run, so the chosen path shows in the box before the
             ' writes start. Every writer reads crntcntrlBox again, so it must not change until the
             ' last write is done.
@@ -81,7 +81,7 @@ Public Class vdeoplayr
             System.Windows.Forms.Application.DoEvents()
             ' The new total is stored on Form1, and Load reads it the next time this dialog opens.
             ' This value must be a whole number, or the conversion throws.
-            Dim cntrlsSoFar As Integer = crntcntrlBox.Text.ToString
+            Dim cntrlsSoFar As Integer = crntcntrlBox.Text
             cntrlsSoFar = cntrlsSoFar + 1
             Form1.cntvideosBox.Text = cntrlsSoFar
 
@@ -260,7 +260,7 @@ Public Class vdeoplayr
     ''' </summary>
     Public Sub writsondonlytofile()
         'check if selected for sound only 
-        Dim ps As Integer = crntcntrlBox.Text.ToString
+        Dim ps As Integer = crntcntrlBox.Text
         ps = ps + 1
         Dim myString As String
         Dim myfilestream As System.IO.FileStream
@@ -289,7 +289,7 @@ Public Class vdeoplayr
     ''' handler checks before calling it.
     ''' </summary>
     Public Sub writTyptofile()
-        Dim ps As Integer = crntcntrlBox.Text.ToString
+        Dim ps As Integer = crntcntrlBox.Text
         ps = ps + 1
         Dim indx As Integer = ComboBox1.SelectedIndex
         Dim myfilestream As System.IO.FileStream
@@ -311,7 +311,7 @@ Public Class vdeoplayr
     ''' before the call.
     ''' </summary>
     Public Sub writfilpathtofile()
-        Dim ps As Integer = crntcntrlBox.Text.ToString
+        Dim ps As Integer = crntcntrlBox.Text
         ps = ps + 1
         Dim myfilestream As System.IO.FileStream
         Dim mystreamwriter As System.IO.StreamWriter
@@ -330,7 +330,7 @@ Public Class vdeoplayr
     ''' </summary>
     Public Sub writfstofile()
         'check if selected for full screen
-        Dim ps As Integer = crntcntrlBox.Text.ToString
+        Dim ps As Integer = crntcntrlBox.Text
         ps = ps + 1
         Dim myString As String
         Dim myfilestream As System.IO.FileStream
@@ -358,7 +358,7 @@ Public Class vdeoplayr
     ''' </summary>
     Public Sub writcntrlvisibilitytofile()
         'write state of player control visibility to file
-        Dim ps As Integer = crntcntrlBox.Text.ToString
+        Dim ps As Integer = crntcntrlBox.Text
         ps = ps + 1
         Dim myString As String
         Dim myfilestream As System.IO.FileStream
@@ -383,7 +383,7 @@ Public Class vdeoplayr
     ''' This writes the start-on-load setting to the as file.
     ''' </summary>
     Public Sub writautostrttofile()
-        Dim ps As Integer = crntcntrlBox.Text.ToString
+        Dim ps As Integer = crntcntrlBox.Text
         ps = ps + 1
         System.Windows.Forms.Application.DoEvents()
         Dim colorstr As String
@@ -408,7 +408,7 @@ Public Class vdeoplayr
     ''' </summary>
     Public Sub writautolooptofile()
         'write loop to file
-        Dim ps As Integer = crntcntrlBox.Text.ToString
+        Dim ps As Integer = crntcntrlBox.Text
         ps = ps + 1
         System.Windows.Forms.Application.DoEvents()
         Dim colorstr As String
@@ -434,7 +434,7 @@ Public Class vdeoplayr
     ''' </summary>
     Private Sub vdeoplayr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'call number of video controls
-        Dim cntrlsSoFar As Integer = Form1.cntvideosBox.Text.ToString
+        Dim cntrlsSoFar As Integer = Form1.cntvideosBox.Text
         cntrlsSoFar = cntrlsSoFar + 1
         crntcntrlBox.Text = cntrlsSoFar
     End Sub
