@@ -262,7 +262,6 @@ Partial Public Class EdtTxt
         For Each charct In RichTextBox1.Text
             RichTextBox1.SelectionStart = j
             RichTextBox1.SelectionLength = 1
-            stext = ""
             ' FontStyle.ToString joins flags with ", " in the order Bold, Italic, Underline,
             ' Strikeout. A style not listed below, such as "Underline", stays as that raw text and
             ' is written as it is.
@@ -284,18 +283,7 @@ Partial Public Class EdtTxt
                 totext = "<R>"
             End If
             ' Closing tags come only from LastTag, so "<R>" and unlisted styles never get one.
-            If LastTag.Text = "<B>" Then
-                stext = "</B>"
-            End If
-            If LastTag.Text = "<B><I>" Then
-                stext = "</I></B>"
-            End If
-            If LastTag.Text = "<B><I><U>" Then
-                stext = "</U></I></B>"
-            End If
-            If LastTag.Text = "<I>" Then
-                stext = "</I>"
-            End If
+            stext = closetags(LastTag.Text)
 
             RichTextBox1.SelectionStart = j
 
@@ -342,12 +330,7 @@ Partial Public Class EdtTxt
             j = j + 1
         Next
         ' The last run is closed, followed by a CR LF.
-        stext = ""
-        If LastTag.Text = "<B>" Then stext = "</B>"
-        If LastTag.Text = "<B><I>" Then stext = "</I></B>"
-        If LastTag.Text = "<B><I><U>" Then stext = "</U></I></B>"
-        If LastTag.Text = "<I>" Then stext = "</I>"
-        RichTextBox2.Text += stext.ToString + Chr(13) + Chr(10)
+        RichTextBox2.Text += closetags(LastTag.Text) + Chr(13) + Chr(10)
 
     End Sub
 

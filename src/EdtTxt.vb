@@ -69,6 +69,16 @@ Partial Public Class EdtTxt
 
     End Sub
 
+    ' The closing tags of a run that opentags opened, innermost first: "<B><I>" gives "</I></B>".
+    ' "<R>" and styles with no tag have none, so they give "".
+    Private Function closetags(ByVal opentags As String) As String
+        If opentags = "<B>" Then Return "</B>"
+        If opentags = "<B><I>" Then Return "</I></B>"
+        If opentags = "<B><I><U>" Then Return "</U></I></B>"
+        If opentags = "<I>" Then Return "</I>"
+        Return ""
+    End Function
+
     ''' <summary>
     ''' Builds a tagged copy of RichTextBox1 in RichTextBox2 one character at a time, then writes
     ''' the plain lines of RichTextBox1, with leading spaces turned into &amp;nbsp;, to
@@ -93,7 +103,6 @@ Partial Public Class EdtTxt
             myChar = SourceStr.Chars(session_offset)
             Me.RichTextBox1.SelectionStart = selstart
             Me.RichTextBox1.SelectionLength = 1
-            Lastag = ""
             ' FontStyle.ToString gives the flag names joined by ", ", for example "Bold, Italic".
             ' Only the five combinations below become tags; any other, such as "Underline", stays
             ' as that text.
@@ -116,10 +125,7 @@ Partial Public Class EdtTxt
 
             ' LastTag holds the opening tag of the previous run, and this picks its closing form.
             ' "<R>" has no closing form, so Lastag stays "".
-            If LastTag.Text = "<B>" Then Lastag = "</B>"
-            If LastTag.Text = "<B><I>" Then Lastag = "</I></B>"
-            If LastTag.Text = "<B><I><U>" Then Lastag = "</U></I></B>"
-            If LastTag.Text = "<I>" Then Lastag = "</I>"
+            Lastag = closetags(LastTag.Text)
             Me.RichTextBox1.SelectionStart = selstart
             ' The first character replaces whatever RichTextBox2 holds and starts LastTag and
             ' CheckBox1 afresh.
@@ -163,12 +169,7 @@ Partial Public Class EdtTxt
 
         End While
         ' The last run is closed after the final character.
-        Lastag = ""
-        If LastTag.Text = "<B>" Then Lastag = "</B>"
-        If LastTag.Text = "<B><I>" Then Lastag = "</I></B>"
-        If LastTag.Text = "<B><I><U>" Then Lastag = "</U></I></B>"
-        If LastTag.Text = "<I>" Then Lastag = "</I>"
-        Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString
+        Me.RichTextBox2.Text = Me.RichTextBox2.Text & closetags(LastTag.Text)
         System.Windows.Forms.Application.DoEvents()
 
         ' The temp folder must already exist, or StreamWriter throws. An existing file is
@@ -251,7 +252,6 @@ Partial Public Class EdtTxt
             myChar = SourceStr.Chars(session_offset)
             Me.RtbLinkBox.SelectionStart = selstart
             Me.RtbLinkBox.SelectionLength = 1
-            Lastag = ""
             newtag = Me.RtbLinkBox.SelectionFont.Style.ToString
             If newtag.ToString = "Bold" Then
                 newtag = "<B>"
@@ -269,10 +269,7 @@ Partial Public Class EdtTxt
                 newtag = "<R>"
             End If
 
-            If LastTag.Text = "<B>" Then Lastag = "</B>"
-            If LastTag.Text = "<B><I>" Then Lastag = "</I></B>"
-            If LastTag.Text = "<B><I><U>" Then Lastag = "</U></I></B>"
-            If LastTag.Text = "<I>" Then Lastag = "</I>"
+            Lastag = closetags(LastTag.Text)
             Me.RtbLinkBox.SelectionStart = selstart
             If selstart = 0 Then
                 Me.RichTextBox2.Text = newtag.ToString & myChar.ToString
@@ -314,12 +311,7 @@ Partial Public Class EdtTxt
 
         End While
 
-        Lastag = ""
-        If LastTag.Text = "<B>" Then Lastag = "</B>"
-        If LastTag.Text = "<B><I>" Then Lastag = "</I></B>"
-        If LastTag.Text = "<B><I><U>" Then Lastag = "</U></I></B>"
-        If LastTag.Text = "<I>" Then Lastag = "</I>"
-        Me.RichTextBox2.Text = Me.RichTextBox2.Text & Lastag.ToString
+        Me.RichTextBox2.Text = Me.RichTextBox2.Text & closetags(LastTag.Text)
         System.Windows.Forms.Application.DoEvents()
 
 
